@@ -1,0 +1,115 @@
+Public Class frmFind
+    Public Find As Boolean = True
+    ''' <summary>
+    ''' Search start position, shared by Find Next and Replace Next.
+    ''' </summary>
+    Private counter As Integer = 0
+
+    Private Sub frmFind_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        main.VTxt.Box.HideSelection = False
+    End Sub
+
+    Private Sub frmFind_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If Find = True Then
+            btnFind.Enabled = True
+            btnReplace.Enabled = False
+            btnReplaceAll.Enabled = False
+            TFindTab.SelectedIndex = 0
+            Me.AcceptButton = btnFind  'Default Button = Find
+            txtFind.Select()
+        Else
+            btnFind.Enabled = False
+            btnReplace.Enabled = True
+            btnReplaceAll.Enabled = True
+            TFindTab.SelectedIndex = 1
+            Me.AcceptButton = btnReplace 'Default Button = Replace
+            txtFindReplace.Select()
+        End If
+
+        main.VTxt.Box.HideSelection = False
+
+    End Sub
+
+    Public Sub FindText(ByVal text As String)
+        With main.VTxt.Box
+            ' This pre-check ignores case even when Case sensitive is ticked, so a case-only match
+            ' still reaches Find. If the text is absent entirely, nothing runs and counter is
+            ' kept.
+            If .Text.ToLower.Contains(text.ToLower) Then
+
+                .Select(0, 0)
+
+                If chboxCase.Checked Then
+
+                    If .Find(text, counter, RichTextBoxFinds.MatchCase) <> -1 Then
+                        ' The next search starts just past this match, e.g. a match at 10 of
+                        ' length 3 gives 13.
+                        counter = .SelectionStart + .SelectionLength
+                    Else
+                        ' No further match, so the next click wraps to the start.
+                        counter = 0
+                        .Select(0, 0)
+                    End If
+
+                Else
+
+                    If .Find(text, counter, RichTextBoxFinds.None) <> -1 Then
+                        counter = .SelectionStart + .SelectionLength
+                    Else
+                        counter = 0
+                        .Select(0, 0)
+                    End If
+
+                End If
+
+            End If
+
+        End With
+    End Sub
+
+    Private Sub btnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFind.Click
+        FindText(txtFind.Text)
+    End Sub
+
+    Private Sub btnReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReplace.Click
+        Call FindText(txtFindReplace.Text)
+
+        ' This comparison is case-sensitive, so a case-insensitive match that differs in case is
+        ' not replaced.
+        If main.VTxt.Box.SelectedText = txtFindReplace.Text Then
+            main.VTxt.Box.SelectedText = txtReplace.Text
+        End If
+
+    End Sub
+
+    Private Sub btnReplaceAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReplaceAll.Click
+        On Error Resume Next
+
+        With main.VTxt.Box
+
+            .Select(0, 0)
+            ' String.Replace throws on an empty search string.
+            If txtFindReplace.Text.Length > 0 Then
+                .Text = .Text.Replace(txtFindReplace.Text, txtReplace.Text)
+            End If
+
+        End With
+    End Sub
+
+    Private Sub TFindTab_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TFindTab.SelectedIndexChanged
+
+        If TFindTab.SelectedIndex = 0 Then
+            btnFind.Enabled = True
+            btnReplace.Enabled = False
+            btnReplaceAll.Enabled = False
+            Find = True
+        Else
+            btnFind.Enabled = False
+            btnReplace.Enabled = True
+            btnReplaceAll.Enabled = True
+            Find = False
+        End If
+
+    End Sub
+
+End Class

@@ -11,6 +11,7 @@ Module Enums
         ProgramFiles = 3
         Temp = 4
         Custom = 5
+        AppDataRoaming = 6
     End Enum
     Enum PageWidthSM
         A4 = 21

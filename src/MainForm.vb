@@ -585,6 +585,8 @@ Partial Public Class main
                         DefaultDirectory = My.Computer.FileSystem.SpecialDirectories.Programs
                     Case Enums.AutoSaveDirectory.Temp
                         DefaultDirectory = My.Computer.FileSystem.SpecialDirectories.Temp
+                    Case Enums.AutoSaveDirectory.AppDataRoaming
+                        DefaultDirectory = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
                     Case Enums.AutoSaveDirectory.Custom
                         If My.Computer.FileSystem.DirectoryExists(CustomAutosaveDirectory) Then
                             DefaultDirectory = CustomAutosaveDirectory

@@ -319,8 +319,8 @@ Module TexterM
             SetRecent(FilePath)
 
             If ShowDocsFromCurrentFolder Then
-                DocEx.a.Path = My.Computer.FileSystem.GetParentPath(FilePath)
-                DocEx.a.GetDocuments()
+                DocEx.FilBrws.Path = My.Computer.FileSystem.GetParentPath(FilePath)
+                DocEx.FilBrws.GetDocuments()
             End If
 
             main.VTxt.EnableTextChangeBoolean = True

@@ -505,7 +505,7 @@ Partial Class frmOptions
         Me.cmbDefAutosaveDir.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbDefAutosaveDir.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.cmbDefAutosaveDir.FormattingEnabled = True
-        Me.cmbDefAutosaveDir.Items.AddRange(New Object() {"Desktop", "MyDocuments", "Programs", "ProgramFiles", "Temp", "Custom"})
+        Me.cmbDefAutosaveDir.Items.AddRange(New Object() {"Desktop", "MyDocuments", "Programs", "ProgramFiles", "Temp", "Custom", "AppDataRoaming"})
         Me.cmbDefAutosaveDir.Location = New System.Drawing.Point(157, 28)
         Me.cmbDefAutosaveDir.Name = "cmbDefAutosaveDir"
         Me.cmbDefAutosaveDir.Size = New System.Drawing.Size(121, 21)

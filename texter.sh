@@ -1,11 +1,11 @@
 #!/bin/sh
 # Builds and starts Texter under Mono: "./texter.sh [file]" starts it (on Xvfb when no display is
 # set) and "./texter.sh test" builds it and runs the tests. Both first put in place what Texter
-# needs and the stand-ins for the Windows hosts it hands work to (stubs/setup.sh, stubs/bin).
+# needs and the stand-ins for the Windows hosts it hands work to (stubs/setup.sh).
 set -e
 top=$(cd "$(dirname "$0")" && pwd)
 "$top/stubs/setup.sh"
-export MONO_IOMAP=all PATH="$top/stubs/bin:$PATH"
+export MONO_IOMAP=all
 if [ "$1" = test ]; then
     exec xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test "$top/tests"
 fi

@@ -228,6 +228,12 @@ Partial Public Class main
         On Error Resume Next
         frmOptions.ShowDialog()
     End Sub
+    Private Sub CustomizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomizeToolStripMenuItem.Click
+        On Error Resume Next
+        ' Customizing opens the options on their tool box page.
+        frmOptions.tcOptions.SelectedIndex = 2
+        frmOptions.ShowDialog()
+    End Sub
 #End Region
 #Region "Help Buttons"
     ''' <summary>
@@ -623,6 +629,15 @@ Partial Public Class main
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+    Private Sub LeftToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LeftToolStripMenuItem.Click
+        VTxt.Box.SelectionAlignment = HorizontalAlignment.Left
+    End Sub
+    Private Sub CenterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CenterToolStripMenuItem.Click
+        VTxt.Box.SelectionAlignment = HorizontalAlignment.Center
+    End Sub
+    Private Sub RightToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightToolStripMenuItem.Click
+        VTxt.Box.SelectionAlignment = HorizontalAlignment.Right
     End Sub
     Private Sub BulletToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BulletToolStripMenuItem.Click
         On Error Resume Next

@@ -448,14 +448,14 @@ Module TexterM
     End Sub
 
     ''' <summary>
-    ''' All arguments are joined with single spaces, so an unquoted path containing spaces arrives
-    ''' as one string. The joined text always ends with a space.
+    ''' All arguments are joined with single spaces between them, so an unquoted path containing
+    ''' spaces arrives as one string.
     ''' </summary>
     Public Sub ReadFromCommandLine()
         If My.Application.CommandLineArgs.Count > 0 Then
             Dim CommandLineArg As String = Nothing
             For i = 0 To My.Application.CommandLineArgs.Count - 1
-                CommandLineArg = CommandLineArg & My.Application.CommandLineArgs(i) & " "
+                CommandLineArg = CommandLineArg & If(i > 0, " ", "") & My.Application.CommandLineArgs(i)
             Next
 
             If My.Computer.FileSystem.FileExists(CommandLineArg) Then

@@ -68,9 +68,10 @@ Public Class frmInsert
     Private Sub btnResizeImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResizeImage.Click
         ' frmResizeImage puts the resized picture back into pctImage.
         If pctImage.Image IsNot Nothing Then
-            frmResizeImage.ImgWidth = pctImage.Image.Width
-            frmResizeImage.ImgHeight = pctImage.Image.Height
-            frmResizeImage.ShowDialog()
+            Dim Resize As New frmResizeImage
+            Resize.ImgWidth = pctImage.Image.Width
+            Resize.ImgHeight = pctImage.Image.Height
+            Resize.ShowDialog()
         End If
     End Sub
 

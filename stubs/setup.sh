@@ -5,7 +5,6 @@
 # - the printer: CUPS with cups-pdf as the default printer "PDF", so printed pages land as PDF
 #   files in the PDF folder of the user's home;
 # - System Information: the msinfo stand-in (stubs/msinfo), registered where Texter looks for it.
-# The opener stand-in (stubs/bin/xdg-open) is put on PATH by texter.sh.
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
 sudo=""

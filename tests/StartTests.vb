@@ -7,6 +7,7 @@ Public Class StartTests
                    Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Texter", False)
                    Assert.True(IsFirstRun())
 
+                   Forms.main = Nothing
                    Dim Window As main = UI.Main()
 
                    Assert.Equal(String.Join(vbCrLf, DefaultKeysList) & vbCrLf, My.Computer.FileSystem.ReadAllText(KeysPath))

@@ -9,15 +9,23 @@ Imports System.Runtime.ExceptionServices
 ''' </summary>
 Module UI
     Private Context As SynchronizationContext
+    ''' <summary>
+    ''' The answers waiting for their window; those left over when a body ends are dropped.
+    ''' </summary>
+    Private Answers As New List(Of Windows.Forms.Timer)
 
+    ''' <summary>
+    ''' Runs Body on the forms' thread. A modal window that no answer expects is closed after ten
+    ''' seconds and fails the test, so a test never hangs on it.
+    ''' </summary>
     Public Sub Run(ByVal Body As Action)
         If Context Is Nothing Then
             Dim Ready As New ManualResetEvent(False)
             Dim FormsThread As New Thread(Sub()
-                                       Context = New WindowsFormsSynchronizationContext
-                                       Ready.Set()
-                                       Application.Run()
-                                   End Sub)
+                                              Context = New WindowsFormsSynchronizationContext
+                                              Ready.Set()
+                                              Application.Run()
+                                          End Sub)
             FormsThread.SetApartmentState(ApartmentState.STA)
             FormsThread.IsBackground = True
             FormsThread.Start()
@@ -25,21 +33,45 @@ Module UI
         End If
         Dim Failure As ExceptionDispatchInfo = Nothing
         Context.Send(Sub()
+                         Dim Unexpected As String = Nothing
+                         Dim Watchdog As New Windows.Forms.Timer With {.Interval = 10000}
+                         AddHandler Watchdog.Tick, Sub()
+                                                       For Each Shown As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.Modal).ToList
+                                                           Unexpected &= "Unexpected window: " & Shown.Text & " " & Message(Shown) & vbLf
+                                                           Shown.Close()
+                                                       Next
+                                                   End Sub
+                         Watchdog.Start()
                          Try
                              Body()
                          Catch ex As Exception
                              Failure = ExceptionDispatchInfo.Capture(ex)
                          End Try
+                         Watchdog.Dispose()
+                         Answers.ForEach(Sub(Answer) Answer.Dispose())
+                         Answers.Clear()
+                         ' No test leaves changed text behind to be asked about on closing.
+                         TexterM.TextChanged = False
+                         If Failure Is Nothing And Unexpected IsNot Nothing Then Failure = ExceptionDispatchInfo.Capture(New Exception(Unexpected))
                      End Sub, Nothing)
         If Failure IsNot Nothing Then Failure.Throw()
     End Sub
+
+    ''' <summary>
+    ''' Texter's default forms (My.Forms), which its code uses by their class names.
+    ''' </summary>
+    Public ReadOnly Property Forms As Texter.My.MyProject.MyForms
+        Get
+            Return Texter.My.MyProject.Forms
+        End Get
+    End Property
 
     ''' <summary>
     ''' The main window, started as My.MyApplication starts it, with these command line arguments.
     ''' </summary>
     Public Function Main(ByVal ParamArray Args() As String) As main
         SetCommandLine(Args)
-        Dim Window As main = Texter.My.MyProject.Forms.main
+        Dim Window As main = Forms.main
         If Not Window.Visible Then Window.Show()
         Return Window
     End Function
@@ -49,23 +81,54 @@ Module UI
     End Sub
 
     ''' <summary>
-    ''' Answers the next window that opens (a message box or a dialog) as a user would, once it
-    ''' shows, by running Answer on it.
+    ''' Answers the next modal window that opens (a message box or a dialog) as a user would, once
+    ''' it shows, by running Answer on it.
     ''' </summary>
     Public Sub WhenShown(ByVal Answer As Action(Of Form))
         Dim Before As New List(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim Poll As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler Poll.Tick, Sub()
-                                  For Each Shown As Form In Application.OpenForms
-                                      If Not Before.Contains(Shown) AndAlso Shown.Visible Then
-                                          Poll.Dispose()
-                                          Answer(Shown)
-                                          Exit For
-                                      End If
-                                  Next
+                                  Dim Shown As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not Before.Contains(f) AndAlso f.Visible AndAlso f.Modal)
+                                  If Shown IsNot Nothing Then
+                                      Poll.Stop()
+                                      Answer(Shown)
+                                  End If
                               End Sub
+        Answers.Add(Poll)
         Poll.Start()
     End Sub
+
+    ''' <summary>
+    ''' Answers the next file dialog with Path, typed as the file name, then Open or Save.
+    ''' </summary>
+    Public Sub AnswerFileDialog(ByVal Path As String)
+        WhenShown(Sub(Dialog)
+                      For Each Child As Control In Dialog.Controls
+                          If Child.GetType Is GetType(ComboBox) AndAlso CType(Child, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Child.Text = Path
+                      Next
+                      Click(Dialog, If(Dialog.Text.StartsWith("Save"), "Save", "Open"))
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next message box with the button Caption and gives back its message.
+    ''' </summary>
+    Public Function AnswerMessage(ByVal Caption As String) As Func(Of String)
+        Dim Text As String = Nothing
+        WhenShown(Sub(Box)
+                      Text = Message(Box)
+                      Click(Box, Caption)
+                  End Sub)
+        Return Function() Text
+    End Function
+
+    ''' <summary>
+    ''' The message of a message box, which Mono's message box keeps to itself.
+    ''' </summary>
+    Private Function Message(ByVal Box As Form) As String
+        Dim Field As Reflection.FieldInfo = Box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(Field Is Nothing, "", Field.GetValue(Box))
+    End Function
 
     ''' <summary>
     ''' Clicks the button whose text is Caption on a shown window.

@@ -26,9 +26,9 @@ Class frmEncryption
     Private Sub Dec()
         Try
             ' VB compares a string to Nothing as to an empty string, so an empty decryption result
-            ' also counts as a wrong password. The password is tested against the file on disk,
-            ' but the text that gets decrypted is the one in the editor.
-            If crypt.DecryptString128Bit(My.Computer.FileSystem.ReadAllText(Filepath), Me.txtPassword.Text) <> Nothing Then
+            ' also counts as a wrong password. The password is tested on the editor's text, the one
+            ' that gets decrypted, as an RTF file on disk holds it inside its markup.
+            If crypt.DecryptString128Bit(main.VTxt.Box.Text, Me.txtPassword.Text) <> Nothing Then
                 main.VTxt.Box.Text = crypt.DecryptString128Bit(main.VTxt.Box.Text, Me.txtPassword.Text)
                 TexterM.SaveText(Filepath)
                 MsgBox("Decryption completed successfully.", vbInformation)

@@ -81,6 +81,15 @@ Module UI
     End Sub
 
     ''' <summary>
+    ''' A new empty folder for a test's files.
+    ''' </summary>
+    Public Function NewFolder() As String
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath, "Texter " & Guid.NewGuid.ToString("N"))
+        IO.Directory.CreateDirectory(Folder)
+        Return Folder
+    End Function
+
+    ''' <summary>
     ''' Answers the next modal window that opens (a message box or a dialog) as a user would, once
     ''' it shows, by running Answer on it.
     ''' </summary>
@@ -121,6 +130,16 @@ Module UI
                   End Sub)
         Return Function() Text
     End Function
+
+    ''' <summary>
+    ''' Answers the next input box with Text, then OK.
+    ''' </summary>
+    Public Sub AnswerInput(ByVal Text As String)
+        WhenShown(Sub(Box)
+                      Box.Controls.OfType(Of TextBox).Single.Text = Text
+                      Click(Box, "OK")
+                  End Sub)
+    End Sub
 
     ''' <summary>
     ''' The message of a message box, which Mono's message box keeps to itself.

@@ -1,0 +1,153 @@
+Imports System.IO
+
+Public Class EditTests
+
+    ''' <summary>
+    ''' The text box, holding Text with Length characters from Start selected.
+    ''' </summary>
+    Private Function Box(ByVal Text As String, ByVal Start As Integer, ByVal Length As Integer) As RichTextBox
+        Dim TextBox As RichTextBox = UI.Main().VTxt.Box
+        TextBox.Text = Text
+        TextBox.Select(Start, Length)
+        Return TextBox
+    End Function
+
+    <Fact>
+    Public Sub UndoTakesBackTheEdit()
+        UI.Run(Sub()
+                   Dim Edited = Box("", 0, 0)
+                   Edited.ClearUndo()
+                   Edited.SelectedText = "typed"
+                   Forms.main.UndoToolStripMenuItem.PerformClick()
+                   Assert.Equal("", Edited.Text)
+                   ' Mono's RichTextBox offers the redo but does not redo a replaced selection.
+                   Assert.True(Edited.CanRedo)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CutCopyPasteDeleteAndSelectAllActOnTheSelection()
+        UI.Run(Sub()
+                   Dim Edited = Box("one two three", 4, 3)
+                   Dim Window As main = Forms.main
+                   Window.CopyToolStripMenuItem2.PerformClick()
+                   Assert.Equal("two", Clipboard.GetText)
+                   Window.CutToolStripMenuItem1.PerformClick()
+                   Assert.Equal("one  three", Edited.Text)
+                   Edited.Select(0, 0)
+                   Window.PasteToolStripMenuItem1.PerformClick()
+                   ' Mono's RichTextBox pastes the copied rich text with its paragraph end.
+                   Assert.StartsWith("twoone  three", Edited.Text)
+                   Edited.Select(3, 4)
+                   Window.DeleteToolStripMenuItem1.PerformClick()
+                   Assert.StartsWith("two three", Edited.Text)
+
+                   Window.CopyAllToolStripMenuItem.PerformClick()
+                   Assert.Equal(Edited.Text, Clipboard.GetText)
+                   Edited.Select(0, 0)
+                   Window.SelectAllToolStripMenuItem1.PerformClick()
+                   Assert.Equal(Edited.TextLength, Edited.SelectionLength)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CaseChangesTheSelectionOrAllText()
+        UI.Run(Sub()
+                   Dim Edited = Box("Ab Cd", 0, 2)
+                   Dim Window As main = Forms.main
+                   Window.UPPERToolStripMenuItem.PerformClick()
+                   Assert.Equal("AB Cd", Edited.Text)
+                   Edited.Select(0, 2)
+                   Window.LowerToolStripMenuItem.PerformClick()
+                   Assert.Equal("ab Cd", Edited.Text)
+                   Window.UPPERALLToolStripMenuItem.PerformClick()
+                   Assert.Equal("AB CD", Edited.Text)
+                   Window.LowerAllToolStripMenuItem.PerformClick()
+                   Assert.Equal("ab cd", Edited.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClipboardTakesTheFileNamePathAndFullName()
+        UI.Run(Sub()
+                   Dim Folder As String = UI.NewFolder()
+                   Dim Named As String = Path.Combine(Folder, "named.txt")
+                   File.WriteAllText(Named, "")
+                   Dim Window As main = UI.Main()
+                   OpenText(Named)
+
+                   Window.FileNameToolStripMenuItem.PerformClick()
+                   Assert.Equal("named.txt", Clipboard.GetText)
+                   Window.FilePathToolStripMenuItem.PerformClick()
+                   Assert.Equal(Folder, Clipboard.GetText)
+                   Window.FullFIleNameToolStripMenuItem.PerformClick()
+                   Assert.Equal(Named, Clipboard.GetText)
+                   Window.ClearToolStripMenuItem.PerformClick()
+                   Assert.False(Clipboard.ContainsText)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EraseModeErasesTheNextSelectionOnce()
+        UI.Run(Sub()
+                   Dim Edited = Box("keep gone keep", 5, 5)
+                   ConvertKeyStringToFunction("Ctrl + Alt + Shift + C")
+                   Assert.True(Forms.main.EraseSelected)
+                   Dim MouseUp As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   MouseUp.Invoke(Edited, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                   Assert.Equal("keep keep", Edited.Text)
+                   Assert.False(Forms.main.EraseSelected)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TextFromFileGoesInAtTheCaret()
+        UI.Run(Sub()
+                   Dim Inserted As String = Path.Combine(UI.NewFolder(), "insert.txt")
+                   File.WriteAllText(Inserted, "middle ")
+                   Dim Edited = Box("start end", 6, 0)
+                   UI.AnswerFileDialog(Inserted)
+                   Forms.main.TextFromFileToolStripMenuItem.PerformClick()
+                   Assert.Equal("start middle end", Edited.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub IndexedLinesCountFromTheStartForTheLength()
+        UI.Run(Sub()
+                   Dim Edited = Box("", 0, 0)
+                   UI.WhenShown(Sub(Dialog)
+                                    Dim Lines As frmIndexLines = Dialog
+                                    Lines.txtStart.Text = "5"
+                                    Lines.txtLenght.Text = "3"
+                                    Lines.txtCustomChar.Text = "."
+                                    Lines.btnInsert.PerformClick()
+                                End Sub)
+                   Forms.main.IndexedLinesToolStripMenuItem.PerformClick()
+                   Assert.Equal({"5.", "6.", "7.", "8.", ""}, Edited.Lines)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GoToCharAndSelectTextTakeOneBasedNumbers()
+        UI.Run(Sub()
+                   Dim Edited = Box("abcdefgh", 0, 0)
+                   UI.AnswerInput("3")
+                   Forms.main.GoToCharToolStripMenuItem.PerformClick()
+                   Assert.Equal(2, Edited.SelectionStart)
+
+                   UI.WhenShown(Sub(Dialog)
+                                    UI.AnswerInput("4")
+                                    Dialog.Controls.OfType(Of TextBox).Single.Text = "3"
+                                    UI.Click(Dialog, "OK")
+                                End Sub)
+                   Forms.main.SelectTextToolStripMenuItem.PerformClick()
+                   Assert.Equal("cdef", Edited.SelectedText)
+
+                   UI.AnswerInput("99")
+                   Forms.main.GoToCharToolStripMenuItem.PerformClick()
+                   Assert.Equal(2, Edited.SelectionStart)
+               End Sub)
+    End Sub
+
+End Class

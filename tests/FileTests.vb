@@ -1,0 +1,239 @@
+Imports System.IO
+
+Public Class FileTests
+
+    Private ReadOnly Recent As String = Path.Combine(My.Application.Info.DirectoryPath, "recent.ini")
+
+    ''' <summary>
+    ''' Opens the File panel as the File button does and acts in it; the panel closes afterwards.
+    ''' </summary>
+    Private Sub InFilePanel(ByVal Act As Action(Of frmFile))
+        UI.WhenShown(Sub(Panel)
+                         Act(Panel)
+                         If Panel.Visible Then Panel.Close()
+                     End Sub)
+        Forms.frmFile.ShowDialog()
+    End Sub
+
+    <Fact>
+    Public Sub OpenLoadsRtfAsRichTextAndOtherFilesAsPlainText()
+        UI.Run(Sub()
+                   Dim Folder As String = UI.NewFolder()
+                   Dim Plain As String = Path.Combine(Folder, "plain.txt")
+                   Dim Rich As String = Path.Combine(Folder, "rich.rtf")
+                   File.WriteAllText(Plain, "{\b not rich} text")
+                   File.WriteAllText(Rich, "{\rtf1\ansi {\b Bold} text}")
+                   File.WriteAllText(Recent, "")
+                   Dim Window As main = UI.Main()
+
+                   OpenText(Rich)
+                   Assert.True(RtfMode)
+                   Assert.Equal("Bold text", Window.VTxt.Box.Text)
+                   Assert.Equal("rich.rtf - Texter", Window.Text)
+
+                   OpenText(Plain)
+                   Assert.False(RtfMode)
+                   Assert.Equal("{\b not rich} text", Window.VTxt.Box.Text)
+                   Assert.Equal(Plain, FilePath)
+                   Assert.Equal(Rich & vbCrLf & Plain & vbCrLf, File.ReadAllText(Recent))
+                   Assert.False(TexterM.TextChanged)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PlainTextIsSavedWithTheChosenLineEnding()
+        UI.Run(Sub()
+                   Dim Saved As String = Path.Combine(UI.NewFolder(), "lines.txt")
+                   Dim Box = UI.Main().VTxt.Box
+                   Box.Text = "a" & vbLf & "b"
+                   RtfMode = False
+                   Try
+                       For Each Ending In {"CrLf", "Cr", "Lf"}
+                           LineEnding = Ending
+                           TexterM.TextChanged = True
+                           SaveText(Saved)
+                           Assert.Equal("a" & If(Ending = "CrLf", vbCrLf, If(Ending = "Cr", vbCr, vbLf)) & "b", File.ReadAllText(Saved))
+                           Assert.False(TexterM.TextChanged)
+                           Assert.Equal("lines.txt - Texter", Forms.main.Text)
+                       Next
+                   Finally
+                       LineEnding = "CrLf"
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsWritesTheFormatOfEachFilterIndex()
+        UI.Run(Sub()
+                   Dim Folder As String = UI.NewFolder()
+                   UI.Main().VTxt.Box.Text = "Saved text"
+                   For Each Wanted In {New With {.Index = 1, .Extension = ".rtf"}, New With {.Index = 2, .Extension = ".txt"},
+                                       New With {.Index = 3, .Extension = ".xml"}, New With {.Index = 4, .Extension = ".htm"}}
+                       Dim Name As String = Path.Combine(Folder, "saved" & Wanted.Index)
+                       UI.AnswerFileDialog(Name)
+                       SaveTextWithDialog(Wanted.Index)
+
+                       Assert.Equal(Name & Wanted.Extension, FilePath)
+                       Dim Written As String = File.ReadAllText(FilePath)
+                       If Wanted.Index = 1 Then Assert.StartsWith("{\rtf", Written) Else Assert.Equal("Saved text", Written)
+                       Assert.Equal(Wanted.Index = 1, RtfMode)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewTextAsksToSaveChangedText()
+        UI.Run(Sub()
+                   Dim Saved As String = Path.Combine(UI.NewFolder(), "asked.txt")
+                   File.WriteAllText(Saved, "old")
+                   Dim Box = UI.Main().VTxt.Box
+                   OpenText(Saved)
+                   Box.Text = "new"
+
+                   Dim Question = UI.AnswerMessage("No")
+                   NewText()
+                   Assert.Contains("asked.txt", Question())
+                   Assert.Equal("", Box.Text)
+                   Assert.Null(FilePath)
+                   Assert.Equal("old", File.ReadAllText(Saved))
+
+                   OpenText(Saved)
+                   Box.Text = "newer"
+                   UI.AnswerMessage("Yes")
+                   NewText()
+                   Assert.Equal("", Box.Text)
+                   Assert.Equal("newer", File.ReadAllText(Saved))
+
+                   Box.Text = "never saved"
+                   UI.AnswerMessage("Cancel")
+                   NewText()
+                   Assert.Equal("never saved", Box.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheWindowAsksToSaveChangedText()
+        UI.Run(Sub()
+                   Dim Saved As String = Path.Combine(UI.NewFolder(), "closing.txt")
+                   File.WriteAllText(Saved, "old")
+                   Dim Window As main = UI.Main()
+                   OpenText(Saved)
+                   Window.VTxt.Box.Text = "changed"
+
+                   Dim Question = UI.AnswerMessage("Cancel")
+                   Window.Close()
+                   Assert.Contains("closing.txt", Question())
+                   Assert.True(Window.Visible)
+
+                   UI.AnswerMessage("Yes")
+                   Window.Close()
+                   Assert.Equal("changed", File.ReadAllText(Saved))
+                   Assert.True(Window.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReopenAndDeleteActOnTheOpenFile()
+        UI.Run(Sub()
+                   Dim Saved As String = Path.Combine(UI.NewFolder(), "twice.txt")
+                   File.WriteAllText(Saved, "on disk")
+                   Dim Box = UI.Main().VTxt.Box
+                   OpenText(Saved)
+                   Box.Text = "edited"
+
+                   InFilePanel(Sub(Panel) Panel.btnReopen.PerformClick())
+                   Assert.Equal("on disk", Box.Text)
+
+                   InFilePanel(Sub(Panel)
+                                   UI.AnswerMessage("No")
+                                   Panel.btnDelete.PerformClick()
+                               End Sub)
+                   Assert.True(File.Exists(Saved))
+                   InFilePanel(Sub(Panel)
+                                   UI.AnswerMessage("Yes")
+                                   Panel.btnDelete.PerformClick()
+                               End Sub)
+                   Assert.False(File.Exists(Saved))
+                   Assert.Equal("", Box.Text)
+                   Assert.Equal("Texter", Forms.main.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PropertiesShowTheSizeInBytesKilobytesAndMegabytes()
+        UI.Run(Sub()
+                   Dim Folder As String = UI.NewFolder()
+                   UI.Main()
+                   For Each Expected In {New With {.Bytes = 1024, .Shown = "1024 bytes"}, New With {.Bytes = 1536, .Shown = "1 kb"},
+                                         New With {.Bytes = 1572864, .Shown = "1.5 mb"}}
+                       Dim Sized As String = Path.Combine(Folder, Expected.Bytes & ".txt")
+                       File.WriteAllBytes(Sized, New Byte(Expected.Bytes - 1) {})
+                       Dim Shown As String = Nothing
+                       UI.WhenShown(Sub(Dialog)
+                                        Shown = CType(Dialog, frmProperties).lblSizeValue.Text
+                                        Dialog.Close()
+                                    End Sub)
+                       ShowPropertiesDialog(Sized)
+                       Assert.Equal(Expected.Shown, Shown)
+                   Next
+
+                   Dim Missing = UI.AnswerMessage("OK")
+                   ShowPropertiesDialog(Path.Combine(Folder, "missing.txt"))
+                   Assert.Equal("The specified file does not exist.", Missing())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RunWithStartsTheProgramWithTheFileAsOneArgument()
+        UI.Run(Sub()
+                   Dim Folder As String = UI.NewFolder()
+                   Dim Document As String = Path.Combine(Folder, "run with.txt")
+                   Dim Program As String = Path.Combine(Folder, "program")
+                   File.WriteAllText(Document, "text")
+                   File.WriteAllText(Program, "#!/bin/sh" & vbLf & "printf '%s|' ""$@"" > """ & Program & ".args""" & vbLf)
+                   Process.Start("chmod", "+x """ & Program & """").WaitForExit()
+                   UI.Main()
+                   OpenText(Document)
+
+                   InFilePanel(Sub(Panel)
+                                   UI.WhenShown(Sub(Dialog)
+                                                    Dialog.Controls.Find("txtProgName", True).Single.Text = Program
+                                                    UI.Click(Dialog, "OK")
+                                                End Sub)
+                                   Panel.btnRunWith.PerformClick()
+                               End Sub)
+                   For Waited As Integer = 1 To 100
+                       If File.Exists(Program & ".args") Then Exit For
+                       Threading.Thread.Sleep(100)
+                   Next
+                   Assert.Equal(Document & "|", File.ReadAllText(Program & ".args"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RecentListShowsTheLastEntriesAndClears()
+        UI.Run(Sub()
+                   Dim Saved As Integer = RecentCount
+                   File.WriteAllText(Recent, String.Concat(Enumerable.Range(1, 10).Select(Function(i) "file" & i & vbCrLf)))
+                   UI.Main()
+                   Dim Listed As New List(Of String())
+                   Try
+                       RecentCount = 4
+                       InFilePanel(Sub(Panel) Listed.Add(Panel.lstRecent.Items.Cast(Of String).ToArray))
+                       RecentCount = -1
+                       InFilePanel(Sub(Panel)
+                                       Listed.Add(Panel.lstRecent.Items.Cast(Of String).ToArray)
+                                       Panel.btnClearRecent.PerformClick()
+                                       Listed.Add(Panel.lstRecent.Items.Cast(Of String).ToArray)
+                                   End Sub)
+                       Assert.Equal({"file7", "file8", "file9", "file10"}, Listed(0))
+                       Assert.Equal(10, Listed(1).Length)
+                       Assert.Empty(Listed(2))
+                       Assert.Equal("", File.ReadAllText(Recent))
+                   Finally
+                       RecentCount = Saved
+                   End Try
+               End Sub)
+    End Sub
+
+End Class

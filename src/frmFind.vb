@@ -38,12 +38,16 @@ Public Class frmFind
             If .Text.ToLower.Contains(text.ToLower) Then
 
                 .Select(0, 0)
+                Dim Found As Integer
 
                 If chboxCase.Checked Then
 
-                    If .Find(text, counter, RichTextBoxFinds.MatchCase) <> -1 Then
-                        ' The next search starts just past this match, e.g. a match at 10 of
-                        ' length 3 gives 13.
+                    Found = .Find(text, counter, RichTextBoxFinds.MatchCase)
+                    If Found <> -1 Then
+                        ' Mono's Find does not select the match as Windows' does, so it is
+                        ' selected here. The next search starts just past this match, e.g. a
+                        ' match at 10 of length 3 gives 13.
+                        .Select(Found, text.Length)
                         counter = .SelectionStart + .SelectionLength
                     Else
                         ' No further match, so the next click wraps to the start.
@@ -53,7 +57,9 @@ Public Class frmFind
 
                 Else
 
-                    If .Find(text, counter, RichTextBoxFinds.None) <> -1 Then
+                    Found = .Find(text, counter, RichTextBoxFinds.None)
+                    If Found <> -1 Then
+                        .Select(Found, text.Length)
                         counter = .SelectionStart + .SelectionLength
                     Else
                         counter = 0

@@ -90,6 +90,29 @@ Module UI
     End Function
 
     ''' <summary>
+    ''' Waits for Count new Texter processes whose command line holds Argument, ends them and tells
+    ''' how many there were.
+    ''' </summary>
+    Public Function EndTexters(ByVal Argument As String, ByVal Count As Integer) As Integer
+        Dim Started As New List(Of Process)
+        For Waited As Integer = 1 To 100
+            Started = Process.GetProcesses.Where(Function(p) CommandLine(p).Contains("Texter.exe") AndAlso CommandLine(p).Contains(Argument)).ToList
+            If Started.Count >= Count Then Exit For
+            Thread.Sleep(100)
+        Next
+        Started.ForEach(Sub(p) p.Kill())
+        Return Started.Count
+    End Function
+
+    Private Function CommandLine(ByVal Started As Process) As String
+        Try
+            Return IO.File.ReadAllText("/proc/" & Started.Id & "/cmdline").Replace(vbNullChar, " ")
+        Catch ex As IO.IOException
+            Return ""
+        End Try
+    End Function
+
+    ''' <summary>
     ''' Answers the next modal window that opens (a message box or a dialog) as a user would, once
     ''' it shows, by running Answer on it.
     ''' </summary>

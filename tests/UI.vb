@@ -165,6 +165,23 @@ Module UI
     End Sub
 
     ''' <summary>
+    ''' Answers the next colour dialog with Color, then OK.
+    ''' </summary>
+    Public Sub AnswerColor(ByVal Color As Color)
+        WhenShown(Sub(Dialog)
+                      CType(Dialog.GetType.GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialog), ColorDialog).Color = Color
+                      Click(Dialog, "OK")
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's event, such as Click on a picture button, as the user's action does.
+    ''' </summary>
+    Public Sub Raise(ByVal Target As Control, ByVal OnEvent As String, ByVal Args As EventArgs)
+        Target.GetType.GetMethod(OnEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Args.GetType}, Nothing).Invoke(Target, {Args})
+    End Sub
+
+    ''' <summary>
     ''' The message of a message box, which Mono's message box keeps to itself.
     ''' </summary>
     Private Function Message(ByVal Box As Form) As String

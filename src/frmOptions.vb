@@ -383,8 +383,10 @@ Public Class frmOptions
     Private Sub btnDefaultOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDefaultOptions.Click
         On Error Resume Next
         If MsgBox("Are you sure you want to restore the default options?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            ' Defaults are saved at once, before the reload. Cancel afterwards does not undo them.
+            ' Defaults are saved at once and loaded before the dialog reloads them. Cancel afterwards
+            ' does not undo them.
             SaveDefaultOptions()
+            LoadOptions()
             GetOptions()
         End If
     End Sub

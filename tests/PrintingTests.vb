@@ -14,8 +14,10 @@ Public Class PrintingTests
 
         Window.VTxt.Box.Text = Text
         AddHandler Document.PrintPage, Handler
+        Dim PaperController As PrintController = Document.PrintController
         Document.PrintController = New PreviewPrintController
         Document.Print()
+        Document.PrintController = PaperController
         RemoveHandler Document.PrintPage, Handler
         Return Ends
     End Function
@@ -45,16 +47,67 @@ Public Class PrintingTests
     Public Sub PdfHoldsOnePagePerPrintedPage()
         UI.Run(Sub()
                    Dim Pages As Integer = PrintedPages(String.Join(vbLf, Enumerable.Range(1, 200).Select(Function(i) "Line " & i))).Count
-                   Dim Pdf As String = IO.Path.Combine(IO.Path.GetTempPath, "Texter test.pdf")
+                   Dim Pdf As String = IO.Path.Combine(UI.NewFolder(), "printed.pdf")
 
-                   Forms.frmFile.PdfSave.Document = Forms.frmFile.PrintDocumentV
-                   Forms.frmFile.PdfSave.FileName = Pdf
-                   Forms.frmFile.PdfSave.Author = "Tester"
-                   Forms.frmFile.PdfSave.Print()
+                   UI.WhenShown(Sub(Panel)
+                                    UI.AnswerFileDialog(Pdf)
+                                    CType(Panel, frmFile).tcMain.SelectedIndex = 1
+                                    CType(Panel, frmFile).btnSavePdf.PerformClick()
+                                End Sub)
+                   Forms.frmFile.ShowDialog()
 
                    Dim Content As String = IO.File.ReadAllText(Pdf, Text.Encoding.ASCII)
                    Assert.Equal(Pages, Text.RegularExpressions.Regex.Matches(Content, "/Type\s*/Page\b").Count)
-                   Assert.Contains("Tester", Content)
+                   Assert.Contains(SystemInformation.UserName, Content)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PrintingGoesToTheDefaultPrinter()
+        UI.Run(Sub()
+                   Dim Printed As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+                   Dim Before As Integer = If(IO.Directory.Exists(Printed), IO.Directory.GetFiles(Printed).Length, 0)
+                   Dim Window As main = UI.Main()
+                   Window.VTxt.Box.Text = "printed"
+
+                   ConvertKeyStringToFunction("Ctrl + Shift + P")
+                   UI.WhenShown(Sub(Dialog) UI.Click(Dialog, "OK"))
+                   ConvertKeyStringToFunction("Ctrl + P")
+                   UI.WhenShown(Sub(Dialog) UI.Click(Dialog, "OK"))
+                   Window.ToolboxMain.lnkPrint.Links(0).Enabled = True
+                   UI.Raise(Window.ToolboxMain.lnkPrint, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Window.ToolboxMain.lnkPrint.Links(0)))
+                   UI.Raise(Window.btnPrint, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+
+                   For Waited As Integer = 1 To 300
+                       If IO.Directory.Exists(Printed) AndAlso IO.Directory.GetFiles(Printed).Length >= Before + 4 Then Exit For
+                       Threading.Thread.Sleep(100)
+                   Next
+                   Assert.Equal(Before + 4, IO.Directory.GetFiles(Printed).Length)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PreviewAndPageSetupOpenOnTheDocument()
+        UI.Run(Sub()
+                   UI.Main().VTxt.Box.Text = "previewed"
+                   Dim Shown As New List(Of String)
+                   UI.WhenShown(Sub(Panel)
+                                    Dim File As frmFile = Panel
+                                    File.tcMain.SelectedIndex = 2
+                                    UI.WhenShown(Sub(Preview)
+                                                     Shown.Add(Preview.GetType.Name)
+                                                     Preview.Close()
+                                                 End Sub)
+                                    File.btnPrintPreview.PerformClick()
+                                    UI.WhenShown(Sub(Setup)
+                                                     Shown.Add(Setup.Text)
+                                                     UI.Click(Setup, "Cancel")
+                                                 End Sub)
+                                    File.btnPageSetup.PerformClick()
+                                    File.Close()
+                                End Sub)
+                   Forms.frmFile.ShowDialog()
+                   Assert.Equal({"PrintPreviewDialog", "Page Setup"}, Shown)
                End Sub)
     End Sub
 

@@ -175,9 +175,10 @@ Module UI
     End Sub
 
     ''' <summary>
-    ''' Raises a control's event, such as Click on a picture button, as the user's action does.
+    ''' Raises an event of a control or timer, such as Click on a picture button, as the user's
+    ''' action or the time does.
     ''' </summary>
-    Public Sub Raise(ByVal Target As Control, ByVal OnEvent As String, ByVal Args As EventArgs)
+    Public Sub Raise(ByVal Target As Object, ByVal OnEvent As String, ByVal Args As EventArgs)
         Target.GetType.GetMethod(OnEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Args.GetType}, Nothing).Invoke(Target, {Args})
     End Sub
 

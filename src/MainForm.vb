@@ -683,7 +683,7 @@ StartCopy:
                 ' If the chosen folder is the one that already holds the file, the copy would land
                 ' on itself. The dialog is shown again until another folder is picked or it is
                 ' cancelled.
-                If FilePath = fbrBrowser.SelectedPath + "\" + My.Computer.FileSystem.GetName(FilePath) Then
+                If My.Computer.FileSystem.GetParentPath(FilePath) = fbrBrowser.SelectedPath Then
                     MsgBox("Please select another folder.", MsgBoxStyle.Information)
                     GoTo StartCopy
                 End If

@@ -211,6 +211,113 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub RecentListOpensItsFiles()
+        UI.Run(Sub()
+                   Dim Folder As String = UI.NewFolder()
+                   Dim First As String = Path.Combine(Folder, "first.txt")
+                   Dim Second As String = Path.Combine(Folder, "second.txt")
+                   File.WriteAllText(First, "first")
+                   File.WriteAllText(Second, "second")
+                   File.WriteAllText(Recent, First & vbCrLf & Second & vbCrLf)
+                   Dim Box = UI.Main().VTxt.Box
+
+                   InFilePanel(Sub(Panel)
+                                   Panel.lstRecent.SelectedIndex = 1
+                                   UI.Raise(Panel.lstRecent, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
+                               End Sub)
+                   Assert.Equal("second", Box.Text)
+                   InFilePanel(Sub(Panel)
+                                   Panel.lstRecent.SelectedIndex = 0
+                                   Panel.OpenToolStripMenuItem.PerformClick()
+                               End Sub)
+                   Assert.Equal("first", Box.Text)
+                   InFilePanel(Sub(Panel)
+                                   Panel.lstRecent.SelectedIndex = 1
+                                   Panel.OpenNewWindowToolStripMenuItem.PerformClick()
+                               End Sub)
+                   Assert.Equal(1, UI.EndTexters(Second, 1))
+                   Dim Shown As String = Nothing
+                   InFilePanel(Sub(Panel)
+                                   UI.WhenShown(Sub(Properties)
+                                                    Shown = CType(Properties, frmProperties).lblSizeValue.Text
+                                                    Properties.Close()
+                                                End Sub)
+                                   Panel.lstRecent.SelectedIndex = 1
+                                   Panel.PropertiesToolStripMenuItem.PerformClick()
+                               End Sub)
+                   Assert.Equal("6 bytes", Shown)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CreateStartsANewTexterAndExitCancelKeepsIt()
+        UI.Run(Sub()
+                   UI.Main().VTxt.Box.Text = "changed"
+                   InFilePanel(Sub(Panel) Panel.btnCreate.PerformClick())
+                   Assert.Equal(1, UI.EndTexters("Texter.exe", 1))
+
+                   TexterM.TextChanged = True
+                   Dim Question As Func(Of String) = Nothing
+                   Dim Open As Boolean
+                   InFilePanel(Sub(Panel)
+                                   Question = UI.AnswerMessage("Cancel")
+                                   Panel.btnCloseTexter.PerformClick()
+                                   Open = Panel.Visible
+                               End Sub)
+                   Assert.Equal("Do you want to save before closing?", Question())
+                   Assert.False(Open)
+                   Assert.True(Forms.main.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ToolBarButtonsStartAndSaveTheText()
+        UI.Run(Sub()
+                   Dim Saved As String = Path.Combine(UI.NewFolder(), "bar.txt")
+                   File.WriteAllText(Saved, "")
+                   Dim Window As main = UI.Main()
+                   OpenText(Saved)
+                   Window.VTxt.Box.Text = "from the bar"
+                   UI.Raise(Window.btnSave, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                   Assert.Equal("from the bar", File.ReadAllText(Saved))
+                   UI.Raise(Window.btnNewDocument, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                   Assert.Equal("", Window.VTxt.Box.Text)
+                   Assert.Null(FilePath)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CopyToFolderCopiesTheSavedFile()
+        UI.Run(Sub()
+                   Dim Folder As String = UI.NewFolder()
+                   Dim Other As String = UI.NewFolder()
+                   Dim Saved As String = Path.Combine(Folder, "copied.txt")
+                   File.WriteAllText(Saved, "copy me")
+                   UI.Main()
+                   OpenText(Saved)
+
+                   Dim Refused As Func(Of String) = Nothing
+                   UI.WhenShown(Sub(Dialog)
+                                    UI.AnswerDialog(Of FolderBrowserDialog)(Sub(Chosen) Chosen.SelectedPath = Other)
+                                    Refused = UI.AnswerMessage("OK")
+                                    CType(UI.Owner(Dialog), FolderBrowserDialog).SelectedPath = Folder
+                                    UI.Click(Dialog, "OK")
+                                End Sub)
+                   Forms.main.FileToolStripMenuItem.PerformClick()
+                   Assert.Equal("Please select another folder.", Refused())
+                   Assert.Equal("copy me", File.ReadAllText(Path.Combine(Other, "copied.txt")))
+
+                   File.WriteAllText(Saved, "copy me again")
+                   UI.AnswerDialog(Of FolderBrowserDialog)(Sub(Chosen)
+                                                               Chosen.SelectedPath = Other
+                                                               UI.AnswerMessage("Yes")
+                                                           End Sub)
+                   Forms.main.FileToolStripMenuItem.PerformClick()
+                   Assert.Equal("copy me again", File.ReadAllText(Path.Combine(Other, "copied.txt")))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RecentListShowsTheLastEntriesAndClears()
         UI.Run(Sub()
                    Dim Saved As Integer = RecentCount

@@ -116,11 +116,11 @@ Module UI
     ''' Answers the next modal window that opens (a message box or a dialog) as a user would, once
     ''' it shows, by running Answer on it.
     ''' </summary>
-    Public Sub WhenShown(ByVal Answer As Action(Of Form))
+    Public Sub WhenShown(ByVal Answer As Action(Of Form), Optional ByVal Kind As Func(Of Form, Boolean) = Nothing)
         Dim Before As New List(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim Poll As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler Poll.Tick, Sub()
-                                  Dim Shown As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not Before.Contains(f) AndAlso f.Visible AndAlso f.Modal)
+                                  Dim Shown As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not Before.Contains(f) AndAlso f.Visible AndAlso f.Modal AndAlso (Kind Is Nothing OrElse Kind(f)))
                                   If Shown IsNot Nothing Then
                                       Poll.Stop()
                                       Answer(Shown)
@@ -139,7 +139,7 @@ Module UI
                           If Child.GetType Is GetType(ComboBox) AndAlso CType(Child, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Child.Text = Path
                       Next
                       Click(Dialog, If(Dialog.Text.StartsWith("Save"), "Save", "Open"))
-                  End Sub)
+                  End Sub, Function(Dialog) TypeOf Owner(Dialog) Is FileDialog)
     End Sub
 
     ''' <summary>
@@ -150,7 +150,7 @@ Module UI
         WhenShown(Sub(Box)
                       Text = Message(Box)
                       Click(Box, Caption)
-                  End Sub)
+                  End Sub, Function(Box) Box.GetType.Name = "MessageBoxForm")
         Return Function() Text
     End Function
 
@@ -165,14 +165,23 @@ Module UI
     End Sub
 
     ''' <summary>
-    ''' Answers the next colour dialog with Color, then OK.
+    ''' Answers the next colour or folder dialog: Choose sets it as the user's choice would, then
+    ''' OK.
     ''' </summary>
-    Public Sub AnswerColor(ByVal Color As Color)
+    Public Sub AnswerDialog(Of T As CommonDialog)(ByVal Choose As Action(Of T))
         WhenShown(Sub(Dialog)
-                      CType(Dialog.GetType.GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialog), ColorDialog).Color = Color
+                      Choose(Owner(Dialog))
                       Click(Dialog, "OK")
-                  End Sub)
+                  End Sub, Function(Dialog) TypeOf Owner(Dialog) Is T)
     End Sub
+
+    ''' <summary>
+    ''' The common dialog that Mono shows in a window of its own, or Nothing for other windows.
+    ''' </summary>
+    Public Function Owner(ByVal Shown As Form) As CommonDialog
+        Dim Field As Reflection.FieldInfo = Shown.GetType.GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(Field Is Nothing, Nothing, Field.GetValue(Shown))
+    End Function
 
     ''' <summary>
     ''' Raises an event of a control or timer, such as Click on a picture button, as the user's

@@ -330,6 +330,7 @@ Public Class FileTests
                        RecentCount = -1
                        InFilePanel(Sub(Panel)
                                        Listed.Add(Panel.lstRecent.Items.Cast(Of String).ToArray)
+                                       Panel.tcMain.SelectedIndex = 0
                                        Panel.btnClearRecent.PerformClick()
                                        Listed.Add(Panel.lstRecent.Items.Cast(Of String).ToArray)
                                    End Sub)

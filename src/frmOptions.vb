@@ -314,10 +314,10 @@ Public Class frmOptions
         If exts.StartsWith("|") Then
             exts = exts.Remove(0, 1)
         End If
-        ' A string with no "|" leaves the list as it was, because the list is only cleared in this
-        ' branch.
+        ' The list is cleared first, so a string with no "|", such as the default "", leaves it
+        ' empty rather than holding the items of an earlier showing.
+        lstExtensions.Items.Clear()
         If exts.Contains("|") Then
-            lstExtensions.Items.Clear()
             Dim texts As Array = Split(exts, "|")
             Dim i As Integer
             For i = 0 To texts.Length - 1 Step 2

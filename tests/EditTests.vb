@@ -44,6 +44,17 @@ Public Class EditTests
 
                    Window.CopyAllToolStripMenuItem.PerformClick()
                    Assert.Equal(Edited.Text, Clipboard.GetText)
+
+                   Dim Buttons As TextClipboardEdit = Window.TextClipboardEditMain
+                   Edited.Select(0, 3)
+                   UI.Raise(Buttons.pctCut, "OnClick", EventArgs.Empty)
+                   Assert.Equal("two", Clipboard.GetText)
+                   Assert.StartsWith(" three", Edited.Text)
+                   UI.Raise(Buttons.pctPaste, "OnClick", EventArgs.Empty)
+                   Assert.StartsWith("two three", Edited.Text)
+                   Edited.Select(4, 5)
+                   UI.Raise(Buttons.pctCopy, "OnClick", EventArgs.Empty)
+                   Assert.Equal("three", Clipboard.GetText)
                    Edited.Select(0, 0)
                    Window.SelectAllToolStripMenuItem1.PerformClick()
                    Assert.Equal(Edited.TextLength, Edited.SelectionLength)

@@ -26,7 +26,10 @@ Public Class FileTests
                    File.WriteAllText(Recent, "")
                    Dim Window As main = UI.Main()
 
-                   OpenText(Rich)
+                   InFilePanel(Sub(Panel)
+                                   UI.AnswerFileDialog(Rich)
+                                   Panel.btnOpen.PerformClick()
+                               End Sub)
                    Assert.True(RtfMode)
                    Assert.Equal("Bold text", Window.VTxt.Box.Text)
                    Assert.Equal("rich.rtf - Texter", Window.Text)

@@ -108,6 +108,24 @@ Public Class FormatTests
     End Sub
 
     <Fact>
+    Public Sub FontDialogSetsTheSelectionsOrTheWholeFont()
+        UI.Run(Sub()
+                   Dim Edited = Box("abc def", 0, 3)
+                   Dim Family As String = OtherFamilies()(0)
+                   UI.AnswerDialog(Of FontDialog)(Sub(Dialog) Dialog.Font = New Font(Family, 16))
+                   Forms.main.FontToolStripMenuItem.PerformClick()
+                   Assert.Equal(Family, Edited.SelectionFont.FontFamily.Name)
+                   Assert.NotEqual(Family, Edited.Font.FontFamily.Name)
+
+                   Edited.Select(0, 0)
+                   UI.AnswerDialog(Of FontDialog)(Sub(Dialog) Dialog.Font = New Font(Family, 16))
+                   Forms.main.FontToolStripMenuItem.PerformClick()
+                   Assert.Equal(Family, Edited.Font.FontFamily.Name)
+                   Assert.Equal(16, Edited.Font.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ViewItemsChangeTheTextBox()
         UI.Run(Sub()
                    Dim Edited = Box("abc", 0, 1)

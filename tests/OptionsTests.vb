@@ -15,6 +15,9 @@ Public Class OptionsTests
         UI.Run(Sub()
                    Dim Folder As String = UI.NewFolder()
                    Dim Families() As String = Drawing.FontFamily.Families.Take(2).Select(Function(f) f.Name).ToArray
+                   UI.Main()
+                   SaveDefaultOptions()
+                   LoadOptions()
                    Try
                        InOptions(Sub(Options)
                                      Options.cboxAutoSelWord.Checked = True

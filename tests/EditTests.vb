@@ -2,20 +2,10 @@ Imports System.IO
 
 Public Class EditTests
 
-    ''' <summary>
-    ''' The text box, holding Text with Length characters from Start selected.
-    ''' </summary>
-    Private Function Box(ByVal Text As String, ByVal Start As Integer, ByVal Length As Integer) As RichTextBox
-        Dim TextBox As RichTextBox = UI.Main().VTxt.Box
-        TextBox.Text = Text
-        TextBox.Select(Start, Length)
-        Return TextBox
-    End Function
-
     <Fact>
     Public Sub UndoTakesBackTheEdit()
         UI.Run(Sub()
-                   Dim Edited = Box("", 0, 0)
+                   Dim Edited = UI.Box("", 0, 0)
                    Edited.ClearUndo()
                    Edited.SelectedText = "typed"
                    Forms.main.UndoToolStripMenuItem.PerformClick()
@@ -28,7 +18,7 @@ Public Class EditTests
     <Fact>
     Public Sub CutCopyPasteDeleteAndSelectAllActOnTheSelection()
         UI.Run(Sub()
-                   Dim Edited = Box("one two three", 4, 3)
+                   Dim Edited = UI.Box("one two three", 4, 3)
                    Dim Window As main = Forms.main
                    Window.CopyToolStripMenuItem2.PerformClick()
                    Assert.Equal("two", Clipboard.GetText)
@@ -64,7 +54,7 @@ Public Class EditTests
     <Fact>
     Public Sub CaseChangesTheSelectionOrAllText()
         UI.Run(Sub()
-                   Dim Edited = Box("Ab Cd", 0, 2)
+                   Dim Edited = UI.Box("Ab Cd", 0, 2)
                    Dim Window As main = Forms.main
                    Window.UPPERToolStripMenuItem.PerformClick()
                    Assert.Equal("AB Cd", Edited.Text)
@@ -101,7 +91,7 @@ Public Class EditTests
     <Fact>
     Public Sub EraseModeErasesTheNextSelectionOnce()
         UI.Run(Sub()
-                   Dim Edited = Box("keep gone keep", 5, 5)
+                   Dim Edited = UI.Box("keep gone keep", 5, 5)
                    ConvertKeyStringToFunction("Ctrl + Alt + Shift + C")
                    Assert.True(Forms.main.EraseSelected)
                    UI.Raise(Edited, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
@@ -115,7 +105,7 @@ Public Class EditTests
         UI.Run(Sub()
                    Dim Inserted As String = Path.Combine(UI.NewFolder(), "insert.txt")
                    File.WriteAllText(Inserted, "middle ")
-                   Dim Edited = Box("start end", 6, 0)
+                   Dim Edited = UI.Box("start end", 6, 0)
                    UI.AnswerFileDialog(Inserted)
                    Forms.main.TextFromFileToolStripMenuItem.PerformClick()
                    Assert.Equal("start middle end", Edited.Text)
@@ -125,7 +115,7 @@ Public Class EditTests
     <Fact>
     Public Sub IndexedLinesCountFromTheStartForTheLength()
         UI.Run(Sub()
-                   Dim Edited = Box("", 0, 0)
+                   Dim Edited = UI.Box("", 0, 0)
                    UI.WhenShown(Sub(Dialog)
                                     Dim Lines As frmIndexLines = Dialog
                                     Lines.txtStart.Text = "5"
@@ -141,7 +131,7 @@ Public Class EditTests
     <Fact>
     Public Sub GoToCharAndSelectTextTakeOneBasedNumbers()
         UI.Run(Sub()
-                   Dim Edited = Box("abcdefgh", 0, 0)
+                   Dim Edited = UI.Box("abcdefgh", 0, 0)
                    UI.AnswerInput("3")
                    Forms.main.GoToCharToolStripMenuItem.PerformClick()
                    Assert.Equal(2, Edited.SelectionStart)

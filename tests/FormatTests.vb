@@ -1,16 +1,6 @@
 Public Class FormatTests
 
     ''' <summary>
-    ''' The text box, holding Text with Length characters from Start selected.
-    ''' </summary>
-    Private Function Box(ByVal Text As String, ByVal Start As Integer, ByVal Length As Integer) As RichTextBox
-        Dim TextBox As RichTextBox = UI.Main().VTxt.Box
-        TextBox.Text = Text
-        TextBox.Select(Start, Length)
-        Return TextBox
-    End Function
-
-    ''' <summary>
     ''' Installed font families other than the one of the text box.
     ''' </summary>
     Private Function OtherFamilies() As String()
@@ -20,7 +10,7 @@ Public Class FormatTests
     <Fact>
     Public Sub FontAndSizeCombosSetTheSelectionsFont()
         UI.Run(Sub()
-                   Dim Edited = Box("abc def", 0, 3)
+                   Dim Edited = UI.Box("abc def", 0, 3)
                    Dim Family As String = OtherFamilies()(0)
                    Forms.main.cmbFont.SelectedItem = Family
                    Assert.Equal(Family, Edited.SelectionFont.FontFamily.Name)
@@ -41,7 +31,7 @@ Public Class FormatTests
     <Fact>
     Public Sub CustomFontsFillTheirComboAndSetTheSelectionsFont()
         UI.Run(Sub()
-                   Dim Edited = Box("abc", 0, 3)
+                   Dim Edited = UI.Box("abc", 0, 3)
                    Dim Families() As String = OtherFamilies().Take(2).ToArray
                    Dim Combo As ToolStripComboBox = Forms.main.CustomFontToolStripComboBox
                    Try
@@ -60,7 +50,7 @@ Public Class FormatTests
     <Fact>
     Public Sub StyleButtonsToggleAndFollowTheSelection()
         UI.Run(Sub()
-                   Dim Edited = Box("abc def", 0, 3)
+                   Dim Edited = UI.Box("abc def", 0, 3)
                    Dim Styles As TextStyleChanger = Forms.main.TextStyleChangerMain
                    Dim Pressed = Function(Name As String) CBool(GetType(TextStyleChanger).GetField(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Styles))
 
@@ -83,7 +73,7 @@ Public Class FormatTests
     <Fact>
     Public Sub AlignmentButtonsSetTheSelectionsAlignment()
         UI.Run(Sub()
-                   Dim Edited = Box("abc", 0, 1)
+                   Dim Edited = UI.Box("abc", 0, 1)
                    Dim Align As TextAlignChanger = Forms.main.TextAlignChangerMain
                    UI.Raise(Align.pctRight, "OnClick", EventArgs.Empty)
                    Assert.Equal(HorizontalAlignment.Right, Edited.SelectionAlignment)
@@ -97,7 +87,7 @@ Public Class FormatTests
     <Fact>
     Public Sub ColorDialogsColourTheSelection()
         UI.Run(Sub()
-                   Dim Edited = Box("abc", 0, 2)
+                   Dim Edited = UI.Box("abc", 0, 2)
                    UI.AnswerDialog(Of ColorDialog)(Sub(Dialog) Dialog.Color = Color.FromArgb(200, 10, 20))
                    Forms.main.ColorToolStripMenuItem.PerformClick()
                    Assert.Equal(Color.FromArgb(200, 10, 20).ToArgb, Edited.SelectionColor.ToArgb)
@@ -110,7 +100,7 @@ Public Class FormatTests
     <Fact>
     Public Sub FontDialogSetsTheSelectionsOrTheWholeFont()
         UI.Run(Sub()
-                   Dim Edited = Box("abc def", 0, 3)
+                   Dim Edited = UI.Box("abc def", 0, 3)
                    Dim Family As String = OtherFamilies()(0)
                    UI.AnswerDialog(Of FontDialog)(Sub(Dialog) Dialog.Font = New Font(Family, 16))
                    Forms.main.FontToolStripMenuItem.PerformClick()
@@ -128,7 +118,7 @@ Public Class FormatTests
     <Fact>
     Public Sub ViewItemsChangeTheTextBox()
         UI.Run(Sub()
-                   Dim Edited = Box("abc", 0, 1)
+                   Dim Edited = UI.Box("abc", 0, 1)
                    Dim Window As main = Forms.main
                    Window.RightToLeftToolStripMenuItem.PerformClick()
                    Assert.Equal(RightToLeft.Yes, Edited.RightToLeft)
@@ -150,7 +140,7 @@ Public Class FormatTests
     <Fact>
     Public Sub ZoomMovesInHalfStepsAndBackToDefault()
         UI.Run(Sub()
-                   Dim Edited = Box("abc", 0, 0)
+                   Dim Edited = UI.Box("abc", 0, 0)
                    Dim Window As main = Forms.main
                    Window.DefaultSizeToolStripMenuItem.PerformClick()
                    Window.BiggerToolStripMenuItem.PerformClick()
@@ -170,7 +160,7 @@ Public Class FormatTests
     <Fact>
     Public Sub ReadModeShowsACopyOfTheText()
         UI.Run(Sub()
-                   Box("to be read", 0, 0)
+                   UI.Box("to be read", 0, 0)
                    Forms.main.ReadModeToolStripMenuItem.PerformClick()
                    Assert.Equal("to be read", Forms.frmReader.ReaderRTF.Text.TrimEnd)
                    Forms.frmReader.ReaderRTF.Text = "changed"
@@ -182,7 +172,7 @@ Public Class FormatTests
     <Fact>
     Public Sub TextInformationCountsTheTextAndTheSelection()
         UI.Run(Sub()
-                   Box("one two  three" & vbLf & "four", 4, 9)
+                   UI.Box("one two  three" & vbLf & "four", 4, 9)
                    Dim Information = UI.AnswerMessage("OK")
                    Forms.main.VTxt.btnTextInfo.PerformClick()
                    Assert.Equal("Selection start: 4" & vbCrLf & "Selection lenght: 9" & vbCrLf & "Selected words: 2" & vbCrLf &

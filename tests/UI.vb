@@ -76,6 +76,16 @@ Module UI
         Return Window
     End Function
 
+    ''' <summary>
+    ''' The main window's text box, holding Text with Length characters from Start selected.
+    ''' </summary>
+    Public Function Box(ByVal Text As String, ByVal Start As Integer, ByVal Length As Integer) As RichTextBox
+        Dim TextBox As RichTextBox = Main().VTxt.Box
+        TextBox.Text = Text
+        TextBox.Select(Start, Length)
+        Return TextBox
+    End Function
+
     Public Sub SetCommandLine(ByVal ParamArray Args() As String)
         GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Texter.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(Args))
     End Sub

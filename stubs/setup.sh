@@ -16,7 +16,7 @@ for p in mono-complete xvfb xauth cups printer-driver-cups-pdf; do
 done
 if [ -n "$missing" ]; then
     $sudo apt-get update
-    DEBIAN_FRONTEND=noninteractive $sudo apt-get install -y --no-install-recommends $missing
+    $sudo env DEBIAN_FRONTEND=noninteractive apt-get install -y $missing
 fi
 
 # CUPS does not start by itself without an init system.

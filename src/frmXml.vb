@@ -15,7 +15,6 @@ Public Class frmXml
             Dim Document As New Xml.XmlDocument
             Document.Load(XMLFilePath)
 
-            Me.Text = GetShortPath(XMLFilePath) & " - XML Reader"
             tvXml.Nodes.Clear()
             tvXml.Nodes.Add(GetXmlNode(Document.DocumentElement))
             tvXml.ExpandAll()

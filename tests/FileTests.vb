@@ -205,10 +205,7 @@ Public Class FileTests
                                                 End Sub)
                                    Panel.btnRunWith.PerformClick()
                                End Sub)
-                   For Waited As Integer = 1 To 100
-                       If File.Exists(Program & ".args") Then Exit For
-                       Threading.Thread.Sleep(100)
-                   Next
+                   UI.WaitFor(Function() File.Exists(Program & ".args"))
                    Assert.Equal(Document & "|", File.ReadAllText(Program & ".args"))
                End Sub)
     End Sub

@@ -151,8 +151,7 @@ Public Class FormatTests
                    UI.Raise(Window.VTxt.pctZoomMinus, "OnClick", EventArgs.Empty)
                    Assert.Equal(1.0F, Edited.ZoomFactor)
                    Window.BiggerToolStripMenuItem.PerformClick()
-                   Window.VTxt.lnkZoom100Percent.Links(0).Enabled = True
-                   UI.Raise(Window.VTxt.lnkZoom100Percent, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Window.VTxt.lnkZoom100Percent.Links(0)))
+                   UI.ClickLink(Window.VTxt.lnkZoom100Percent)
                    Assert.Equal(1.0F, Edited.ZoomFactor)
                End Sub)
     End Sub

@@ -59,11 +59,7 @@ Public Class MainWindowTests
         Microsoft.Win32.Registry.SetValue(Msinfo, "Path", Program)
         Try
             UI.Run(Sub() UI.Main().SystemInformationToolStripMenuItem.PerformClick())
-            Dim Waited As Integer = 0
-            Do Until IO.File.Exists(Started) Or Waited > 100
-                Threading.Thread.Sleep(100)
-                Waited += 1
-            Loop
+            UI.WaitFor(Function() IO.File.Exists(Started))
             Assert.True(IO.File.Exists(Started))
         Finally
             If Registered IsNot Nothing Then Microsoft.Win32.Registry.SetValue(Msinfo, "Path", Registered)

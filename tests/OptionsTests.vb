@@ -107,8 +107,7 @@ Public Class OptionsTests
                    Dim Done As Func(Of String) = Nothing
                    InOptions(Sub(Options)
                                  Done = UI.AnswerMessage("OK")
-                                 Options.lnkDefPad.Links(0).Enabled = True
-                                 UI.Raise(Options.lnkDefPad, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Options.lnkDefPad.Links(0)))
+                                 UI.ClickLink(Options.lnkDefPad)
                                  Options.btnCancel.PerformClick()
                              End Sub)
                    Assert.Equal("Texter was successfully set as the default text editor.", Done())

@@ -74,14 +74,10 @@ Public Class PrintingTests
                    UI.WhenShown(Sub(Dialog) UI.Click(Dialog, "OK"))
                    ConvertKeyStringToFunction("Ctrl + P")
                    UI.WhenShown(Sub(Dialog) UI.Click(Dialog, "OK"))
-                   Window.ToolboxMain.lnkPrint.Links(0).Enabled = True
-                   UI.Raise(Window.ToolboxMain.lnkPrint, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Window.ToolboxMain.lnkPrint.Links(0)))
+                   UI.ClickLink(Window.ToolboxMain.lnkPrint)
                    UI.Raise(Window.btnPrint, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
 
-                   For Waited As Integer = 1 To 300
-                       If IO.Directory.Exists(Printed) AndAlso IO.Directory.GetFiles(Printed).Length >= Before + 4 Then Exit For
-                       Threading.Thread.Sleep(100)
-                   Next
+                   UI.WaitFor(Function() IO.Directory.Exists(Printed) AndAlso IO.Directory.GetFiles(Printed).Length >= Before + 4)
                    Assert.Equal(Before + 4, IO.Directory.GetFiles(Printed).Length)
                End Sub)
     End Sub

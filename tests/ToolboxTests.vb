@@ -1,10 +1,5 @@
 Public Class ToolboxTests
 
-    Private Sub ClickLink(ByVal Link As LinkLabel)
-        Link.Links(0).Enabled = True
-        UI.Raise(Link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Link.Links(0)))
-    End Sub
-
     <Fact>
     Public Sub LinksActOnTheText()
         UI.Run(Sub()
@@ -13,23 +8,23 @@ Public Class ToolboxTests
                    Dim Box = Window.VTxt.Box
                    Box.Text = "ab"
                    Box.Select(1, 0)
-                   ClickLink(Tools.lnkDate)
+                   UI.ClickLink(Tools.lnkDate)
                    Assert.Equal("a" & DateString & "b", Box.Text)
 
-                   ClickLink(Tools.lnkSelectAll)
+                   UI.ClickLink(Tools.lnkSelectAll)
                    Assert.Equal(Box.TextLength, Box.SelectionLength)
                    Dim Wrapped As Boolean = Box.WordWrap
-                   ClickLink(Tools.lnkWordWrap)
+                   UI.ClickLink(Tools.lnkWordWrap)
                    Assert.Equal(Not Wrapped, Box.WordWrap)
-                   ClickLink(Tools.lnkWordWrap)
-                   ClickLink(Tools.lnkRuler)
+                   UI.ClickLink(Tools.lnkWordWrap)
+                   UI.ClickLink(Tools.lnkRuler)
                    Assert.False(Window.VTxt.pnlRuler.Visible)
-                   ClickLink(Tools.lnkRuler)
+                   UI.ClickLink(Tools.lnkRuler)
 
-                   ClickLink(Tools.lnkSymbol)
+                   UI.ClickLink(Tools.lnkSymbol)
                    Assert.Equal("tpInsSymbol", Forms.frmInsert.tcInsert.SelectedTab.Name)
                    Forms.frmInsert.Close()
-                   ClickLink(Tools.lnkReplace)
+                   UI.ClickLink(Tools.lnkReplace)
                    Assert.Equal(1, Forms.frmFind.TFindTab.SelectedIndex)
                    Forms.frmFind.Close()
                End Sub)
@@ -52,7 +47,7 @@ Public Class ToolboxTests
                    IO.File.WriteAllText(NotAPicture, "text")
                    UI.AnswerFileDialog(NotAPicture)
                    Dim Failed = UI.AnswerMessage("OK")
-                   ClickLink(Window.ToolboxMain.lnkImage)
+                   UI.ClickLink(Window.ToolboxMain.lnkImage)
                    Assert.NotEmpty(Failed())
                End Sub)
     End Sub

@@ -105,11 +105,10 @@ Module UI
     ''' </summary>
     Public Function EndTexters(ByVal Argument As String, ByVal Count As Integer) As Integer
         Dim Started As New List(Of Process)
-        For Waited As Integer = 1 To 100
-            Started = Process.GetProcesses.Where(Function(p) CommandLine(p).Contains("Texter.exe") AndAlso CommandLine(p).Contains(Argument)).ToList
-            If Started.Count >= Count Then Exit For
-            Thread.Sleep(100)
-        Next
+        WaitFor(Function()
+                    Started = Process.GetProcesses.Where(Function(p) CommandLine(p).Contains("Texter.exe") AndAlso CommandLine(p).Contains(Argument)).ToList
+                    Return Started.Count >= Count
+                End Function)
         Started.ForEach(Sub(p) p.Kill())
         Return Started.Count
     End Function
@@ -199,6 +198,24 @@ Module UI
     ''' </summary>
     Public Sub Raise(ByVal Target As Object, ByVal OnEvent As String, ByVal Args As EventArgs)
         Target.GetType.GetMethod(OnEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Args.GetType}, Nothing).Invoke(Target, {Args})
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a link label's link as the user does.
+    ''' </summary>
+    Public Sub ClickLink(ByVal Link As LinkLabel)
+        Link.Links(0).Enabled = True
+        Raise(Link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Link.Links(0)))
+    End Sub
+
+    ''' <summary>
+    ''' Waits up to thirty seconds for what another process does, until Done is true.
+    ''' </summary>
+    Public Sub WaitFor(ByVal Done As Func(Of Boolean))
+        For Waited As Integer = 1 To 300
+            If Done() Then Exit Sub
+            Thread.Sleep(100)
+        Next
     End Sub
 
     ''' <summary>

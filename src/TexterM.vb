@@ -480,7 +480,7 @@ Module TexterM
     ''' </summary>
     Public Sub Run(ByVal Arguments As String)
         Try
-            Process.Start(My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe", Arguments)
+            Process.Start(My.Computer.FileSystem.CombinePath(My.Application.Info.DirectoryPath, My.Application.Info.AssemblyName & ".exe"), Arguments)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -904,7 +904,7 @@ Module TexterM
                         NewText()
 
                     Case "NewWindow"
-                        Process.Start(My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe")
+                        Process.Start(My.Computer.FileSystem.CombinePath(My.Application.Info.DirectoryPath, My.Application.Info.AssemblyName & ".exe"))
 
                     Case "Print"
                         If frmFile.PrintDialogV.ShowDialog = Windows.Forms.DialogResult.OK Then

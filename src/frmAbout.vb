@@ -57,7 +57,7 @@ Public Class frmAbout
         'License
         If lstAllinfo.SelectedItem.ToString.Contains("License") Then
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & "License.txt") Then
-                Run(My.Application.Info.DirectoryPath & "\" & "License.txt")
+                Run(My.Computer.FileSystem.CombinePath(My.Application.Info.DirectoryPath, "License.txt"))
             End If
         End If
 

@@ -1,7 +1,8 @@
 #!/bin/sh
 # Puts in place what Texter needs on a Debian machine and the stand-ins for the Windows hosts it
 # hands work to:
-# - Mono, Xvfb and CUPS from Debian's packages, when missing;
+# - Mono, Xvfb (with xwininfo, which the tests use to see Texter's windows) and CUPS from
+#   Debian's packages, when missing;
 # - the printer: CUPS with cups-pdf as the default printer "PDF", so printed pages land as PDF
 #   files in the PDF folder of the user's home;
 # - System Information: the msinfo stand-in (stubs/msinfo), registered where Texter looks for it.
@@ -11,7 +12,7 @@ sudo=""
 [ "$(id -u)" = 0 ] || sudo=sudo
 
 missing=""
-for p in mono-complete xvfb xauth cups printer-driver-cups-pdf; do
+for p in mono-complete xvfb xauth x11-utils cups printer-driver-cups-pdf; do
     dpkg -s "$p" >/dev/null 2>&1 || missing="$missing $p"
 done
 if [ -n "$missing" ]; then

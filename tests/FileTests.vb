@@ -235,7 +235,7 @@ Public Class FileTests
                                    Panel.lstRecent.SelectedIndex = 1
                                    Panel.OpenNewWindowToolStripMenuItem.PerformClick()
                                End Sub)
-                   Assert.Equal(1, UI.EndTexters(Second, 1))
+                   Assert.Equal({"second.txt - Texter"}, UI.EndTexters(Second, "second.txt - Texter"))
                    Dim Shown As String = Nothing
                    InFilePanel(Sub(Panel)
                                    UI.WhenShown(Sub(Properties)
@@ -254,7 +254,7 @@ Public Class FileTests
         UI.Run(Sub()
                    UI.Main().VTxt.Box.Text = "changed"
                    InFilePanel(Sub(Panel) Panel.btnCreate.PerformClick())
-                   Assert.Equal(1, UI.EndTexters("Texter.exe", 1))
+                   Assert.Equal({" Texter"}, UI.EndTexters("Texter.exe", " Texter"))
 
                    TexterM.TextChanged = True
                    Dim Question As Func(Of String) = Nothing

@@ -74,9 +74,9 @@ Public Class FindTests
                    Search.btnOpen.PerformClick()
                    Assert.Equal(Note, FilePath)
                    Search.btnOpenNew.PerformClick()
-                   Assert.Equal(1, UI.EndTexters(Note, 1))
+                   Assert.Equal({"note.txt - Texter"}, UI.EndTexters(Note, "note.txt - Texter"))
                    Search.btnOpenAll.PerformClick()
-                   Assert.Equal(2, UI.EndTexters(Folder, 2))
+                   Assert.Equal({"data.dat - Texter", "note.txt - Texter"}, UI.EndTexters(Folder, "data.dat - Texter", "note.txt - Texter"))
                    Search.Close()
                End Sub)
     End Sub

@@ -17,7 +17,7 @@ Public Class HelpTests
                    Assert.Equal("Assembly name: Texter.exe", Listed(2))
                    Assert.Equal("Directory: " & IO.Path.GetFileName(My.Application.Info.DirectoryPath), Listed(3))
                    Assert.StartsWith("GNU General Public License", Listed(8))
-                   Assert.Equal(1, UI.EndTexters("License.txt", 1))
+                   Assert.Equal({"License.txt - Texter"}, UI.EndTexters("License.txt", "License.txt - Texter"))
                End Sub)
     End Sub
 

@@ -100,17 +100,31 @@ Module UI
     End Function
 
     ''' <summary>
-    ''' Waits for Count new Texter processes whose command line holds Argument, ends them and tells
-    ''' how many there were.
+    ''' Waits until the windows of other Texters show Titles, ends the Texters whose command line
+    ''' holds Argument and gives back the titles those windows showed, in order.
     ''' </summary>
-    Public Function EndTexters(ByVal Argument As String, ByVal Count As Integer) As Integer
-        Dim Started As New List(Of Process)
+    Public Function EndTexters(ByVal Argument As String, ByVal ParamArray Titles() As String) As String()
+        Dim Shown As String() = {}
         WaitFor(Function()
-                    Started = Process.GetProcesses.Where(Function(p) CommandLine(p).Contains("Texter.exe") AndAlso CommandLine(p).Contains(Argument)).ToList
-                    Return Started.Count >= Count
+                    Shown = OtherTexterWindows().OrderBy(Function(t) t).ToArray
+                    Return Shown.SequenceEqual(Titles)
                 End Function)
-        Started.ForEach(Sub(p) p.Kill())
-        Return Started.Count
+        For Each Started As Process In Process.GetProcesses.Where(Function(p) CommandLine(p).Contains("Texter.exe") AndAlso CommandLine(p).Contains(Argument))
+            Started.Kill()
+            Started.WaitForExit()
+        Next
+        Return Shown
+    End Function
+
+    ''' <summary>
+    ''' The titles of the Texter windows on the X display that another process made: the X server
+    ''' gives each of its clients its own range of window numbers.
+    ''' </summary>
+    Private Function OtherTexterWindows() As String()
+        Dim Own As Long = Forms.main.Handle.ToInt64 And Not &H1FFFFFL
+        Dim Listing As Process = Process.Start(New ProcessStartInfo("xwininfo", "-root -children") With {.RedirectStandardOutput = True, .UseShellExecute = False})
+        Return Text.RegularExpressions.Regex.Matches(Listing.StandardOutput.ReadToEnd, "(0x[0-9a-f]+) ""(.*Texter)"":").Cast(Of Text.RegularExpressions.Match).
+            Where(Function(w) (Convert.ToInt64(w.Groups(1).Value, 16) And Not &H1FFFFFL) <> Own).Select(Function(w) w.Groups(2).Value).ToArray
     End Function
 
     Private Function CommandLine(ByVal Started As Process) As String

@@ -111,6 +111,9 @@ Module crypt
             objCryptoStream.FlushFinalBlock()
             objMemoryStream.Close()
             objCryptoStream.Close()
+        Catch ex As System.Security.Cryptography.CryptographicException
+            'A wrong key fails the padding check of the last block: nothing is given back.
+            Return String.Empty
         Catch
         End Try
         'Return result

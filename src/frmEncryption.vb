@@ -25,9 +25,9 @@ Class frmEncryption
     End Sub
     Private Sub Dec()
         Try
-            ' VB compares a string to Nothing as to an empty string, so an empty decryption result
-            ' also counts as a wrong password. The password is tested on the editor's text, the one
-            ' that gets decrypted, as an RTF file on disk holds it inside its markup.
+            ' A wrong password gives an empty decryption result, which VB compares to Nothing as
+            ' equal. The password is tested on the editor's text, the one that gets decrypted, as
+            ' an RTF file on disk holds it inside its markup.
             If crypt.DecryptString128Bit(main.VTxt.Box.Text, Me.txtPassword.Text) <> Nothing Then
                 main.VTxt.Box.Text = crypt.DecryptString128Bit(main.VTxt.Box.Text, Me.txtPassword.Text)
                 TexterM.SaveText(Filepath)

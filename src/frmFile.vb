@@ -258,6 +258,7 @@ Public Class frmFile
                 TexterM.ShowEncryptionDialog(FilePath)
             End If
         End If
+        Me.Close()
     End Sub
 
     Private Sub btnCloseTexter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseTexter.Click

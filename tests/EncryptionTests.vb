@@ -2,14 +2,21 @@ Imports System.IO
 
 Public Class EncryptionTests
 
+    Private Const DiaryText As String = "Dear diary," & vbLf & "today I wrote more" & vbLf & "than one block."
+
     <Fact>
     Public Sub PasswordGivesTheTextBackOnlyWithTheSamePassword()
-        Dim Encrypted As String = crypt.EncryptString128Bit("Dear diary", "secret")
+        Dim Encrypted As String = crypt.EncryptString128Bit(DiaryText, "secret")
 
-        Assert.NotEqual("Dear diary", Encrypted)
-        Assert.Equal("Dear diary", crypt.DecryptString128Bit(Encrypted, "secret"))
-        Assert.NotEqual("Dear diary", crypt.DecryptString128Bit(Encrypted, "another"))
+        Assert.NotEqual(DiaryText, Encrypted)
+        Assert.Equal(DiaryText, crypt.DecryptString128Bit(Encrypted, "secret"))
+        Assert.Equal("", crypt.DecryptString128Bit(Encrypted, "another"))
     End Sub
+
+    ''' <summary>
+    ''' Whether the last Encryption dialog stayed open after its OK button.
+    ''' </summary>
+    Private LeftOpen As Boolean
 
     ''' <summary>
     ''' Runs the Encryption dialog on the open file as the File panel does, answers it with the
@@ -29,7 +36,10 @@ Public Class EncryptionTests
                          End If
                          Message = UI.AnswerMessage("OK")
                          Form.btnOK.PerformClick()
-                         If Form.Visible Then Form.Close()
+                         ' Close hides the dialog at once; a result set by a button closes it
+                         ' once this answer returns.
+                         LeftOpen = Form.Visible And Form.DialogResult = DialogResult.None
+                         If LeftOpen Then Form.Close()
                      End Sub)
         ShowEncryptionDialog(FilePath)
         Return Message()
@@ -40,20 +50,44 @@ Public Class EncryptionTests
         UI.Run(Sub()
                    For Each Name In {"diary.txt", "diary.rtf"}
                        Dim Diary As String = Path.Combine(UI.NewFolder(), Name)
-                       File.WriteAllText(Diary, "Dear diary")
+                       File.WriteAllText(Diary, DiaryText)
                        Dim Box = UI.Main().VTxt.Box
                        OpenText(Diary)
 
                        Assert.Equal("The passwords do not match.", Encryption(True, "secret", "secrte"))
-                       Assert.Equal("Dear diary", Box.Text)
+                       Assert.True(LeftOpen)
+                       Assert.Equal(DiaryText, Box.Text)
                        Assert.Equal("Encryption completed successfully.", Encryption(True, "secret", "secret"))
-                       Assert.NotEqual("Dear diary", Box.Text)
+                       Assert.False(LeftOpen)
+                       Assert.NotEqual(DiaryText, Box.Text)
                        Assert.DoesNotContain("Dear diary", File.ReadAllText(Diary))
 
+                       Dim Encrypted As String = Box.Text
+                       Dim Saved As String = File.ReadAllText(Diary)
                        Assert.Equal("The password is wrong or the file is not encrypted.", Encryption(False, "guess"))
+                       Assert.True(LeftOpen)
+                       Assert.Equal(Encrypted, Box.Text)
+                       Assert.Equal(Saved, File.ReadAllText(Diary))
                        Assert.Equal("Decryption completed successfully.", Encryption(False, "secret"))
-                       Assert.Equal("Dear diary", Box.Text)
+                       Assert.Equal(DiaryText, Box.Text)
                    Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EncryptionFromTheFilePanelGivesTheMainWindowBack()
+        UI.Run(Sub()
+                   Dim Diary As String = Path.Combine(UI.NewFolder(), "diary.txt")
+                   File.WriteAllText(Diary, DiaryText)
+                   UI.Main()
+                   OpenText(Diary)
+                   UI.WhenShown(Sub(Panel)
+                                    UI.WhenShown(Sub(Dialog) UI.Click(Dialog, "Cancel"), Function(Dialog) TypeOf Dialog Is frmEncryption)
+                                    CType(Panel, frmFile).btnEncryption.PerformClick()
+                                End Sub)
+                   UI.Raise(Forms.main.btnFile, "OnClick", EventArgs.Empty)
+
+                   Assert.True(Forms.main.Enabled)
                End Sub)
     End Sub
 

@@ -15,8 +15,8 @@ Module UI
     Private Answers As New List(Of Windows.Forms.Timer)
 
     ''' <summary>
-    ''' Runs Body on the forms' thread. A modal window that no answer expects is closed after ten
-    ''' seconds and fails the test, so a test never hangs on it.
+    ''' Runs Body on the forms' thread. A modal window that no answer expects, shown or hidden, is
+    ''' closed after ten seconds and fails the test, so a test never hangs on it.
     ''' </summary>
     Public Sub Run(ByVal Body As Action)
         If Context Is Nothing Then
@@ -36,7 +36,7 @@ Module UI
                          Dim Unexpected As String = Nothing
                          Dim Watchdog As New Windows.Forms.Timer With {.Interval = 10000}
                          AddHandler Watchdog.Tick, Sub()
-                                                       For Each Shown As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.Modal).ToList
+                                                       For Each Shown As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
                                                            Unexpected &= "Unexpected window: " & Shown.Text & " " & Message(Shown) & vbLf
                                                            Shown.Close()
                                                        Next

@@ -81,15 +81,15 @@ Partial Public Class main
         Me.MainMenuStrip.Renderer = New clsMenuRenderer
         GetAllFonts()
         GetKeysList()
-        ReadFromCommandLine()
         ' On first run the defaults are written before LoadOptions reads them. Both branches end
-        ' by loading options.
+        ' by loading options, so the file from the command line opens with them in force.
         If IsFirstRun() Then
             SaveDefaultOptions()
             LoadOptions()
         Else
             LoadOptions()
         End If
+        ReadFromCommandLine()
         Me.VTxt.EnableTextChangeBoolean = True
         Me.VTxt.Box.Select()
         Me.TextStyleChangerMain.Visible = True

@@ -83,6 +83,8 @@ Public Class frmFind
         ' This comparison is case-sensitive, so a case-insensitive match that differs in case is
         ' not replaced.
         If main.VTxt.Box.SelectedText = txtFindReplace.Text Then
+            ' The next search goes on right after the text put in here.
+            counter = main.VTxt.Box.SelectionStart + txtReplace.Text.Length
             main.VTxt.Box.SelectedText = txtReplace.Text
         End If
 

@@ -24,9 +24,8 @@ Public Class frmIndexLines
     Private Sub btnInsert_Click(sender As System.Object, e As System.EventArgs) Handles btnInsert.Click
         On Error Resume Next
         Dim indexstr As String = ""
-        ' Both ends are inclusive, so Lenght N gives N+1 lines: start 5, Lenght 3 gives 5, 6, 7,
-        ' 8.
-        For I As Integer = txtStart.Text To (CInt(txtStart.Text) + CInt(txtLenght.Text))
+        ' Lenght is the number of lines: start 5, Lenght 3 gives 5, 6, 7.
+        For I As Integer = txtStart.Text To (CInt(txtStart.Text) + CInt(txtLenght.Text) - 1)
             indexstr = indexstr & CStr(I) & txtCustomChar.Text & vbNewLine
         Next
         ' This replaces any selected text, and every line ends with a newline, the last included.

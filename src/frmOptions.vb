@@ -92,9 +92,8 @@ Public Class frmOptions
         cmbDefaultFont.SelectedItem = main.VTxt.Box.Font.FontFamily.Name
         Dim i As Integer
         lstCustomFonts.Items.Clear()
-        ' The custom font list is filled only when the stored string splits into at least two
-        ' parts.
-        If Split(CustomFonts, "|").Length > 1 Then
+        ' An empty stored string leaves the custom font list empty.
+        If CustomFonts <> "" Then
             For i = 0 To Split(CustomFonts, "|").Length - 1
                 lstCustomFonts.Items.Add(Split(CustomFonts, "|")(i))
             Next

@@ -219,16 +219,16 @@ Public Class vText
         Dim SL As Integer = 0
 
         ' Adjusting text
-        Dim Words As Array = Split(Box.Text)
+        Dim Words As Array = Split(Box.Text.Replace(vbLf, " "))
         Dim Word As String
-        ' Split with no delimiter splits on single spaces; runs of spaces give empty items, which
-        ' are skipped.
+        ' Split with no delimiter splits on single spaces, so line breaks are made spaces first;
+        ' runs of spaces give empty items, which are skipped.
         For Each Word In Words
             If Word.Length > 0 Then WC += 1
         Next
 
         ' Adjusting selected text
-        Dim SelectedWords As Array = Split(Box.SelectedText)
+        Dim SelectedWords As Array = Split(Box.SelectedText.Replace(vbLf, " "))
         Dim SelectedWord As String
         For Each SelectedWord In SelectedWords
             If SelectedWord.Length > 0 Then SWC += 1

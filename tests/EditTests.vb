@@ -124,7 +124,7 @@ Public Class EditTests
                                     Lines.btnInsert.PerformClick()
                                 End Sub)
                    Forms.main.IndexedLinesToolStripMenuItem.PerformClick()
-                   Assert.Equal({"5.", "6.", "7.", "8.", ""}, Edited.Lines)
+                   Assert.Equal({"5.", "6.", "7.", ""}, Edited.Lines)
                End Sub)
     End Sub
 

@@ -32,16 +32,17 @@ Public Class FindTests
     <Fact>
     Public Sub ReplaceChangesTheNextMatchAndReplaceAllEveryMatch()
         UI.Run(Sub()
-                   UI.Main().VTxt.Box.Text = "red, red, red"
+                   UI.Main().VTxt.Box.Text = "dog dog dog dog"
                    Forms.main.ReplaceToolStripMenuItem1.PerformClick()
                    Dim Find As frmFind = Forms.frmFind
                    Assert.Equal(1, Find.TFindTab.SelectedIndex)
-                   Find.txtFindReplace.Text = "red"
-                   Find.txtReplace.Text = "blue"
+                   Find.txtFindReplace.Text = "dog"
+                   Find.txtReplace.Text = "x"
                    Find.btnReplace.PerformClick()
-                   Assert.Equal("blue, red, red", Forms.main.VTxt.Box.Text)
+                   Find.btnReplace.PerformClick()
+                   Assert.Equal("x x dog dog", Forms.main.VTxt.Box.Text)
                    Find.btnReplaceAll.PerformClick()
-                   Assert.Equal("blue, blue, blue", Forms.main.VTxt.Box.Text)
+                   Assert.Equal("x x x x", Forms.main.VTxt.Box.Text)
                    Find.Close()
                End Sub)
     End Sub

@@ -81,6 +81,57 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub OneCustomFontShowsInTheOptionsAndStays()
+        UI.Run(Sub()
+                   Dim Family As String = Drawing.FontFamily.Families(0).Name
+                   Dim Listed As New List(Of String())
+                   UI.Main()
+                   Try
+                       For Each Stored In {"", Family}
+                           CustomFonts = Stored
+                           InOptions(Sub(Options)
+                                         Listed.Add(Options.lstCustomFonts.Items.Cast(Of String).ToArray)
+                                         Options.btnOK.PerformClick()
+                                     End Sub)
+                       Next
+                       Assert.Empty(Listed(0))
+                       Assert.Equal({Family}, Listed(1))
+                       Assert.Equal(Family, GetOption("CustomFonts"))
+                   Finally
+                       SaveDefaultOptions()
+                       LoadOptions()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FileOnTheCommandLineOpensWithTheStoredOptions()
+        UI.Run(Sub()
+                   Dim Folder As String = UI.NewFolder()
+                   Dim Notes As String = Path.Combine(Folder, "notes.txt")
+                   File.WriteAllText(Notes, "notes")
+                   Dim Window As main = UI.Main()
+                   Try
+                       InOptions(Sub(Options)
+                                     Options.cboxShowdocsfromCurFolder.Checked = False
+                                     Options.btnOK.PerformClick()
+                                 End Sub)
+                       ' A new start has the option's default until the stored options load.
+                       ShowDocsFromCurrentFolder = True
+                       UI.SetCommandLine(Notes)
+                       UI.Raise(Window, "OnLoad", EventArgs.Empty)
+
+                       Assert.Equal("notes.txt - Texter", Window.Text)
+                       Assert.NotEqual(Folder, DocEx.FilBrws.Path)
+                   Finally
+                       UI.SetCommandLine()
+                       SaveDefaultOptions()
+                       LoadOptions()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DefaultOptionsAreRestoredAfterAsking()
         UI.Run(Sub()
                    SetOption("RecentCount", "5")

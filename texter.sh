@@ -7,6 +7,12 @@ top=$(cd "$(dirname "$0")" && pwd)
 "$top/stubs/setup.sh"
 export MONO_IOMAP=all
 if [ "$1" = test ]; then
+    # The tests keep a registry of their own (Mono reads the machine registry from
+    # MONO_REGISTRY_PATH), so the user's options and file classes stay as they are. The msinfo
+    # stand-in is registered there too.
+    export MONO_REGISTRY_PATH="$top/tests/bin/registry"
+    rm -rf "$MONO_REGISTRY_PATH"
+    mono "$top/stubs/msinfo/bin/Debug/net48/msinfo.exe" --register
     exec xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test "$top/tests"
 fi
 dotnet build "$top/src" -nologo -v q

@@ -3,15 +3,18 @@ Imports System.IO
 Public Class EditTests
 
     <Fact>
-    Public Sub UndoTakesBackTheEdit()
+    Public Sub UndoTakesBackTheEditAndRedoBringsItBack()
         UI.Run(Sub()
                    Dim Edited = UI.Box("", 0, 0)
                    Edited.ClearUndo()
                    Edited.SelectedText = "typed"
+                   ' The menu's timer enables Undo and Redo once there is something to undo or redo.
+                   UI.Raise(Forms.main.tmrContext, "OnTick", EventArgs.Empty)
                    Forms.main.UndoToolStripMenuItem.PerformClick()
                    Assert.Equal("", Edited.Text)
-                   ' Mono's RichTextBox offers the redo but does not redo a replaced selection.
-                   Assert.True(Edited.CanRedo)
+                   UI.Raise(Forms.main.tmrContext, "OnTick", EventArgs.Empty)
+                   Forms.main.RedoToolStripMenuItem.PerformClick()
+                   Assert.Equal("typed", Edited.Text)
                End Sub)
     End Sub
 

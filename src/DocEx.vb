@@ -21,5 +21,6 @@ Module DocEx
         frmfileoption.FBControl = FileBrowser
 
         frmfileoption.ShowDialog()
+        frmfileoption.Dispose()
     End Sub
 End Module

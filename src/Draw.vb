@@ -2,20 +2,24 @@ Module Draw
 
     Public Sub DrawText(ByVal Text As String, ByRef Graphics As System.Drawing.Graphics, ByVal Location As Point, FontFamilyName As String, EmSize As Integer)
         Graphics.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality
-        ' Draw the shadow effect
-        Graphics.DrawString(Text, New Font(FontFamilyName, EmSize), Brushes.White,
-                                   New Point(Location.X + 1, Location.Y + 1))
-        ' Draw actual text
-        Graphics.DrawString(Text, New Font(FontFamilyName, EmSize), Brushes.Black, Location)
+        Using TextFont As New Font(FontFamilyName, EmSize)
+            ' Draw the shadow effect
+            Graphics.DrawString(Text, TextFont, Brushes.White,
+                                       New Point(Location.X + 1, Location.Y + 1))
+            ' Draw actual text
+            Graphics.DrawString(Text, TextFont, Brushes.Black, Location)
+        End Using
     End Sub
 
     Public Sub DrawSubText(ByVal Text As String, ByRef Graphics As System.Drawing.Graphics, ByVal Location As Point, FontFamilyName As String, EmSize As Integer)
         Graphics.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality
-        ' Draw the shadow effect
-        Graphics.DrawString(Text, New Font(FontFamilyName, EmSize), Brushes.Cornsilk,
-                                   New Point(Location.X + 1, Location.Y + 1))
-        ' Draw actual text
-        Graphics.DrawString(Text, New Font(FontFamilyName, EmSize), Brushes.DarkRed, Location)
+        Using TextFont As New Font(FontFamilyName, EmSize)
+            ' Draw the shadow effect
+            Graphics.DrawString(Text, TextFont, Brushes.Cornsilk,
+                                       New Point(Location.X + 1, Location.Y + 1))
+            ' Draw actual text
+            Graphics.DrawString(Text, TextFont, Brushes.DarkRed, Location)
+        End Using
     End Sub
     Public Sub DrawCustomText(ByVal Text As String, ByRef Graphics As System.Drawing.Graphics, ByVal Location As Point, Font As Font, Brush As Brush, ShadowBrush As Brush)
         Graphics.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality

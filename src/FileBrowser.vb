@@ -21,9 +21,9 @@ Public Class FileBrowser
         If My.Computer.FileSystem.DirectoryExists(Path) Then
             ListMain.Clear()
             For Each item As String In My.Computer.FileSystem.GetFiles(Path)
-                ' Case-insensitive substring test against the whole list, so a file with no
-                ' extension also matches.
-                If Extensions.ToLower.Contains(My.Computer.FileSystem.GetFileInfo(item).Extension.ToLower) Then
+                ' Case-insensitive test of whole entries, e.g. "*.txt" in "*.rtf,*.txt", so a file with
+                ' no extension or with part of a listed one does not match.
+                If ("," & Extensions.ToLower.Replace(" ", "") & ",").Contains(",*" & My.Computer.FileSystem.GetFileInfo(item).Extension.ToLower & ",") Then
                     ListMain.Items.Add(My.Computer.FileSystem.GetName(item), 0)
                 End If
             Next

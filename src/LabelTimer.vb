@@ -6,6 +6,8 @@ Public Class LabelTimer
 
     Private Sub lblLabel_TextChanged(sender As System.Object, e As System.EventArgs) Handles lblLabel.TextChanged
         If lblLabel.Text.Length > 0 Then
+            ' Restarted, so a new message shows for the whole interval after an earlier one.
+            tmrLabel.Stop()
             tmrLabel.Start()
         End If
     End Sub

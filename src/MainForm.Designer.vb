@@ -438,7 +438,7 @@ Partial Class main
         Me.cmbFontSize.DropDownHeight = 300
         Me.cmbFontSize.FormattingEnabled = True
         Me.cmbFontSize.IntegralHeight = False
-        Me.cmbFontSize.Items.AddRange(New Object() {"2", "9", "10", "11", "12", "14", "16", "18", "20", "22", "24", "26", "28", "36", "48", "72"})
+        Me.cmbFontSize.Items.AddRange(New Object() {"8", "9", "10", "11", "12", "14", "16", "18", "20", "22", "24", "26", "28", "36", "48", "72"})
         Me.cmbFontSize.Location = New System.Drawing.Point(104, 28)
         Me.cmbFontSize.Name = "cmbFontSize"
         Me.cmbFontSize.Size = New System.Drawing.Size(43, 21)

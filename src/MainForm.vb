@@ -189,8 +189,9 @@ Partial Public Class main
             Else
                 msReturn = MsgBox("Do you want to save before closing?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation)
             End If
-            ' Yes saves first and then lets the form close. No falls through and closes without
-            ' saving. Cancel sets e.Cancel to keep the form open.
+            ' Yes saves first and then lets the form close, unless the save failed or was
+            ' cancelled. No falls through and closes without saving. Cancel sets e.Cancel to keep
+            ' the form open.
             Select Case msReturn
                 Case Windows.Forms.DialogResult.Yes
                     If FilePath <> Nothing Then
@@ -198,6 +199,7 @@ Partial Public Class main
                     Else
                         SaveTextWithDialog(0)
                     End If
+                    e.Cancel = TexterM.TextChanged
                 Case Windows.Forms.DialogResult.Cancel
                     e.Cancel = True
             End Select
@@ -270,7 +272,9 @@ Partial Public Class main
     ''' </summary>
     Private Sub btnFile_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles btnFile.Paint
         On Error Resume Next
-        DrawCustomText("File", e.Graphics, New Point(18, 3), New System.Drawing.Font("Segoe UI", 12, FontStyle.Bold), System.Drawing.Brushes.WhiteSmoke, System.Drawing.Brushes.DarkSlateGray)
+        Using TextFont As New Font("Segoe UI", 12, FontStyle.Bold)
+            DrawCustomText("File", e.Graphics, New Point(18, 3), TextFont, System.Drawing.Brushes.WhiteSmoke, System.Drawing.Brushes.DarkSlateGray)
+        End Using
     End Sub
 #End Region
 #Region "Image"

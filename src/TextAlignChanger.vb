@@ -53,17 +53,23 @@ Public Class TextAlignChanger
     ''' </summary>
     Private Sub pctBold_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctLeft.Paint
         Dim txt As String = "L"
-        Draw.DrawCustomText(txt, e.Graphics, New Point(8, 5), New Font("Segoe UI", 8, FontStyle.Bold), Brushes.DimGray, Brushes.AliceBlue)
+        Using TextFont As New Font("Segoe UI", 8, FontStyle.Bold)
+            Draw.DrawCustomText(txt, e.Graphics, New Point(8, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
+        End Using
     End Sub
 
     Private Sub pctItalic_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctCenter.Paint
         Dim txt As String = "C"
-        Draw.DrawCustomText(txt, e.Graphics, New Point(6, 5), New Font("Segoe UI", 8, FontStyle.Bold), Brushes.DimGray, Brushes.AliceBlue)
+        Using TextFont As New Font("Segoe UI", 8, FontStyle.Bold)
+            Draw.DrawCustomText(txt, e.Graphics, New Point(6, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
+        End Using
     End Sub
 
     Private Sub pctOverline_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctRight.Paint
         Dim txt As String = "R"
-        Draw.DrawCustomText(txt, e.Graphics, New Point(7, 5), New Font("Segoe UI", 8, FontStyle.Bold), Brushes.DimGray, Brushes.AliceBlue)
+        Using TextFont As New Font("Segoe UI", 8, FontStyle.Bold)
+            Draw.DrawCustomText(txt, e.Graphics, New Point(7, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
+        End Using
     End Sub
 
     ''' <summary>

@@ -19,6 +19,8 @@ Public Class TextStyleChanger
     Public Sub DoBold()
         Dim curfont As Font = main.VTxt.Box.SelectionFont
         Dim newFontStyle As FontStyle
+        ' A selection over several fonts has no SelectionFont and is left as it is.
+        If curfont Is Nothing Then Exit Sub
 
         If main.VTxt.Box.SelectionFont.Bold = True Then
             ' The bold bit is known to be set here, so subtracting clears only that bit. For
@@ -39,6 +41,7 @@ Public Class TextStyleChanger
     Public Sub DoItalic()
         Dim curfont As Font = main.VTxt.Box.SelectionFont
         Dim newFontStyle As FontStyle
+        If curfont Is Nothing Then Exit Sub
 
         If main.VTxt.Box.SelectionFont.Italic = True Then
             newFontStyle = curfont.Style - FontStyle.Italic
@@ -54,6 +57,7 @@ Public Class TextStyleChanger
     Public Sub DoUnderline()
         Dim curfont As Font = main.VTxt.Box.SelectionFont
         Dim newFontStyle As FontStyle
+        If curfont Is Nothing Then Exit Sub
 
         If main.VTxt.Box.SelectionFont.Underline = True Then
             newFontStyle = curfont.Style - FontStyle.Underline
@@ -69,6 +73,7 @@ Public Class TextStyleChanger
     Public Sub DoStrikeout()
         Dim curfont As Font = main.VTxt.Box.SelectionFont
         Dim newFontStyle As FontStyle
+        If curfont Is Nothing Then Exit Sub
 
         If main.VTxt.Box.SelectionFont.Strikeout = True Then
             newFontStyle = curfont.Style - FontStyle.Strikeout
@@ -149,16 +154,24 @@ Public Class TextStyleChanger
     ''' Each letter has its own offset to sit centred in the 26x24 box above the button image.
     ''' </summary>
     Private Sub pctBold_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pctBold.Paint
-        DrawCustomText("B", e.Graphics, New Point(8, 5), New Font("Segoe UI", 8, FontStyle.Bold), Brushes.DimGray, Brushes.AliceBlue)
+        Using TextFont As New Font("Segoe UI", 8, FontStyle.Bold)
+            DrawCustomText("B", e.Graphics, New Point(8, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
+        End Using
     End Sub
     Private Sub pctItalic_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pctItalic.Paint
-        DrawCustomText("I", e.Graphics, New Point(9, 5), New Font("Segoe UI", 8, FontStyle.Italic), Brushes.DimGray, Brushes.AliceBlue)
+        Using TextFont As New Font("Segoe UI", 8, FontStyle.Italic)
+            DrawCustomText("I", e.Graphics, New Point(9, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
+        End Using
     End Sub
     Private Sub pctUnderline_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pctUnderline.Paint
-        DrawCustomText("U", e.Graphics, New Point(6, 5), New Font("Segoe UI", 8, FontStyle.Underline), Brushes.DimGray, Brushes.AliceBlue)
+        Using TextFont As New Font("Segoe UI", 8, FontStyle.Underline)
+            DrawCustomText("U", e.Graphics, New Point(6, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
+        End Using
     End Sub
     Private Sub pctOverline_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pctOverline.Paint
-        DrawCustomText("S", e.Graphics, New Point(7, 5), New Font("Segoe UI", 8, FontStyle.Strikeout), Brushes.DimGray, Brushes.AliceBlue)
+        Using TextFont As New Font("Segoe UI", 8, FontStyle.Strikeout)
+            DrawCustomText("S", e.Graphics, New Point(7, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
+        End Using
     End Sub
 
     ''' <summary>
@@ -167,6 +180,8 @@ Public Class TextStyleChanger
     ''' </summary>
     Public Sub GetStyles(ByRef RtfControl As RichTextBoxPrintCtrl.RichTextBoxPrintCtrl)
         On Error Resume Next
+        ' A selection over several fonts has no SelectionFont; the flags and images stay.
+        If RtfControl.SelectionFont Is Nothing Then Exit Sub
         ' FontStyle is a flags enum, so ToString gives names such as "Bold, Italic", or "Regular"
         ' when no flag is set. The checks below match these names after lower-casing.
         Dim theStyles As String = RtfControl.SelectionFont.Style.ToString

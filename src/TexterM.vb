@@ -45,7 +45,7 @@ Module TexterM
                                              "SaveText = Ctrl + S", _
                                              "SaveAs = Ctrl + Shift + S", _
                                              "SaveAsPlain = Ctrl + Alt + P", _
-                                             "SaveAsRtf = Ctrl + Alt + R", _
+                                             "SaveAsRtf = Ctrl + Alt + T", _
                                              "SaveAsWeb = Ctrl + Alt + W", _
                                              "SaveAsXml = Ctrl + Alt + X", _
                                              "NewText = Ctrl + N", _
@@ -82,16 +82,16 @@ Module TexterM
                                              "Bold = Ctrl + Shift + B", _
                                              "Italic = Ctrl + Shift + I", _
                                              "Underline = Ctrl + Shift + U", _
-                                             "Strikeout = Ctrl + Shift + S", _
+                                             "Strikeout = Ctrl + Shift + T", _
                                              "Cut = Ctrl + X", _
                                              "Copy = Ctrl + C", _
-                                             "Paste = Ctrl + P", _
+                                             "Paste = Ctrl + V", _
                                              "Clean = Ctrl + Alt + Shift + C", _
                                              "AllignLeft = Ctrl + Alt + L", _
                                              "AllignCenter = Ctrl + Alt + C", _
                                              "AllignRight = Ctrl + Alt + R", _
                                              "Undo = Ctrl + Z", _
-                                             "Redo = Ctrl + R", _
+                                             "Redo = Ctrl + Y", _
                                              "Properties = F3" _
                                              }
 
@@ -241,12 +241,14 @@ Module TexterM
                 Select Case MsgBxResult
                     Case Windows.Forms.DialogResult.Yes
                         SaveText(FilePath)
-                        CloseText()
+                        ' A failed save leaves TextChanged set, and the text stays.
+                        If Not TextChanged Then CloseText()
                     Case Windows.Forms.DialogResult.No
                         CloseText()
                 End Select
-                ' TextChanged is reset and tracking re-enabled whatever was answered.
-                TextChanged = False
+                ' Tracking is re-enabled whatever was answered; TextChanged is reset only when the
+                ' text was closed.
+                If FilePath = Nothing And main.VTxt.Box.Text = Nothing Then TextChanged = False
                 main.VTxt.EnableTextChangeBoolean = True
                 Exit Sub
             End If
@@ -256,11 +258,11 @@ Module TexterM
                 Select Case MsgBxResult
                     Case Windows.Forms.DialogResult.Yes
                         SaveTextWithDialog()
-                        CloseText()
+                        If Not TextChanged Then CloseText()
                     Case Windows.Forms.DialogResult.No
                         CloseText()
                 End Select
-                TextChanged = False
+                If FilePath = Nothing And main.VTxt.Box.Text = Nothing Then TextChanged = False
                 main.VTxt.EnableTextChangeBoolean = True
                 Exit Sub
             End If
@@ -345,9 +347,10 @@ Module TexterM
                     main.VTxt.Box.SaveFile(Path)
                 Else
                     Dim Txt As String = ""
-                    Dim SeperateChar As String
+                    Dim SeperateChar As String = vbCrLf
 
-                    ' LineEnding is "CrLf", "Cr" or "Lf"; this is the text SaveOptions stores.
+                    ' LineEnding is "CrLf", "Cr" or "Lf"; this is the text SaveOptions stores. Any
+                    ' other value, such as an option never stored, keeps CrLf.
                     Select Case LineEnding
                         Case "CrLf"
                             SeperateChar = vbCrLf
@@ -537,12 +540,12 @@ Module TexterM
 #Region "Options"
 
     ''' <summary>
-    ''' Options are string values under HKEY_LOCAL_MACHINE\SOFTWARE\Texter. Writing there usually
-    ''' needs administrator rights; any failure is swallowed and the option is simply not stored.
+    ''' Options are string values under HKEY_CURRENT_USER\SOFTWARE\Texter, which the user can
+    ''' write without administrator rights; any failure is swallowed and the option is not stored.
     ''' </summary>
     Public Sub SetOption(ByVal Name As String, ByVal Value As String)
         On Error Resume Next
-        My.Computer.Registry.SetValue(My.Computer.Registry.LocalMachine.ToString + "\SOFTWARE\Texter", Name, Value, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.SetValue(My.Computer.Registry.CurrentUser.ToString + "\SOFTWARE\Texter", Name, Value, Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
     Public Function GetOption(ByVal Name As String) As String
@@ -550,7 +553,7 @@ Module TexterM
         Dim Value As String = Nothing
         ' A missing value name returns the default 0, which becomes "0"; a missing key returns
         ' Nothing.
-        Value = My.Computer.Registry.GetValue(My.Computer.Registry.LocalMachine.ToString + "\SOFTWARE\Texter", Name, 0)
+        Value = My.Computer.Registry.GetValue(My.Computer.Registry.CurrentUser.ToString + "\SOFTWARE\Texter", Name, 0)
         Return Value
     End Function
 
@@ -634,7 +637,7 @@ Module TexterM
         SetOption("Autosave", False.ToString)
         SetOption("AutosaveTime", 10.ToString)
         SetOption("DefaultAutosaveDirectory", CStr(Enums.AutoSaveDirectory.AppDataRoaming))
-        SetOption("CustomAutosaveDirectory", CStr(Enums.AutoSaveDirectory.AppDataRoaming))
+        SetOption("CustomAutosaveDirectory", "")
         SetOption("CustomExtensions", "")
         SetOption("DefaultDocumentFormat", CStr(Enums.DocumentFormat.Rtf))
         SetOption("DetectUrls", True.ToString)

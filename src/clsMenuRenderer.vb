@@ -51,6 +51,11 @@ Public Class clsMenuRenderer
         e.Graphics.FillRectangle(_imageMarginRevealedGradient, _imgMarginRevealRect)
         e.Graphics.FillRectangle(_imageMarginRevealedGradient1, _imgMarginRevealRect1)
         e.Graphics.DrawRectangle(_normalBorderPen, _drawBorderRect)
+        _menuBG.Dispose()
+        _ImageMarginGradient.Dispose()
+        _imageMarginRevealedGradient.Dispose()
+        _imageMarginRevealedGradient1.Dispose()
+        _normalBorderPen.Dispose()
 
     End Sub
     ''' <summary>
@@ -121,6 +126,8 @@ Public Class clsMenuRenderer
                 e.Graphics.FillRectangle(_selectedGradientBgGradient, _selectedGradientBg)
                 clsColors.DrawRoundedRectangle(e.Graphics, _selectedGradientBg.Left - 1, _selectedGradientBg.Top - 1, _selectedGradientBg.Width, _selectedGradientBg.Height + 1, 4, clsColors.clrToolstripBtn_Border)
                 e.Item.ForeColor = Color.Black
+                _selectedGradientBgGradient.Dispose()
+                _selected.Dispose()
                 ' menu drop down
             ElseIf e.Item.IsOnDropDown AndAlso e.Item.Selected Then
 
@@ -133,6 +140,8 @@ Public Class clsMenuRenderer
                 e.Graphics.FillRectangle(_selectedGradientBgGradient, _selectedGradientBg)
                 clsColors.DrawRoundedRectangle(e.Graphics, _selectedGradientBg.Left - 1, _selectedGradientBg.Top - 1, _selectedGradientBg.Width, _selectedGradientBg.Height + 1, 6, clsColors.clrSelectedBG_Border)
                 e.Item.ForeColor = Color.Black
+                _selectedGradientBgGradient.Dispose()
+                _selected.Dispose()
             End If
             ' menu drop down selected
             If CType(e.Item, ToolStripMenuItem).DropDown.Visible AndAlso Not e.Item.IsOnDropDown Then
@@ -147,6 +156,8 @@ Public Class clsMenuRenderer
                 'inner
                 clsColors.DrawRoundedRectangle(e.Graphics, _selectedGradientBg.Left - 2, _selectedGradientBg.Top - 2, _selectedGradientBg.Width + 2, _selectedGradientBg.Height + 3, 4, Color.White)
                 e.Item.ForeColor = Color.Black
+                _selectedGradientBgGradient.Dispose()
+                _selected.Dispose()
             End If
         End If
     End Sub

@@ -16,6 +16,8 @@ Public Class clsToolstripRenderer
 
         e.Graphics.FillRectangle(_verticalBG, e.AffectedBounds)
         e.Graphics.FillRectangle(_bottomLine, _lineRect)
+        _verticalBG.Dispose()
+        _bottomLine.Dispose()
     End Sub
     Protected Overrides Sub OnRenderButtonBackground(ByVal e As ToolStripItemRenderEventArgs)
         MyBase.OnRenderButtonBackground(e)
@@ -31,6 +33,8 @@ Public Class clsToolstripRenderer
 
             e.Graphics.FillRectangle(_splitButtonOuterSquare, _outer)
             e.Graphics.FillRectangle(_splitButtonInnerGradient, _inner)
+            _splitButtonInnerGradient.Dispose()
+            _splitButtonOuterSquare.Dispose()
         End If
         ' Drawn after the hover look, so a pressed button, which is also selected, ends up with
         ' the pressed gradient.
@@ -44,6 +48,8 @@ Public Class clsToolstripRenderer
 
             e.Graphics.FillRectangle(_splitButtonOuterSquare, _outer)
             e.Graphics.FillRectangle(_splitButtonInnerGradient, _inner)
+            _splitButtonInnerGradient.Dispose()
+            _splitButtonOuterSquare.Dispose()
         End If
     End Sub
 End Class

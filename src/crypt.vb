@@ -17,7 +17,7 @@ Module crypt
         vstrTextToBeEncrypted = StripNullCharacters(vstrTextToBeEncrypted)
 
         'Convert the incoming string into a byte array that we can work with
-        bytValue = System.Text.Encoding.ASCII.GetBytes(vstrTextToBeEncrypted.ToCharArray)
+        bytValue = System.Text.Encoding.UTF8.GetBytes(vstrTextToBeEncrypted.ToCharArray)
 
         'Get the length of the Key String (SaltKey)-- must be 32 bytes
         intLength = Len(vstrEncryptionKey)
@@ -117,7 +117,7 @@ Module crypt
         Catch
         End Try
         'Return result
-        Return StripNullCharacters(System.Text.Encoding.ASCII.GetString(bytTemp))
+        Return StripNullCharacters(System.Text.Encoding.UTF8.GetString(bytTemp))
 
     End Function
 
@@ -128,7 +128,7 @@ Module crypt
         strStringWithOutNulls = vstrStringWithNulls
 
         Do While intPosition > 0
-            intPosition = InStr(intPosition, vstrStringWithNulls, vbNullChar)
+            intPosition = InStr(intPosition, strStringWithOutNulls, vbNullChar)
             If intPosition > 0 Then
                 strStringWithOutNulls = Left(strStringWithOutNulls, intPosition - 1) & Right(strStringWithOutNulls, Len(strStringWithOutNulls) - intPosition)
             End If

@@ -48,6 +48,8 @@ Public Class frmAbout
     Private Sub lstAllinfo_MouseDoubleClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lstAllinfo.MouseDoubleClick
 
         On Error Resume Next
+        ' With no item selected an error would resume inside the If below.
+        If lstAllinfo.SelectedItem Is Nothing Then Return
 
         If lstAllinfo.SelectedItem.ToString.StartsWith("Directory") Then
             Process.Start(My.Application.Info.DirectoryPath)

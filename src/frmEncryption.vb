@@ -78,8 +78,8 @@ Class frmEncryption
         Dim psw As String = Nothing
         '==Check if user inserted something, to avoid exception errors.
         If choice.Length > 0 Then
-            '==Check if the txt is a number (only numbers)
-            If IsNumeric(choice) = True Then
+            '==Check if the txt is a number (only numbers) that an Integer holds
+            If IsNumeric(choice) = True AndAlso Math.Abs(CDbl(choice)) < Integer.MaxValue Then
                 '==Check if the number is bigger than 0 and smaller than 101 
                 '(Password can not be bigger than 100)
                 If CInt(choice) > 0 And CInt(choice) <= 100 Then

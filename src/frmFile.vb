@@ -209,7 +209,9 @@ Public Class frmFile
 
     Private Sub btnFile_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles btnFile.Paint
         ' btnFile holds only an image, so its "File" caption is drawn on every paint.
-        Call Draw.DrawCustomText("File", e.Graphics, New Point(18, 3), New Font("Segoe UI", 12, FontStyle.Bold), Brushes.WhiteSmoke, Brushes.DarkSlateGray)
+        Using TextFont As New Font("Segoe UI", 12, FontStyle.Bold)
+            Call Draw.DrawCustomText("File", e.Graphics, New Point(18, 3), TextFont, Brushes.WhiteSmoke, Brushes.DarkSlateGray)
+        End Using
     End Sub
 
     Private Sub lstRecent_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstRecent.MouseDoubleClick
@@ -269,8 +271,9 @@ Public Class frmFile
             Else
                 MsgRes = MsgBox("Do you want to save before closing?", vbQuestion + vbOKCancel + vbCritical + vbAbortRetryIgnore)
             End If
-            ' Yes saves and then ends the application, No ends it without saving, and Cancel
-            ' closes only this panel. Abort, Retry and Ignore leave everything as it is.
+            ' Yes saves and then ends the application, unless the save failed or was cancelled. No
+            ' ends it without saving, and Cancel closes only this panel. Abort, Retry and Ignore
+            ' leave everything as it is.
             Select Case MsgRes
                 Case Windows.Forms.DialogResult.Yes
                     If FilePath <> Nothing Then
@@ -278,7 +281,7 @@ Public Class frmFile
                     Else
                         TexterM.SaveTextWithDialog(0)
                     End If
-                    End
+                    If Not TexterM.TextChanged Then End
                 Case Windows.Forms.DialogResult.Cancel
                     Me.Close()
                 Case Windows.Forms.DialogResult.No

@@ -80,9 +80,8 @@ Public Class frmFind
     Private Sub btnReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReplace.Click
         Call FindText(txtFindReplace.Text)
 
-        ' This comparison is case-sensitive, so a case-insensitive match that differs in case is
-        ' not replaced.
-        If main.VTxt.Box.SelectedText = txtFindReplace.Text Then
+        ' Case counts in this comparison only when Match case is ticked, as in the search.
+        If String.Compare(main.VTxt.Box.SelectedText, txtFindReplace.Text, Not chboxCase.Checked) = 0 Then
             ' The next search goes on right after the text put in here.
             counter = main.VTxt.Box.SelectionStart + txtReplace.Text.Length
             main.VTxt.Box.SelectedText = txtReplace.Text
@@ -96,9 +95,9 @@ Public Class frmFind
         With main.VTxt.Box
 
             .Select(0, 0)
-            ' String.Replace throws on an empty search string.
+            ' An empty search string replaces nothing. Case counts only when Match case is ticked.
             If txtFindReplace.Text.Length > 0 Then
-                .Text = .Text.Replace(txtFindReplace.Text, txtReplace.Text)
+                .Text = Replace(.Text, txtFindReplace.Text, txtReplace.Text, Compare:=If(chboxCase.Checked, CompareMethod.Binary, CompareMethod.Text))
             End If
 
         End With

@@ -4,9 +4,9 @@ Public Class frmIndexLines
     End Sub
 
     Private Sub txtStart_LostFocus(sender As Object, e As System.EventArgs) Handles txtStart.LostFocus
-        If txtStart.TextLength > 0 And IsNumeric(txtStart.Text) Then
+        If txtStart.TextLength > 0 And IsNumeric(txtStart.Text) AndAlso Math.Abs(CDbl(txtStart.Text)) < Integer.MaxValue Then
             ' CInt rounds fractions to the nearest integer, ties to even, so "2.5" becomes 2 and
-            ' "3.5" becomes 4.
+            ' "3.5" becomes 4. A number beyond Integer is cleared like any other text.
             txtStart.Text = CInt(txtStart.Text)
         Else
             txtStart.Text = ""

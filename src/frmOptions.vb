@@ -409,6 +409,7 @@ Public Class frmOptions
         If FolderBrowserDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             txtCustomAutosaveDir.Text = FolderBrowserDialog.SelectedPath
         End If
+        FolderBrowserDialog.Dispose()
     End Sub
 
     Private Sub btnAddFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddFont.Click

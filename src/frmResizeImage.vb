@@ -103,6 +103,8 @@ Public Class frmResizeImage
 
         'Resize the Image
         NewImage = New Bitmap(ImgSource, NewImgSize)
+        ' A size too large for a bitmap fails here: the picture and the dialog stay.
+        If NewImage Is Nothing Then MsgBox(Err.Description, vbExclamation) : Exit Sub
         ' The image is centered when the result fits the picture box, and zoomed to fit otherwise.
         If NewImage.Height <= frmInsert.pctImage.Height And NewImage.Width <= frmInsert.pctImage.Width Then
             'If the New Width and New Height are smaller then the actual picturebox size
@@ -113,6 +115,7 @@ Public Class frmResizeImage
         End If
         'Load the new image in the picturebox
         frmInsert.pctImage.Image = NewImage
+        ImgSource.Dispose()
 
         Me.Close()
     End Sub

@@ -31,6 +31,7 @@ Public Class vText
         If ShowWidthLine = True And WidthSizePX <> 0 Then
             Dim gr As Graphics = Box.CreateGraphics
             gr.DrawLine(Pens.LightSlateGray, New Point(WidthSizePX, 0), New Point(WidthSizePX, Box.Height))
+            gr.Dispose()
         End If
     End Sub
     Private Sub Box_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Box.SelectionChanged
@@ -77,6 +78,7 @@ Public Class vText
         Dim pn As New Pen(Color.FromArgb(140, 165, 254), 1)
         ' Text
         Dim Str As String = Nothing
+        Dim fnt As New Font("Segoe UI", 8)
         ' Position Text
         Dim PoText As Point
         ' Position Lines
@@ -91,8 +93,8 @@ Public Class vText
             If x <= 9 Then Str = "0" & x
             ' The light pass is drawn one pixel right and down of the dark one and comes first, so
             ' the dark text sits on top.
-            gr.DrawString(Str, New Font("Segoe UI", 8), Brushes.LightCyan, New Point(z - 8, 2))
-            gr.DrawString(Str, New Font("Segoe UI", 8), Brushes.DarkSlateBlue, New Point(z - 9, 1))
+            gr.DrawString(Str, fnt, Brushes.LightCyan, New Point(z - 8, 2))
+            gr.DrawString(Str, fnt, Brushes.DarkSlateBlue, New Point(z - 9, 1))
             x += 1
         Next z
 
@@ -107,6 +109,9 @@ Public Class vText
             PoBig = New Point(w - 1, pnlRuler.Height / 2 + 3)
             gr.DrawLine(pn, PoSmall, PoBig)
         Next w
+        fnt.Dispose()
+        pn.Dispose()
+        gr.Dispose()
 
         ' The marker image is 9 px wide, so subtracting 4 centres it on Intend.
         pctIntend.Left = Intend - 4
@@ -201,6 +206,7 @@ Public Class vText
         If ShowWidthLine = True And WidthSizePX <> 0 Then
             Dim gr As Graphics = Box.CreateGraphics
             gr.DrawLine(Pens.LightSlateGray, New Point(WidthSizePX, 0), New Point(WidthSizePX, Box.Height))
+            gr.Dispose()
         End If
     End Sub
 
@@ -219,16 +225,16 @@ Public Class vText
         Dim SL As Integer = 0
 
         ' Adjusting text
-        Dim Words As Array = Split(Box.Text.Replace(vbLf, " "))
+        Dim Words As Array = Split(Box.Text.Replace(vbLf, " ").Replace(vbTab, " "))
         Dim Word As String
-        ' Split with no delimiter splits on single spaces, so line breaks are made spaces first;
-        ' runs of spaces give empty items, which are skipped.
+        ' Split with no delimiter splits on single spaces, so line breaks and tabs are made spaces
+        ' first; runs of spaces give empty items, which are skipped.
         For Each Word In Words
             If Word.Length > 0 Then WC += 1
         Next
 
         ' Adjusting selected text
-        Dim SelectedWords As Array = Split(Box.SelectedText.Replace(vbLf, " "))
+        Dim SelectedWords As Array = Split(Box.SelectedText.Replace(vbLf, " ").Replace(vbTab, " "))
         Dim SelectedWord As String
         For Each SelectedWord In SelectedWords
             If SelectedWord.Length > 0 Then SWC += 1

@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class EncryptionTests
 
-    Private Const DiaryText As String = "Dear diary," & vbLf & "today I wrote more" & vbLf & "than one block."
+    Private Const DiaryText As String = "Dear diary, café" & vbLf & "today I wrote more" & vbLf & "than one block."
 
     <Fact>
     Public Sub PasswordGivesTheTextBackOnlyWithTheSamePassword()
@@ -20,7 +20,7 @@ Public Class EncryptionTests
 
     ''' <summary>
     ''' Runs the Encryption dialog on the open file as the File panel does, answers it with the
-    ''' passwords, and gives back the message it ends with.
+    ''' passwords, confirms it with Enter and gives back the message it ends with.
     ''' </summary>
     Private Function Encryption(ByVal Encrypt As Boolean, ByVal ParamArray Passwords() As String) As String
         Dim Message As Func(Of String) = Nothing
@@ -30,12 +30,14 @@ Public Class EncryptionTests
                              Form.rbtnEncrypt.Checked = True
                              Form.txtNewPassword.Text = Passwords(0)
                              Form.txtNewPasswordAgain.Text = Passwords(1)
+                             Form.txtNewPasswordAgain.Focus()
                          Else
                              Form.rbtnDecrypt.Checked = True
                              Form.txtPassword.Text = Passwords(0)
+                             Form.txtPassword.Focus()
                          End If
                          Message = UI.AnswerMessage("OK")
-                         Form.btnOK.PerformClick()
+                         GetType(Form).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form, {Keys.Enter})
                          ' Close hides the dialog at once; a result set by a button closes it
                          ' once this answer returns.
                          LeftOpen = Form.Visible And Form.DialogResult = DialogResult.None

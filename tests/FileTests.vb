@@ -15,6 +15,16 @@ Public Class FileTests
         Forms.frmFile.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' Answers the next save question with Yes and the Save As dialog after it with Cancel.
+    ''' </summary>
+    Private Sub AnswerYesThenCancelSaveAs()
+        UI.WhenShown(Sub(Question)
+                         UI.WhenShown(Sub(Dialog) UI.Click(Dialog, "Cancel"), Function(Dialog) TypeOf UI.Owner(Dialog) Is FileDialog)
+                         UI.Click(Question, "Yes")
+                     End Sub)
+    End Sub
+
     <Fact>
     Public Sub OpenLoadsRtfAsRichTextAndOtherFilesAsPlainText()
         UI.Run(Sub()
@@ -51,11 +61,12 @@ Public Class FileTests
                    Box.Text = "a" & vbLf & "b"
                    RtfMode = False
                    Try
-                       For Each Ending In {"CrLf", "Cr", "Lf"}
+                       ' A line ending never stored reads as "0" and keeps CrLf.
+                       For Each Ending In {"CrLf", "Cr", "Lf", "0"}
                            LineEnding = Ending
                            TexterM.TextChanged = True
                            SaveText(Saved)
-                           Assert.Equal("a" & If(Ending = "CrLf", vbCrLf, If(Ending = "Cr", vbCr, vbLf)) & "b", File.ReadAllText(Saved))
+                           Assert.Equal("a" & If(Ending = "Cr", vbCr, If(Ending = "Lf", vbLf, vbCrLf)) & "b", File.ReadAllText(Saved))
                            Assert.False(TexterM.TextChanged)
                            Assert.Equal("lines.txt - Texter", Forms.main.Text)
                        Next
@@ -111,6 +122,21 @@ Public Class FileTests
                    UI.AnswerMessage("Cancel")
                    NewText()
                    Assert.Equal("never saved", Box.Text)
+                   Assert.True(TexterM.TextChanged)
+
+                   ' A cancelled Save As or a failed save keeps the text.
+                   AnswerYesThenCancelSaveAs()
+                   NewText()
+                   Assert.Equal("never saved", Box.Text)
+                   OpenText(Saved)
+                   Box.Text = "unsaved"
+                   Directory.Delete(Path.GetDirectoryName(Saved), True)
+                   UI.WhenShown(Sub(Asked)
+                                    UI.AnswerMessage("OK")
+                                    UI.Click(Asked, "Yes")
+                                End Sub)
+                   NewText()
+                   Assert.Equal("unsaved", Box.Text)
                End Sub)
     End Sub
 
@@ -128,6 +154,14 @@ Public Class FileTests
                    Assert.Contains("closing.txt", Question())
                    Assert.True(Window.Visible)
 
+                   CloseText()
+                   Window.VTxt.Box.Text = "never saved"
+                   AnswerYesThenCancelSaveAs()
+                   Window.Close()
+                   Assert.True(Window.Visible)
+
+                   OpenText(Saved)
+                   Window.VTxt.Box.Text = "changed"
                    UI.AnswerMessage("Yes")
                    Window.Close()
                    Assert.Equal("changed", File.ReadAllText(Saved))
@@ -266,6 +300,12 @@ Public Class FileTests
                                End Sub)
                    Assert.Equal("Do you want to save before closing?", Question())
                    Assert.False(Open)
+                   Assert.True(Forms.main.Visible)
+
+                   InFilePanel(Sub(Panel)
+                                   AnswerYesThenCancelSaveAs()
+                                   Panel.btnCloseTexter.PerformClick()
+                               End Sub)
                    Assert.True(Forms.main.Visible)
                End Sub)
     End Sub

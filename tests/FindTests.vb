@@ -43,6 +43,17 @@ Public Class FindTests
                    Assert.Equal("x x dog dog", Forms.main.VTxt.Box.Text)
                    Find.btnReplaceAll.PerformClick()
                    Assert.Equal("x x x x", Forms.main.VTxt.Box.Text)
+
+                   ' The last match is put back shorter while an earlier one is left, and case does
+                   ' not count unless Match case is ticked.
+                   Forms.main.VTxt.Box.Text = "Dog dog dog"
+                   For i As Integer = 1 To 4
+                       Find.btnReplace.PerformClick()
+                   Next
+                   Assert.Equal("x x x", Forms.main.VTxt.Box.Text)
+                   Forms.main.VTxt.Box.Text = "Dog dog"
+                   Find.btnReplaceAll.PerformClick()
+                   Assert.Equal("x x", Forms.main.VTxt.Box.Text)
                    Find.Close()
                End Sub)
     End Sub

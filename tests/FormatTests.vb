@@ -171,11 +171,11 @@ Public Class FormatTests
     <Fact>
     Public Sub TextInformationCountsTheTextAndTheSelection()
         UI.Run(Sub()
-                   UI.Box("one two  three" & vbLf & "four", 4, 12)
+                   UI.Box("one two" & vbTab & "three" & vbLf & "four", 4, 12)
                    Dim Information = UI.AnswerMessage("OK")
                    Forms.main.VTxt.btnTextInfo.PerformClick()
                    ' Mono's SelectionLength counts a selected line break twice, so that line is left out.
-                   Assert.Equal({"Selection start: 4", "Selected words: 3", "Selected lines: 2", "Whole lenght: 19", "Whole words: 4", "Whole lines: 2"},
+                   Assert.Equal({"Selection start: 4", "Selected words: 3", "Selected lines: 2", "Whole lenght: 18", "Whole words: 4", "Whole lines: 2"},
                                 Information().Split({vbCrLf}, StringSplitOptions.None).Where(Function(Line) Not Line.StartsWith("Selection lenght")))
                End Sub)
     End Sub

@@ -39,6 +39,9 @@ Public Class InsertTests
                    Assert.Equal(New Size(800, 600), Insert.pctImage.Image.Size)
 
                    UI.WhenShown(Sub(Resize)
+                                    Resize.Controls("txtWidth").Text = "100000"
+                                    UI.AnswerMessage("OK")
+                                    UI.Click(Resize, "OK")
                                     Resize.Controls("txtWidth").Text = "400"
                                     UI.Click(Resize, "OK")
                                 End Sub)

@@ -17,6 +17,32 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub StatusMessageShowsForItsWholeTime()
+        UI.Run(Sub()
+                   Dim Status As LabelTimer = UI.Main().LabelTimerMain
+                   Dim Pause = Sub(Milliseconds As Integer)
+                                   Dim Until As Date = Now.AddMilliseconds(Milliseconds)
+                                   Do While Now < Until
+                                       Application.DoEvents()
+                                       Threading.Thread.Sleep(10)
+                                   Loop
+                               End Sub
+                   Status.tmrLabel.Interval = 1000
+                   Try
+                       Status.lblLabel.Text = "Saved Successfully"
+                       Pause(600)
+                       Status.lblLabel.Text = "Save Failed"
+                       Pause(600)
+                       Assert.Equal("Save Failed", Status.lblLabel.Text)
+                       Pause(600)
+                       Assert.Equal("", Status.lblLabel.Text)
+                   Finally
+                       Status.tmrLabel.Interval = 5000
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CustomizeOpensTheOptionsOnTheToolboxPage()
         UI.Run(Sub()
                    Dim Page As Integer = -1

@@ -86,8 +86,12 @@ Public Class frmFindInFiles
     Private Sub btnInsertToText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsertToText.Click
         If lstFiles.SelectedItem <> Nothing Then
             ' Replaces the current selection in the main text box, or inserts at the caret if
-            ' nothing is selected.
-            main.VTxt.Box.SelectedText = My.Computer.FileSystem.ReadAllText(CStr(lstFiles.SelectedItem))
+            ' nothing is selected. The file may have been moved or deleted since the search ran.
+            If My.Computer.FileSystem.FileExists(CStr(lstFiles.SelectedItem)) = True Then
+                main.VTxt.Box.SelectedText = My.Computer.FileSystem.ReadAllText(CStr(lstFiles.SelectedItem))
+            Else
+                TexterM.MsgFileNotFound(CStr(lstFiles.SelectedItem))
+            End If
         End If
     End Sub
 

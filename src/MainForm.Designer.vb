@@ -42,7 +42,7 @@ Partial Class main
         Me.CenterPanel = New System.Windows.Forms.Panel()
         Me.MainMenu = New System.Windows.Forms.Panel()
         Me.btnHelpAbout = New System.Windows.Forms.PictureBox()
-        Me.lbl_kk = New System.Windows.Forms.Label()
+        Me.lblQuote = New System.Windows.Forms.Label()
         Me.btnRedo = New System.Windows.Forms.PictureBox()
         Me.btnUndo = New System.Windows.Forms.PictureBox()
         Me.pct_sep_2 = New System.Windows.Forms.PictureBox()
@@ -261,7 +261,7 @@ Partial Class main
         Me.MainMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.MainMenu.Controls.Add(Me.btnHelpAbout)
         Me.MainMenu.Controls.Add(Me.LabelTimerMain)
-        Me.MainMenu.Controls.Add(Me.lbl_kk)
+        Me.MainMenu.Controls.Add(Me.lblQuote)
         Me.MainMenu.Controls.Add(Me.btnRedo)
         Me.MainMenu.Controls.Add(Me.btnUndo)
         Me.MainMenu.Controls.Add(Me.pct_sep_2)
@@ -289,16 +289,16 @@ Partial Class main
         Me.btnHelpAbout.TabIndex = 9
         Me.btnHelpAbout.TabStop = False
         '
-        'lbl_kk
+        'lblQuote
         '
-        Me.lbl_kk.AutoSize = True
-        Me.lbl_kk.BackColor = System.Drawing.Color.Transparent
-        Me.lbl_kk.Location = New System.Drawing.Point(581, 0)
-        Me.lbl_kk.Name = "lbl_kk"
-        Me.lbl_kk.Size = New System.Drawing.Size(11, 13)
-        Me.lbl_kk.TabIndex = 7
-        Me.lbl_kk.Text = """"
-        Me.lbl_kk.Visible = False
+        Me.lblQuote.AutoSize = True
+        Me.lblQuote.BackColor = System.Drawing.Color.Transparent
+        Me.lblQuote.Location = New System.Drawing.Point(581, 0)
+        Me.lblQuote.Name = "lblQuote"
+        Me.lblQuote.Size = New System.Drawing.Size(11, 13)
+        Me.lblQuote.TabIndex = 7
+        Me.lblQuote.Text = """"
+        Me.lblQuote.Visible = False
         '
         'btnRedo
         '
@@ -1134,7 +1134,7 @@ Partial Class main
     Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents IndexedLinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents lbl_kk As System.Windows.Forms.Label
+    Friend WithEvents lblQuote As System.Windows.Forms.Label
     Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ClipboardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

@@ -183,9 +183,9 @@ Partial Public Class main
             ' In Visual Basic a string compared with Nothing also matches an empty string. So both
             ' a Nothing and an empty FilePath count as a document with no file.
             If FilePath <> Nothing Then
-                ' lbl_kk holds a single double-quote character, so the short path appears in
+                ' lblQuote holds a single double-quote character, so the short path appears in
                 ' quotes. For example: Do you want to save "a.txt" before closing?
-                msReturn = MsgBox("Do you want to save " + Me.lbl_kk.Text + " " + GetShortPath(FilePath) + Me.lbl_kk.Text + " before closing?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation)
+                msReturn = MsgBox("Do you want to save " + Me.lblQuote.Text + " " + GetShortPath(FilePath) + Me.lblQuote.Text + " before closing?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation)
             Else
                 msReturn = MsgBox("Do you want to save before closing?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation)
             End If

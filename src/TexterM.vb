@@ -237,7 +237,7 @@ Module TexterM
             ' Three cases: a changed file that has a path, changed text never saved, and anything
             ' else, which is cleared without asking.
             If FilePath <> Nothing And TextChanged = True Then
-                MsgBxResult = MsgBox("Do you want to save " & main.lbl_kk.Text & " " & avf.GetShortPath(FilePath) & main.lbl_kk.Text & " before closing?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.AbortRetryIgnore)
+                MsgBxResult = MsgBox("Do you want to save " & main.lblQuote.Text & " " & avf.GetShortPath(FilePath) & main.lblQuote.Text & " before closing?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.AbortRetryIgnore)
                 Select Case MsgBxResult
                     Case Windows.Forms.DialogResult.Yes
                         SaveText(FilePath)
@@ -492,39 +492,39 @@ Module TexterM
     ''' <summary>
     ''' Registers this program as the Open command and icon for the txt, rtf, ini, inf, log and cfg
     ''' file classes under HKEY_CLASSES_ROOT, which needs administrator rights. The shell replaces
-    ''' %1 with the file path; main.lbl_kk.Text is placed around the executable path and around %1.
+    ''' %1 with the file path; main.lblQuote.Text is placed around the executable path and around %1.
     ''' </summary>
     Public Sub SetAsDefaultPad()
         Try
             ' The executable name comes from ProductName here, while Run and NewWindow use
             ' AssemblyName.
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Txtfile\Shell\Open\Command", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lbl_kk.Text & " " & main.lbl_kk.Text & "%1" & main.lbl_kk.Text)
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Txtfile\DefaultIcon", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\Icons\txtIcon.ico" & main.lbl_kk.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Txtfile\Shell\Open\Command", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lblQuote.Text & " " & main.lblQuote.Text & "%1" & main.lblQuote.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Txtfile\DefaultIcon", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\Icons\txtIcon.ico" & main.lblQuote.Text)
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Txtfile", "", "Texter Text Document")
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Txtfile\Shell\Open", "", "Open with Texter")
 
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Rtffile\Shell\Open\Command", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lbl_kk.Text & " " & main.lbl_kk.Text & "%1" & main.lbl_kk.Text)
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Rtffile\DefaultIcon", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\Icons\rtfIcon.ico" & main.lbl_kk.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Rtffile\Shell\Open\Command", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lblQuote.Text & " " & main.lblQuote.Text & "%1" & main.lblQuote.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Rtffile\DefaultIcon", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\Icons\rtfIcon.ico" & main.lblQuote.Text)
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Rtffile", "", "Texter Rich Text Document")
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Rtffile\Shell\Open", "", "Open with Texter")
 
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inifile\Shell\Open\Command", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lbl_kk.Text & " " & main.lbl_kk.Text & "%1" & main.lbl_kk.Text)
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inifile\DefaultIcon", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\Icons\iniIcon.ico" & main.lbl_kk.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inifile\Shell\Open\Command", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lblQuote.Text & " " & main.lblQuote.Text & "%1" & main.lblQuote.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inifile\DefaultIcon", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\Icons\iniIcon.ico" & main.lblQuote.Text)
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inifile", "", "Texter Ini Document")
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inifile\Shell\Open", "", "Open with Texter")
 
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inffile\Shell\Open\Command", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lbl_kk.Text & " " & main.lbl_kk.Text & "%1" & main.lbl_kk.Text)
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inffile\DefaultIcon", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\Icons\infIcon.ico" & main.lbl_kk.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inffile\Shell\Open\Command", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lblQuote.Text & " " & main.lblQuote.Text & "%1" & main.lblQuote.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inffile\DefaultIcon", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\Icons\infIcon.ico" & main.lblQuote.Text)
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inffile", "", "Texter Inf Document")
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Inffile\Shell\Open", "", "Open with Texter")
 
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Logfile\Shell\Open\Command", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lbl_kk.Text & " " & main.lbl_kk.Text & "%1" & main.lbl_kk.Text)
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Logfile\DefaultIcon", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\Icons\logIcon.ico" & main.lbl_kk.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Logfile\Shell\Open\Command", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lblQuote.Text & " " & main.lblQuote.Text & "%1" & main.lblQuote.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Logfile\DefaultIcon", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\Icons\logIcon.ico" & main.lblQuote.Text)
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Logfile", "", "Texter Log Document")
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Logfile\Shell\Open", "", "Open with Texter")
 
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Cfgfile\Shell\Open\Command", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lbl_kk.Text & " " & main.lbl_kk.Text & "%1" & main.lbl_kk.Text)
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Cfgfile\DefaultIcon", "", main.lbl_kk.Text & My.Application.Info.DirectoryPath & "\Icons\cfgIcon.ico" & main.lbl_kk.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Cfgfile\Shell\Open\Command", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\" & My.Application.Info.ProductName & ".exe" & main.lblQuote.Text & " " & main.lblQuote.Text & "%1" & main.lblQuote.Text)
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Cfgfile\DefaultIcon", "", main.lblQuote.Text & My.Application.Info.DirectoryPath & "\Icons\cfgIcon.ico" & main.lblQuote.Text)
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Cfgfile", "", "Texter Cfg Document")
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Cfgfile\Shell\Open", "", "Open with Texter")
 

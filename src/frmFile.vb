@@ -267,7 +267,7 @@ Public Class frmFile
         If TexterM.TextChanged Then
             Dim MsgRes As DialogResult
             If FilePath <> Nothing Then
-                MsgRes = MsgBox("Do you want to save " & main.lbl_kk.Text & " " & avf.GetShortPath(FilePath) & main.lbl_kk.Text & " before closing?", vbQuestion + vbOKCancel + vbCritical + vbAbortRetryIgnore)
+                MsgRes = MsgBox("Do you want to save " & main.lblQuote.Text & " " & avf.GetShortPath(FilePath) & main.lblQuote.Text & " before closing?", vbQuestion + vbOKCancel + vbCritical + vbAbortRetryIgnore)
             Else
                 MsgRes = MsgBox("Do you want to save before closing?", vbQuestion + vbOKCancel + vbCritical + vbAbortRetryIgnore)
             End If

@@ -38,7 +38,7 @@ Partial Class vText
         Me.btnSelectSize = New System.Windows.Forms.Button()
         Me.pctRulerUp = New System.Windows.Forms.PictureBox()
         Me.pctRulerBack = New System.Windows.Forms.PictureBox()
-        Me.pctIntend = New System.Windows.Forms.PictureBox()
+        Me.pctIndent = New System.Windows.Forms.PictureBox()
         Me.tmrKeyboardCheck = New System.Windows.Forms.Timer(Me.components)
         Me.pnlLineLeft = New System.Windows.Forms.Panel()
         Me.pctLineLeft2 = New System.Windows.Forms.PictureBox()
@@ -57,7 +57,7 @@ Partial Class vText
         CType(Me.pctLineLine, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pctRulerUp, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pctRulerBack, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.pctIntend, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pctIndent, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnlLineLeft.SuspendLayout()
         CType(Me.pctLineLeft2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pctLeftLine, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -211,7 +211,7 @@ Partial Class vText
         Me.pnlRuler.Controls.Add(Me.btnSelectSize)
         Me.pnlRuler.Controls.Add(Me.pctRulerUp)
         Me.pnlRuler.Controls.Add(Me.pctRulerBack)
-        Me.pnlRuler.Controls.Add(Me.pctIntend)
+        Me.pnlRuler.Controls.Add(Me.pctIndent)
         Me.pnlRuler.Dock = System.Windows.Forms.DockStyle.Top
         Me.pnlRuler.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.pnlRuler.Location = New System.Drawing.Point(0, 0)
@@ -266,16 +266,16 @@ Partial Class vText
         Me.pctRulerBack.TabIndex = 1
         Me.pctRulerBack.TabStop = False
         '
-        'pctIntend
+        'pctIndent
         '
-        Me.pctIntend.BackColor = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(252, Byte), Integer))
-        Me.pctIntend.Image = Global.Texter.My.Resources.Resources.RulerIntend
-        Me.pctIntend.Location = New System.Drawing.Point(0, 0)
-        Me.pctIntend.Name = "pctIntend"
-        Me.pctIntend.Size = New System.Drawing.Size(9, 15)
-        Me.pctIntend.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.pctIntend.TabIndex = 0
-        Me.pctIntend.TabStop = False
+        Me.pctIndent.BackColor = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(252, Byte), Integer))
+        Me.pctIndent.Image = Global.Texter.My.Resources.Resources.RulerIntend
+        Me.pctIndent.Location = New System.Drawing.Point(0, 0)
+        Me.pctIndent.Name = "pctIndent"
+        Me.pctIndent.Size = New System.Drawing.Size(9, 15)
+        Me.pctIndent.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.pctIndent.TabIndex = 0
+        Me.pctIndent.TabStop = False
         '
         'tmrKeyboardCheck
         '
@@ -379,7 +379,7 @@ Partial Class vText
         CType(Me.pctLineLine, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pctRulerUp, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pctRulerBack, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.pctIntend, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pctIndent, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pnlLineLeft.ResumeLayout(False)
         CType(Me.pctLineLeft2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pctLeftLine, System.ComponentModel.ISupportInitialize).EndInit()
@@ -394,7 +394,7 @@ Partial Class vText
     Friend WithEvents lblCharInfo As System.Windows.Forms.Label
     Friend WithEvents pctLine As System.Windows.Forms.PictureBox
     Public WithEvents Box As Texter.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
-    Friend WithEvents pctIntend As System.Windows.Forms.PictureBox
+    Friend WithEvents pctIndent As System.Windows.Forms.PictureBox
     Public WithEvents pnlRuler As System.Windows.Forms.Panel
     Friend WithEvents tmrKeyboardCheck As System.Windows.Forms.Timer
     Friend WithEvents lblKeyboard As System.Windows.Forms.Label

@@ -5,7 +5,7 @@ Public Class vText
     Public WidthSizePX As Integer = 21
     Public ShowWidthLine As Boolean = False
 
-    Private Intend As Integer
+    Private Indent As Integer
 
     ' EVENTS
     Private Sub Box_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles Box.LinkClicked
@@ -37,10 +37,10 @@ Public Class vText
     Private Sub Box_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Box.SelectionChanged
         On Error Resume Next
 
-        If Intend <> Box.SelectionIndent Then
+        If Indent <> Box.SelectionIndent Then
             ' The ruler x of the indent is the indent plus 1 plus the left panel width; with a 16
             ' px panel, an indent of 20 gives 37.
-            Intend = Box.SelectionIndent + 1 + pnlLineLeft.Width
+            Indent = Box.SelectionIndent + 1 + pnlLineLeft.Width
             DrawRuler(38)
         End If
 
@@ -113,15 +113,15 @@ Public Class vText
         pn.Dispose()
         gr.Dispose()
 
-        ' The marker image is 9 px wide, so subtracting 4 centres it on Intend.
-        pctIntend.Left = Intend - 4
+        ' The marker image is 9 px wide, so subtracting 4 centres it on Indent.
+        pctIndent.Left = Indent - 4
     End Sub
     Private Sub pnlRuler_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlRuler.MouseClick
         On Error Resume Next
 
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Box.SelectionIndent = e.X - 1 - pnlLineLeft.Width
-            Intend = e.X
+            Indent = e.X
             DrawRuler(38)
         End If
     End Sub

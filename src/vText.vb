@@ -41,7 +41,7 @@ Public Class vText
             ' The ruler x of the indent is the indent plus 1 plus the left panel width; with a 16
             ' px panel, an indent of 20 gives 37.
             Indent = Box.SelectionIndent + 1 + pnlLineLeft.Width
-            DrawRuler(38)
+            DrawRuler(Santimeter)
         End If
 
         ' Line is 1-based; Ch is the 1-based offset in the whole text, not the column within the
@@ -122,14 +122,14 @@ Public Class vText
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Box.SelectionIndent = e.X - 1 - pnlLineLeft.Width
             Indent = e.X
-            DrawRuler(38)
+            DrawRuler(Santimeter)
         End If
     End Sub
     Private Sub pnlRuler_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlRuler.Paint
-        DrawRuler(38)
+        DrawRuler(Santimeter)
     End Sub
     Private Sub vText_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        DrawRuler(38)
+        DrawRuler(Santimeter)
 
         Box.ContextMenuStrip = main.textContext
 

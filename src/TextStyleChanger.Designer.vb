@@ -22,27 +22,27 @@ Partial Class TextStyleChanger
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.pctOverline = New System.Windows.Forms.PictureBox()
+        Me.pctStrikeout = New System.Windows.Forms.PictureBox()
         Me.pctUnderline = New System.Windows.Forms.PictureBox()
         Me.pctItalic = New System.Windows.Forms.PictureBox()
         Me.pctBold = New System.Windows.Forms.PictureBox()
-        CType(Me.pctOverline, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pctStrikeout, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pctUnderline, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pctItalic, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pctBold, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'pctOverline
+        'pctStrikeout
         '
-        Me.pctOverline.BackColor = System.Drawing.Color.Transparent
-        Me.pctOverline.Dock = System.Windows.Forms.DockStyle.Left
-        Me.pctOverline.Image = Global.Texter.My.Resources.Resources.toolboxRight
-        Me.pctOverline.Location = New System.Drawing.Point(78, 0)
-        Me.pctOverline.Name = "pctOverline"
-        Me.pctOverline.Size = New System.Drawing.Size(26, 24)
-        Me.pctOverline.SizeMode = System.Windows.Forms.PictureBoxSizeMode.CenterImage
-        Me.pctOverline.TabIndex = 10
-        Me.pctOverline.TabStop = False
+        Me.pctStrikeout.BackColor = System.Drawing.Color.Transparent
+        Me.pctStrikeout.Dock = System.Windows.Forms.DockStyle.Left
+        Me.pctStrikeout.Image = Global.Texter.My.Resources.Resources.toolboxRight
+        Me.pctStrikeout.Location = New System.Drawing.Point(78, 0)
+        Me.pctStrikeout.Name = "pctStrikeout"
+        Me.pctStrikeout.Size = New System.Drawing.Size(26, 24)
+        Me.pctStrikeout.SizeMode = System.Windows.Forms.PictureBoxSizeMode.CenterImage
+        Me.pctStrikeout.TabIndex = 10
+        Me.pctStrikeout.TabStop = False
         '
         'pctUnderline
         '
@@ -86,20 +86,20 @@ Partial Class TextStyleChanger
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoSize = True
         Me.BackColor = System.Drawing.Color.Transparent
-        Me.Controls.Add(Me.pctOverline)
+        Me.Controls.Add(Me.pctStrikeout)
         Me.Controls.Add(Me.pctUnderline)
         Me.Controls.Add(Me.pctItalic)
         Me.Controls.Add(Me.pctBold)
         Me.Name = "TextStyleChanger"
         Me.Size = New System.Drawing.Size(104, 24)
-        CType(Me.pctOverline, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pctStrikeout, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pctUnderline, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pctItalic, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pctBold, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents pctOverline As System.Windows.Forms.PictureBox
+    Friend WithEvents pctStrikeout As System.Windows.Forms.PictureBox
     Friend WithEvents pctUnderline As System.Windows.Forms.PictureBox
     Friend WithEvents pctItalic As System.Windows.Forms.PictureBox
     Friend WithEvents pctBold As System.Windows.Forms.PictureBox

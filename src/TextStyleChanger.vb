@@ -78,11 +78,11 @@ Public Class TextStyleChanger
         If main.VTxt.Box.SelectionFont.Strikeout = True Then
             newFontStyle = curfont.Style - FontStyle.Strikeout
             Strikeout = False
-            pctOverline.Image = My.Resources.toolboxRight
+            pctStrikeout.Image = My.Resources.toolboxRight
         Else
             newFontStyle = curfont.Style + FontStyle.Strikeout
             Strikeout = True
-            pctOverline.Image = My.Resources.toolboxRightOver
+            pctStrikeout.Image = My.Resources.toolboxRightOver
         End If
         main.VTxt.Box.SelectionFont = New Font(curfont.FontFamily, curfont.Size, newFontStyle)
     End Sub
@@ -136,18 +136,18 @@ Public Class TextStyleChanger
         pctUnderline.Image = My.Resources.toolboxCenterOver
     End Sub
 
-    Private Sub pctOverline_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctOverline.Click
+    Private Sub pctStrikeout_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctStrikeout.Click
         DoStrikeout()
     End Sub
-    Private Sub pctOverline_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctOverline.MouseLeave
+    Private Sub pctStrikeout_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctStrikeout.MouseLeave
         If Strikeout = False Then
-            pctOverline.Image = My.Resources.toolboxRight
+            pctStrikeout.Image = My.Resources.toolboxRight
         Else
-            pctOverline.Image = My.Resources.toolboxRightOver
+            pctStrikeout.Image = My.Resources.toolboxRightOver
         End If
     End Sub
-    Private Sub pctOverline_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pctOverline.MouseMove
-        pctOverline.Image = My.Resources.toolboxRightOver
+    Private Sub pctStrikeout_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pctStrikeout.MouseMove
+        pctStrikeout.Image = My.Resources.toolboxRightOver
     End Sub
 
     ''' <summary>
@@ -168,7 +168,7 @@ Public Class TextStyleChanger
             DrawCustomText("U", e.Graphics, New Point(6, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
         End Using
     End Sub
-    Private Sub pctOverline_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pctOverline.Paint
+    Private Sub pctStrikeout_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pctStrikeout.Paint
         Using TextFont As New Font("Segoe UI", 8, FontStyle.Strikeout)
             DrawCustomText("S", e.Graphics, New Point(7, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
         End Using
@@ -231,9 +231,9 @@ Public Class TextStyleChanger
             pctUnderline.Image = My.Resources.toolboxCenterOver
         End If
         If Strikeout = False Then
-            pctOverline.Image = My.Resources.toolboxRight
+            pctStrikeout.Image = My.Resources.toolboxRight
         Else
-            pctOverline.Image = My.Resources.toolboxRightOver
+            pctStrikeout.Image = My.Resources.toolboxRightOver
         End If
     End Sub
 End Class

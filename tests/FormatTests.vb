@@ -57,7 +57,7 @@ Public Class FormatTests
                    UI.Raise(Styles.pctBold, "OnClick", EventArgs.Empty)
                    UI.Raise(Styles.pctItalic, "OnClick", EventArgs.Empty)
                    ConvertKeyStringToFunction("Ctrl + Shift + U")
-                   UI.Raise(Styles.pctOverline, "OnClick", EventArgs.Empty)
+                   UI.Raise(Styles.pctStrikeout, "OnClick", EventArgs.Empty)
                    Assert.Equal(FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline Or FontStyle.Strikeout, Edited.SelectionFont.Style)
                    UI.Raise(Styles.pctItalic, "OnClick", EventArgs.Empty)
                    Assert.Equal(FontStyle.Bold Or FontStyle.Underline Or FontStyle.Strikeout, Edited.SelectionFont.Style)

@@ -12,7 +12,7 @@ Public Class TextAlignChanger
     ''' Mouse move always highlights; on leave the highlight stays only if this is the current
     ''' alignment.
     ''' </summary>
-    Private Sub pctBold_MouseLeave(sender As System.Object, e As System.EventArgs) Handles pctLeft.MouseLeave
+    Private Sub pctLeft_MouseLeave(sender As System.Object, e As System.EventArgs) Handles pctLeft.MouseLeave
         If AllignLeft = False Then
             pctLeft.Image = My.Resources.toolboxLeft
         Else
@@ -20,11 +20,11 @@ Public Class TextAlignChanger
         End If
     End Sub
 
-    Private Sub pctBold_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles pctLeft.MouseMove
+    Private Sub pctLeft_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles pctLeft.MouseMove
         pctLeft.Image = My.Resources.toolboxLeftOver
     End Sub
 
-    Private Sub pctItalic_MouseLeave(sender As System.Object, e As System.EventArgs) Handles pctCenter.MouseLeave
+    Private Sub pctCenter_MouseLeave(sender As System.Object, e As System.EventArgs) Handles pctCenter.MouseLeave
         If AllignCenter = False Then
             pctCenter.Image = My.Resources.toolboxCenter
         Else
@@ -32,11 +32,11 @@ Public Class TextAlignChanger
         End If
     End Sub
 
-    Private Sub pctItalic_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles pctCenter.MouseMove
+    Private Sub pctCenter_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles pctCenter.MouseMove
         pctCenter.Image = My.Resources.toolboxCenterOver
     End Sub
 
-    Private Sub pctOverline_MouseLeave(sender As System.Object, e As System.EventArgs) Handles pctRight.MouseLeave
+    Private Sub pctRight_MouseLeave(sender As System.Object, e As System.EventArgs) Handles pctRight.MouseLeave
         If AllignRight = False Then
             pctRight.Image = My.Resources.toolboxRight
         Else
@@ -44,28 +44,28 @@ Public Class TextAlignChanger
         End If
     End Sub
 
-    Private Sub pctOverline_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles pctRight.MouseMove
+    Private Sub pctRight_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles pctRight.MouseMove
         pctRight.Image = My.Resources.toolboxRightOver
     End Sub
 
     ''' <summary>
     ''' Draws the letter over the button image; the x offsets differ per letter (8, 6, 7).
     ''' </summary>
-    Private Sub pctBold_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctLeft.Paint
+    Private Sub pctLeft_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctLeft.Paint
         Dim txt As String = "L"
         Using TextFont As New Font("Segoe UI", 8, FontStyle.Bold)
             Draw.DrawCustomText(txt, e.Graphics, New Point(8, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
         End Using
     End Sub
 
-    Private Sub pctItalic_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctCenter.Paint
+    Private Sub pctCenter_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctCenter.Paint
         Dim txt As String = "C"
         Using TextFont As New Font("Segoe UI", 8, FontStyle.Bold)
             Draw.DrawCustomText(txt, e.Graphics, New Point(6, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
         End Using
     End Sub
 
-    Private Sub pctOverline_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctRight.Paint
+    Private Sub pctRight_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctRight.Paint
         Dim txt As String = "R"
         Using TextFont As New Font("Segoe UI", 8, FontStyle.Bold)
             Draw.DrawCustomText(txt, e.Graphics, New Point(7, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)

@@ -41,7 +41,7 @@ Class frmEncryption
         End Try
 
     End Sub
-    Private Sub rbtEncrypt_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rbtnEncrypt.CheckedChanged
+    Private Sub rbtnEncrypt_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rbtnEncrypt.CheckedChanged
         ' CheckedChanged also fires on the button being unchecked, so only the newly checked one
         ' sets the panels.
         If Me.rbtnEncrypt.Checked = True Then

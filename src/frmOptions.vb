@@ -65,7 +65,7 @@ Public Class frmOptions
         DrawSubText("Other", e.Graphics, New Point(10, 3), "Segoe UI", 8)
     End Sub
 
-    Private Sub lnk_defprog_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkDefPad.LinkClicked
+    Private Sub lnkDefPad_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkDefPad.LinkClicked
         SetAsDefaultPad()
     End Sub
 

@@ -15,7 +15,7 @@ Partial Public Class main
         Public Left As Integer
         Public Right As Integer
         Public Top As Integer
-        Public Buttom As Integer
+        Public Bottom As Integer
     End Structure
     <System.Runtime.InteropServices.DllImport("dwmapi.dll")> _
     Private Shared Function DwmIsCompositionEnabled(ByRef Enabled As Boolean) As Integer
@@ -59,7 +59,7 @@ Partial Public Class main
             ' the designer), so the toolbox and text area keep their normal background. Left,
             ' right and bottom stay 0, so those edges get no glass.
             m.Top = Me.MainMenu.Height
-            m.Buttom = 0
+            m.Bottom = 0
             value = DwmExtendFrameIntoClientArea(Me.Handle, m)
             Me.MainMenu.BackgroundImage = My.Resources.MainFormMenu7
             MeAero = True

@@ -6,7 +6,7 @@ Public Class frmAbout
         Public Left As Integer
         Public Right As Integer
         Public Top As Integer
-        Public Buttom As Integer
+        Public Bottom As Integer
     End Structure
 
     Public MeAero As Boolean
@@ -109,7 +109,7 @@ Public Class frmAbout
             m.Right = 0
             ' Only the header picture's height becomes glass; the other margins stay zero.
             m.Top = pctUp.Height
-            m.Buttom = 0
+            m.Bottom = 0
             pctLine1.Visible = True
             rc = DwmExtendFrameIntoClientArea(Handle, m)
             MeAero = True

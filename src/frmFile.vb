@@ -18,7 +18,7 @@ Public Class frmFile
         Public Left As Integer
         Public Right As Integer
         Public Top As Integer
-        Public Buttom As Integer
+        Public Bottom As Integer
     End Structure
     <System.Runtime.InteropServices.DllImport("dwmapi.dll")> _
     Public Shared Function DwmExtendFrameIntoClientArea(ByVal hWnd As IntPtr, ByRef pMarinset As Side) As Integer
@@ -457,7 +457,7 @@ Public Class frmFile
             margins.Right = 0
             ' The glass covers only the top strip, as high as FileUp.
             margins.Top = FileUp.Height
-            margins.Buttom = 0
+            margins.Bottom = 0
             ' Extend the Glass effect
             result = DwmExtendFrameIntoClientArea(Me.Handle, margins)
             FileUp.BackgroundImage = Nothing

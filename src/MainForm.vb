@@ -51,7 +51,6 @@ Partial Public Class main
             ' In the area covered by the extended frame, DWM shows black pixels as glass. The
             ' form's black background is what makes the strip under the menu look like glass.
             Me.BackColor = Drawing.Color.Black
-            Dim value As Integer
             Dim m As New Side
             m.Left = 0
             m.Right = 0
@@ -60,7 +59,7 @@ Partial Public Class main
             ' right and bottom stay 0, so those edges get no glass.
             m.Top = Me.MainMenu.Height
             m.Bottom = 0
-            value = DwmExtendFrameIntoClientArea(Me.Handle, m)
+            DwmExtendFrameIntoClientArea(Me.Handle, m)
             Me.MainMenu.BackgroundImage = My.Resources.MainFormMenu7
             MeAero = True
         Else

@@ -27,12 +27,12 @@ Module ScreenGrab
         Dim hBitmap As IntPtr = CreateCompatibleBitmap(hCaptureDC, Screen.PrimaryScreen.Bounds.Width,
                                                        Screen.PrimaryScreen.Bounds.Height)
         Dim hPrevBitmap As IntPtr = SelectObject(hMemoryDC, hBitmap)
-        Dim lResult As Integer = BitBlt(hMemoryDC, 0, 0, Screen.PrimaryScreen.Bounds.Width,
+        BitBlt(hMemoryDC, 0, 0, Screen.PrimaryScreen.Bounds.Width,
             Screen.PrimaryScreen.Bounds.Height, hCaptureDC, 0, 0, SRCCOPY)
 
         hBitmap = SelectObject(hMemoryDC, hPrevBitmap)
-        lResult = DeleteDC(hCaptureDC)
-        lResult = DeleteDC(hMemoryDC)
+        DeleteDC(hCaptureDC)
+        DeleteDC(hMemoryDC)
         GetScreen = Image.FromHbitmap(hBitmap)
         DeleteObject(hBitmap)
     End Function

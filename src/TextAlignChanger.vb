@@ -52,23 +52,20 @@ Public Class TextAlignChanger
     ''' Draws the letter over the button image; the x offsets differ per letter (8, 6, 7).
     ''' </summary>
     Private Sub pctLeft_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctLeft.Paint
-        Dim txt As String = "L"
         Using TextFont As New Font("Segoe UI", 8, FontStyle.Bold)
-            Draw.DrawCustomText(txt, e.Graphics, New Point(8, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
+            Draw.DrawCustomText("L", e.Graphics, New Point(8, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
         End Using
     End Sub
 
     Private Sub pctCenter_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctCenter.Paint
-        Dim txt As String = "C"
         Using TextFont As New Font("Segoe UI", 8, FontStyle.Bold)
-            Draw.DrawCustomText(txt, e.Graphics, New Point(6, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
+            Draw.DrawCustomText("C", e.Graphics, New Point(6, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
         End Using
     End Sub
 
     Private Sub pctRight_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pctRight.Paint
-        Dim txt As String = "R"
         Using TextFont As New Font("Segoe UI", 8, FontStyle.Bold)
-            Draw.DrawCustomText(txt, e.Graphics, New Point(7, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
+            Draw.DrawCustomText("R", e.Graphics, New Point(7, 5), TextFont, Brushes.DimGray, Brushes.AliceBlue)
         End Using
     End Sub
 

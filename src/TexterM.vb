@@ -675,7 +675,7 @@ Module TexterM
         On Error Resume Next
         main.cmbFont.Text = main.VTxt.Box.SelectionFont.FontFamily.Name
         ' CInt rounds half to even, so a size of 10.5 shows as 10 and 11.5 as 12.
-        main.cmbFontSize.Text = CInt((main.VTxt.Box.SelectionFont.Size).ToString)
+        main.cmbFontSize.Text = CInt(main.VTxt.Box.SelectionFont.Size)
     End Sub
 
     ''' <summary>

@@ -71,10 +71,6 @@ Module crypt
         Dim objMemoryStream As System.IO.MemoryStream
         Dim objCryptoStream As System.Security.Cryptography.CryptoStream
         Dim objRijndaelManaged As System.Security.Cryptography.RijndaelManaged
-        Dim strReturnString As String = String.Empty
-        Dim bytTemp2() As Char = Nothing
-        Dim intCtr As Integer = 0
-        Dim j As Integer = 0
 
         'make a new instance of the RijndaelManaged Class
         objRijndaelManaged = New System.Security.Cryptography.RijndaelManaged

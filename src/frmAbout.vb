@@ -102,7 +102,6 @@ Public Class frmAbout
         If AeroEnabled() Then
             ' Black client pixels inside the extended frame are drawn as glass.
             BackColor = Color.Black
-            Dim rc As Integer
 
             Dim m As New Side
             m.Left = 0
@@ -111,7 +110,7 @@ Public Class frmAbout
             m.Top = pctUp.Height
             m.Bottom = 0
             pctLine1.Visible = True
-            rc = DwmExtendFrameIntoClientArea(Handle, m)
+            DwmExtendFrameIntoClientArea(Handle, m)
             MeAero = True
         Else
             pnlDown.BackColor = Color.WhiteSmoke

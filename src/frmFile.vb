@@ -56,7 +56,7 @@ Public Class frmFile
             ' Example: with 10 lines and RecentCount 4, indices 6 to 9 are listed. A value of -1
             ' lists every line, and any other value lists none.
             If RecentCount > 0 Then
-                If RecentCount < AllLines.Count = True Then
+                If RecentCount < AllLines.Count Then
                     For I As Integer = (AllLines.Count - RecentCount) To AllLines.Count - 1
                         lstRecent.Items.Add(AllLines.Item(I))
                     Next
@@ -317,7 +317,7 @@ Public Class frmFile
     Private Sub btnSavePdf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePdf.Click
         Dim NewSaveFileDialog As New SaveFileDialog
         NewSaveFileDialog.Filter = "PDF (*.pdf)|*.pdf"
-        If NewSaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK = True Then
+        If NewSaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The PDF pages come from the same PrintDocumentV handlers as paper printing, so page
             ' splitting matches.
             PdfSave.Document = PrintDocumentV
@@ -436,15 +436,15 @@ Public Class frmFile
     Public MeAero As Boolean
     Private Function AeroEnabled() As Boolean
         On Error Resume Next
-        Dim p As Boolean
+        Dim Enabled As Boolean
         ' Desktop composition and dwmapi.dll exist only from Windows Vista (major version 6) on.
         ' Earlier systems always report the effect as off.
         If System.Environment.OSVersion.Version.Major > 5 Then
-            DwmIsCompositionEnabled(p)
+            DwmIsCompositionEnabled(Enabled)
         Else
-            p = False
+            Enabled = False
         End If
-        Return p
+        Return Enabled
     End Function
     Private Sub SwitchAero()
         If AeroEnabled() = True Then
@@ -452,14 +452,13 @@ Public Class frmFile
             ' color switches to black only when the effect is on.
             Me.BackColor = Color.Black
             Dim margins As New Side
-            Dim result As Integer
             margins.Left = 0
             margins.Right = 0
             ' The glass covers only the top strip, as high as FileUp.
             margins.Top = FileUp.Height
             margins.Bottom = 0
             ' Extend the Glass effect
-            result = DwmExtendFrameIntoClientArea(Me.Handle, margins)
+            DwmExtendFrameIntoClientArea(Me.Handle, margins)
             FileUp.BackgroundImage = Nothing
             MeAero = True
         Else

@@ -26,7 +26,7 @@ Public Class frmIndexLines
         Dim indexstr As String = ""
         ' Lenght is the number of lines: start 5, Lenght 3 gives 5, 6, 7.
         For I As Integer = txtStart.Text To (CInt(txtStart.Text) + CInt(txtLenght.Text) - 1)
-            indexstr = indexstr & CStr(I) & txtCustomChar.Text & vbNewLine
+            indexstr = indexstr & I & txtCustomChar.Text & vbNewLine
         Next
         ' This replaces any selected text, and every line ends with a newline, the last included.
         main.VTxt.Box.SelectedText = indexstr

@@ -128,7 +128,7 @@ Public Class frmOptions
         DefaultAutosaveDirectory = cmbDefAutosaveDir.SelectedIndex
         CustomAutosaveDirectory = txtCustomAutosaveDir.Text
         ' Only the family changes. The size is kept, and the style is regular.
-        main.VTxt.Box.Font = New Font(cmbDefaultFont.Text.ToString(), main.VTxt.Box.Font.Size)
+        main.VTxt.Box.Font = New Font(cmbDefaultFont.Text, main.VTxt.Box.Font.Size)
         ' Toolbox visibility is applied to the main window at once rather than kept only as a
         ' setting.
         main.ToolboxMain.Visible = cboxToolbox.Checked

@@ -6,9 +6,7 @@ Public Class frmProperties
     Public File As String = FilePath
 
     Private Sub pctUp_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pctUp.Paint
-        Dim text As String
-        text = My.Computer.FileSystem.GetName(File)
-        DrawText(text, e.Graphics, New Point(10, 3), "Segoe UI", 20)
+        DrawText(My.Computer.FileSystem.GetName(File), e.Graphics, New Point(10, 3), "Segoe UI", 20)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -30,12 +28,11 @@ Public Class frmProperties
             ' truncates, so 1536 bytes shows "1 kb". Above 1048576 the MB value is rounded to two
             ' places, so 1572864 shows "1.5 mb".
             If bytes <= 1024 Then
-                lblSizeValue.Text = CStr(bytes) & " bytes"
+                lblSizeValue.Text = bytes & " bytes"
             ElseIf bytes > 1024 And bytes <= 1048576 Then
                 lblSizeValue.Text = (bytes \ 1024) & " kb"
             ElseIf bytes > 1048576 Then
-                Dim newStr As Double = Math.Round(bytes / 1024 / 1024, 2)
-                lblSizeValue.Text = newStr & " mb"
+                lblSizeValue.Text = Math.Round(bytes / 1024 / 1024, 2) & " mb"
             End If
             lblCreateTimeValue.Text = My.Computer.FileSystem.GetFileInfo(File).CreationTime
             lblChangeTimeValue.Text = My.Computer.FileSystem.GetFileInfo(File).LastWriteTime

@@ -13,12 +13,10 @@ Public Class frmReader
     Private Sub lnkFont_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkFont.LinkClicked
         On Error Resume Next
         Dim FontD As New FontDialog
-        Dim R As MsgBoxResult
 
         FontD.Font = ReaderRTF.SelectionFont
-        R = FontD.ShowDialog()
 
-        If R = DialogResult.Cancel Then
+        If FontD.ShowDialog() = DialogResult.Cancel Then
             Exit Sub
         End If
 
@@ -71,12 +69,9 @@ Public Class frmReader
         On Error Resume Next
 
         Dim ColorD As New ColorDialog
-        Dim R As MsgBoxResult
-        
         ColorD.Color = ReaderRTF.BackColor
-        R = ColorD.ShowDialog
 
-        If R = DialogResult.Cancel Then
+        If ColorD.ShowDialog = DialogResult.Cancel Then
             Exit Sub
         End If
 
@@ -87,12 +82,9 @@ Public Class frmReader
         On Error Resume Next
 
         Dim ColorD As New ColorDialog
-        Dim R As MsgBoxResult
-
         ColorD.Color = ReaderRTF.ForeColor
-        R = ColorD.ShowDialog
 
-        If R = DialogResult.Cancel Then
+        If ColorD.ShowDialog = DialogResult.Cancel Then
             Exit Sub
         End If
 

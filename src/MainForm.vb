@@ -413,42 +413,42 @@ Partial Public Class main
     End Sub
     Private Sub GoToCharToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoToCharToolStripMenuItem.Click
         On Error Resume Next
-        Dim setLine As Integer = 0
+        Dim CharNumber As Integer = 0
         ' The number is 1-based and Select takes a 0-based index. Typing 1 puts the caret before
         ' the first character; typing the text length puts it before the last one. Input that is
-        ' not a number fails to convert, which leaves setLine at 0 and exits.
-        setLine = InputBox("Type the character number to go to. Maximum is " + VTxt.Box.Text.Length.ToString + ".")
-        If setLine > 0 And setLine <= VTxt.Box.Text.Length Then
-            VTxt.Box.Select(setLine - 1, 0)
+        ' not a number fails to convert, which leaves CharNumber at 0 and exits.
+        CharNumber = InputBox("Type the character number to go to. Maximum is " + VTxt.Box.Text.Length.ToString + ".")
+        If CharNumber > 0 And CharNumber <= VTxt.Box.Text.Length Then
+            VTxt.Box.Select(CharNumber - 1, 0)
         Else
             Exit Sub
         End If
     End Sub
     Private Sub SelectTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectTextToolStripMenuItem.Click
         On Error Resume Next
-        Dim setLine As Integer = 0
-        Dim AllChars As Integer = 0
-        setLine = InputBox("Type the first character number. Maximum is " + VTxt.Box.Text.Length.ToString + ".")
-        If setLine > 0 And setLine <= VTxt.Box.Text.Length Then
+        Dim CharNumber As Integer = 0
+        Dim CharCount As Integer = 0
+        CharNumber = InputBox("Type the first character number. Maximum is " + VTxt.Box.Text.Length.ToString + ".")
+        If CharNumber > 0 And CharNumber <= VTxt.Box.Text.Length Then
             ' The count is asked for only after the start position passes the range check.
-            AllChars = InputBox("Type the amount of characters to select.")
+            CharCount = InputBox("Type the amount of characters to select.")
         Else
             Exit Sub
         End If
         ' For example, a start of 3 and a count of 4 selects the third to sixth characters, from
         ' index 2. A count that fails to convert stays 0 and only places the caret.
-        VTxt.Box.Select(setLine - 1, AllChars)
+        VTxt.Box.Select(CharNumber - 1, CharCount)
     End Sub
     Private Sub TextFromFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextFromFileToolStripMenuItem.Click
         Try
             Dim dio As New OpenFileDialog
-            Dim allFiles As String
+            Dim FileText As String
             dio.Filter = "All Files |*.*"
             If dio.ShowDialog = Windows.Forms.DialogResult.OK Then
-                allFiles = My.Computer.FileSystem.ReadAllText(dio.FileName)
+                FileText = My.Computer.FileSystem.ReadAllText(dio.FileName)
                 ' The whole file is read as text and replaces the current selection, or is
                 ' inserted at the caret when nothing is selected.
-                VTxt.Box.SelectedText = allFiles
+                VTxt.Box.SelectedText = FileText
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -462,18 +462,18 @@ Partial Public Class main
         DocEx.ShowHideDocEx()
     End Sub
     Private Sub WebPageBrowserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebPageBrowserToolStripMenuItem.Click
-        Dim wbrowser As New Form
-        wbrowser.Icon = Me.Icon
-        wbrowser.Text = "Browser"
-        wbrowser.Size = New System.Drawing.Size(600, 400)
-        wbrowser.StartPosition = FormStartPosition.CenterParent
-        Dim mbo As New WebBrowser
+        Dim BrowserForm As New Form
+        BrowserForm.Icon = Me.Icon
+        BrowserForm.Text = "Browser"
+        BrowserForm.Size = New System.Drawing.Size(600, 400)
+        BrowserForm.StartPosition = FormStartPosition.CenterParent
+        Dim Browser As New WebBrowser
         ' The plain text of the document is given to the browser as HTML, so any markup in it is
         ' rendered rather than shown.
-        mbo.DocumentText = VTxt.Box.Text
-        mbo.Dock = DockStyle.Fill
-        wbrowser.Controls.Add(mbo)
-        wbrowser.Show()
+        Browser.DocumentText = VTxt.Box.Text
+        Browser.Dock = DockStyle.Fill
+        BrowserForm.Controls.Add(Browser)
+        BrowserForm.Show()
     End Sub
     Private Sub FindInFilesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindInFilesToolStripMenuItem.Click
         On Error Resume Next

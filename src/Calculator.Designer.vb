@@ -32,17 +32,17 @@ Partial Class Calculator
         Me.btn7 = New System.Windows.Forms.Button()
         Me.btn8 = New System.Windows.Forms.Button()
         Me.btn9 = New System.Windows.Forms.Button()
-        Me.Button9 = New System.Windows.Forms.Button()
-        Me.Button10 = New System.Windows.Forms.Button()
+        Me.btnPoint = New System.Windows.Forms.Button()
+        Me.btnSign = New System.Windows.Forms.Button()
         Me.btn0 = New System.Windows.Forms.Button()
         Me.btnPlus = New System.Windows.Forms.Button()
-        Me.btnSep = New System.Windows.Forms.Button()
+        Me.btnDivide = New System.Windows.Forms.Button()
         Me.btnMult = New System.Windows.Forms.Button()
         Me.btnMin = New System.Windows.Forms.Button()
         Me.btnEqual = New System.Windows.Forms.Button()
         Me.btnSqrt = New System.Windows.Forms.Button()
         Me.btnPercent = New System.Windows.Forms.Button()
-        Me.btn1SepX = New System.Windows.Forms.Button()
+        Me.btnReciprocal = New System.Windows.Forms.Button()
         Me.btnSetMemory = New System.Windows.Forms.Button()
         Me.btnGetMemory = New System.Windows.Forms.Button()
         Me.BtnClearMemory = New System.Windows.Forms.Button()
@@ -187,33 +187,33 @@ Partial Class Calculator
         Me.btn9.Text = "9"
         Me.btn9.UseVisualStyleBackColor = False
         '
-        'Button9
+        'btnPoint
         '
-        Me.Button9.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Button9.BackColor = System.Drawing.Color.Gainsboro
-        Me.Button9.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Gray
-        Me.Button9.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer))
-        Me.Button9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button9.Location = New System.Drawing.Point(129, 157)
-        Me.Button9.Name = "Button9"
-        Me.Button9.Size = New System.Drawing.Size(35, 26)
-        Me.Button9.TabIndex = 12
-        Me.Button9.Text = "."
-        Me.Button9.UseVisualStyleBackColor = False
+        Me.btnPoint.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.btnPoint.BackColor = System.Drawing.Color.Gainsboro
+        Me.btnPoint.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Gray
+        Me.btnPoint.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer))
+        Me.btnPoint.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnPoint.Location = New System.Drawing.Point(129, 157)
+        Me.btnPoint.Name = "btnPoint"
+        Me.btnPoint.Size = New System.Drawing.Size(35, 26)
+        Me.btnPoint.TabIndex = 12
+        Me.btnPoint.Text = "."
+        Me.btnPoint.UseVisualStyleBackColor = False
         '
-        'Button10
+        'btnSign
         '
-        Me.Button10.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Button10.BackColor = System.Drawing.Color.Gainsboro
-        Me.Button10.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Gray
-        Me.Button10.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer))
-        Me.Button10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button10.Location = New System.Drawing.Point(88, 157)
-        Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(35, 26)
-        Me.Button10.TabIndex = 11
-        Me.Button10.Text = "+/-"
-        Me.Button10.UseVisualStyleBackColor = False
+        Me.btnSign.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.btnSign.BackColor = System.Drawing.Color.Gainsboro
+        Me.btnSign.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Gray
+        Me.btnSign.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer))
+        Me.btnSign.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnSign.Location = New System.Drawing.Point(88, 157)
+        Me.btnSign.Name = "btnSign"
+        Me.btnSign.Size = New System.Drawing.Size(35, 26)
+        Me.btnSign.TabIndex = 11
+        Me.btnSign.Text = "+/-"
+        Me.btnSign.UseVisualStyleBackColor = False
         '
         'btn0
         '
@@ -245,21 +245,21 @@ Partial Class Calculator
         Me.btnPlus.Text = "+"
         Me.btnPlus.UseVisualStyleBackColor = False
         '
-        'btnSep
+        'btnDivide
         '
-        Me.btnSep.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.btnSep.BackColor = System.Drawing.Color.Lavender
-        Me.btnSep.FlatAppearance.MouseDownBackColor = System.Drawing.Color.SlateBlue
-        Me.btnSep.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(248, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(252, Byte), Integer))
-        Me.btnSep.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btnSep.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.btnSep.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.btnSep.Location = New System.Drawing.Point(170, 61)
-        Me.btnSep.Name = "btnSep"
-        Me.btnSep.Size = New System.Drawing.Size(35, 26)
-        Me.btnSep.TabIndex = 15
-        Me.btnSep.Text = "/"
-        Me.btnSep.UseVisualStyleBackColor = False
+        Me.btnDivide.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.btnDivide.BackColor = System.Drawing.Color.Lavender
+        Me.btnDivide.FlatAppearance.MouseDownBackColor = System.Drawing.Color.SlateBlue
+        Me.btnDivide.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(248, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(252, Byte), Integer))
+        Me.btnDivide.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnDivide.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.btnDivide.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.btnDivide.Location = New System.Drawing.Point(170, 61)
+        Me.btnDivide.Name = "btnDivide"
+        Me.btnDivide.Size = New System.Drawing.Size(35, 26)
+        Me.btnDivide.TabIndex = 15
+        Me.btnDivide.Text = "/"
+        Me.btnDivide.UseVisualStyleBackColor = False
         '
         'btnMult
         '
@@ -337,19 +337,19 @@ Partial Class Calculator
         Me.btnPercent.Text = "%"
         Me.btnPercent.UseVisualStyleBackColor = False
         '
-        'btn1SepX
+        'btnReciprocal
         '
-        Me.btn1SepX.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.btn1SepX.BackColor = System.Drawing.Color.Gainsboro
-        Me.btn1SepX.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Gray
-        Me.btn1SepX.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer))
-        Me.btn1SepX.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btn1SepX.Location = New System.Drawing.Point(211, 125)
-        Me.btn1SepX.Name = "btn1SepX"
-        Me.btn1SepX.Size = New System.Drawing.Size(35, 26)
-        Me.btn1SepX.TabIndex = 17
-        Me.btn1SepX.Text = "1/x"
-        Me.btn1SepX.UseVisualStyleBackColor = False
+        Me.btnReciprocal.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.btnReciprocal.BackColor = System.Drawing.Color.Gainsboro
+        Me.btnReciprocal.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Gray
+        Me.btnReciprocal.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer))
+        Me.btnReciprocal.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnReciprocal.Location = New System.Drawing.Point(211, 125)
+        Me.btnReciprocal.Name = "btnReciprocal"
+        Me.btnReciprocal.Size = New System.Drawing.Size(35, 26)
+        Me.btnReciprocal.TabIndex = 17
+        Me.btnReciprocal.Text = "1/x"
+        Me.btnReciprocal.UseVisualStyleBackColor = False
         '
         'btnSetMemory
         '
@@ -450,13 +450,13 @@ Partial Class Calculator
         Me.Controls.Add(Me.btnEqual)
         Me.Controls.Add(Me.btnSqrt)
         Me.Controls.Add(Me.btnPercent)
-        Me.Controls.Add(Me.btn1SepX)
+        Me.Controls.Add(Me.btnReciprocal)
         Me.Controls.Add(Me.btnPlus)
-        Me.Controls.Add(Me.btnSep)
+        Me.Controls.Add(Me.btnDivide)
         Me.Controls.Add(Me.btnMult)
         Me.Controls.Add(Me.btnMin)
-        Me.Controls.Add(Me.Button9)
-        Me.Controls.Add(Me.Button10)
+        Me.Controls.Add(Me.btnPoint)
+        Me.Controls.Add(Me.btnSign)
         Me.Controls.Add(Me.btn0)
         Me.Controls.Add(Me.btn9)
         Me.Controls.Add(Me.btn8)
@@ -485,17 +485,17 @@ Partial Class Calculator
     Friend WithEvents btn7 As System.Windows.Forms.Button
     Friend WithEvents btn8 As System.Windows.Forms.Button
     Friend WithEvents btn9 As System.Windows.Forms.Button
-    Friend WithEvents Button9 As System.Windows.Forms.Button
-    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents btnPoint As System.Windows.Forms.Button
+    Friend WithEvents btnSign As System.Windows.Forms.Button
     Friend WithEvents btn0 As System.Windows.Forms.Button
     Friend WithEvents btnPlus As System.Windows.Forms.Button
-    Friend WithEvents btnSep As System.Windows.Forms.Button
+    Friend WithEvents btnDivide As System.Windows.Forms.Button
     Friend WithEvents btnMult As System.Windows.Forms.Button
     Friend WithEvents btnMin As System.Windows.Forms.Button
     Friend WithEvents btnEqual As System.Windows.Forms.Button
     Friend WithEvents btnSqrt As System.Windows.Forms.Button
     Friend WithEvents btnPercent As System.Windows.Forms.Button
-    Friend WithEvents btn1SepX As System.Windows.Forms.Button
+    Friend WithEvents btnReciprocal As System.Windows.Forms.Button
     Friend WithEvents btnSetMemory As System.Windows.Forms.Button
     Friend WithEvents btnGetMemory As System.Windows.Forms.Button
     Friend WithEvents BtnClearMemory As System.Windows.Forms.Button

@@ -34,7 +34,7 @@ Partial Class frmOptions
         Me.tcOptions = New System.Windows.Forms.TabControl
         Me.tpMain = New System.Windows.Forms.TabPage
         Me.lblDefDocFormat = New System.Windows.Forms.Label
-        Me.cboxDefDocFormat = New System.Windows.Forms.ComboBox
+        Me.cmbDefDocFormat = New System.Windows.Forms.ComboBox
         Me.lblRecentCount = New System.Windows.Forms.Label
         Me.cmbRecCount = New System.Windows.Forms.ComboBox
         Me.lnkDefPad = New System.Windows.Forms.LinkLabel
@@ -269,7 +269,7 @@ Partial Class frmOptions
         '
         Me.tpMain.BackColor = System.Drawing.Color.White
         Me.tpMain.Controls.Add(Me.lblDefDocFormat)
-        Me.tpMain.Controls.Add(Me.cboxDefDocFormat)
+        Me.tpMain.Controls.Add(Me.cmbDefDocFormat)
         Me.tpMain.Controls.Add(Me.lblRecentCount)
         Me.tpMain.Controls.Add(Me.cmbRecCount)
         Me.tpMain.Controls.Add(Me.lnkDefPad)
@@ -293,17 +293,17 @@ Partial Class frmOptions
         Me.lblDefDocFormat.TabIndex = 12
         Me.lblDefDocFormat.Text = "Default document format:"
         '
-        'cboxDefDocFormat
+        'cmbDefDocFormat
         '
-        Me.cboxDefDocFormat.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
-        Me.cboxDefDocFormat.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.cboxDefDocFormat.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cboxDefDocFormat.FormattingEnabled = True
-        Me.cboxDefDocFormat.Items.AddRange(New Object() {"Rtf", "Plain Text", "XML", "Web"})
-        Me.cboxDefDocFormat.Location = New System.Drawing.Point(149, 125)
-        Me.cboxDefDocFormat.Name = "cboxDefDocFormat"
-        Me.cboxDefDocFormat.Size = New System.Drawing.Size(121, 21)
-        Me.cboxDefDocFormat.TabIndex = 11
+        Me.cmbDefDocFormat.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
+        Me.cmbDefDocFormat.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.cmbDefDocFormat.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbDefDocFormat.FormattingEnabled = True
+        Me.cmbDefDocFormat.Items.AddRange(New Object() {"Rtf", "Plain Text", "XML", "Web"})
+        Me.cmbDefDocFormat.Location = New System.Drawing.Point(149, 125)
+        Me.cmbDefDocFormat.Name = "cmbDefDocFormat"
+        Me.cmbDefDocFormat.Size = New System.Drawing.Size(121, 21)
+        Me.cmbDefDocFormat.TabIndex = 11
         '
         'lblRecentCount
         '
@@ -1036,7 +1036,7 @@ Partial Class frmOptions
     Friend WithEvents cmbRecCount As System.Windows.Forms.ComboBox
     Friend WithEvents lblRecentCount As System.Windows.Forms.Label
     Friend WithEvents lblDefDocFormat As System.Windows.Forms.Label
-    Friend WithEvents cboxDefDocFormat As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbDefDocFormat As System.Windows.Forms.ComboBox
     Friend WithEvents cboxToolbox As System.Windows.Forms.CheckBox
     Friend WithEvents grpToolboxItems As System.Windows.Forms.GroupBox
     Friend WithEvents lstToolsEnabled As System.Windows.Forms.ListBox

@@ -84,7 +84,7 @@ Public Class frmOptions
         End If
         ' Format and autosave folder are stored as item indexes. Reordering the designer items
         ' changes what saved values mean.
-        cboxDefDocFormat.SelectedIndex = DefaultDocumentFormat
+        cmbDefDocFormat.SelectedIndex = DefaultDocumentFormat
         cboxAutosave.Checked = Autosave
         txtAutosaveTime.Text = AutosaveTime
         txtCustomAutosaveDir.Text = CustomAutosaveDirectory
@@ -122,7 +122,7 @@ Public Class frmOptions
         Else
             RecentCount = -1
         End If
-        DefaultDocumentFormat = cboxDefDocFormat.SelectedIndex
+        DefaultDocumentFormat = cmbDefDocFormat.SelectedIndex
         Autosave = cboxAutosave.Checked
         AutosaveTime = txtAutosaveTime.Text
         DefaultAutosaveDirectory = cmbDefAutosaveDir.SelectedIndex

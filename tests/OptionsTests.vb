@@ -24,7 +24,7 @@ Public Class OptionsTests
                                      Options.cboxAutoDetUrl.Checked = False
                                      Options.cboxShowdocsfromCurFolder.Checked = False
                                      Options.cmbRecCount.Text = "Unlimited"
-                                     Options.cboxDefDocFormat.SelectedIndex = 1
+                                     Options.cmbDefDocFormat.SelectedIndex = 1
                                      Options.cboxAutosave.Checked = True
                                      Options.txtAutosaveTime.Text = "3"
                                      Options.cmbDefAutosaveDir.SelectedIndex = 5

@@ -386,8 +386,7 @@ Partial Public Class main
         VTxt.Box.RightToLeft = System.Windows.Forms.RightToLeft.No
     End Sub
     Private Sub DefaultSizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DefaultSizeToolStripMenuItem.Click
-        ' The integer literal is widened to a zoom factor of 1.0.
-        VTxt.Box.ZoomFactor = 1I
+        VTxt.Box.ZoomFactor = 1
     End Sub
     Private Sub BiggerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BiggerToolStripMenuItem.Click
         On Error Resume Next

@@ -230,14 +230,14 @@ Module TexterM
     Public Sub NewText()
         ' Does nothing when no file is open and the box is empty.
         If FilePath <> Nothing Or main.VTxt.Box.Text <> Nothing Then
-            Dim MsgBxResult As New DialogResult
+            Dim MsgBxResult As DialogResult
 
             main.VTxt.EnableTextChangeBoolean = False
 
             ' Three cases: a changed file that has a path, changed text never saved, and anything
             ' else, which is cleared without asking.
             If FilePath <> Nothing And TextChanged = True Then
-                MsgBxResult = MsgBox("Do you want to save " & main.lblQuote.Text & " " & avf.GetShortPath(FilePath) & main.lblQuote.Text & " before closing?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.AbortRetryIgnore)
+                MsgBxResult = MsgBox("Do you want to save " & main.lblQuote.Text & " " & avf.GetShortPath(FilePath) & main.lblQuote.Text & " before closing?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation)
                 Select Case MsgBxResult
                     Case Windows.Forms.DialogResult.Yes
                         SaveText(FilePath)
@@ -254,7 +254,7 @@ Module TexterM
             End If
 
             If FilePath = Nothing And main.VTxt.Box.Text <> Nothing And TextChanged = True Then
-                MsgBxResult = MsgBox("Do you want to save before closing?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.AbortRetryIgnore)
+                MsgBxResult = MsgBox("Do you want to save before closing?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation)
                 Select Case MsgBxResult
                     Case Windows.Forms.DialogResult.Yes
                         SaveTextWithDialog()

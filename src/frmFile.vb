@@ -267,9 +267,9 @@ Public Class frmFile
         If TexterM.TextChanged Then
             Dim MsgRes As DialogResult
             If FilePath <> Nothing Then
-                MsgRes = MsgBox("Do you want to save " & main.lblQuote.Text & " " & avf.GetShortPath(FilePath) & main.lblQuote.Text & " before closing?", vbQuestion + vbOKCancel + vbCritical + vbAbortRetryIgnore)
+                MsgRes = MsgBox("Do you want to save " & main.lblQuote.Text & " " & avf.GetShortPath(FilePath) & main.lblQuote.Text & " before closing?", vbYesNoCancel Or vbExclamation)
             Else
-                MsgRes = MsgBox("Do you want to save before closing?", vbQuestion + vbOKCancel + vbCritical + vbAbortRetryIgnore)
+                MsgRes = MsgBox("Do you want to save before closing?", vbYesNoCancel Or vbExclamation)
             End If
             ' Yes saves and then ends the application, unless the save failed or was cancelled. No
             ' ends it without saving, and Cancel closes only this panel. Abort, Retry and Ignore

@@ -804,12 +804,12 @@ Module TexterM
     Public Sub GetKeyAct(ByVal KeyValue As Keys, ByVal Ctrl As Boolean, ByVal Alt As Boolean, ByVal Shift As Boolean)
         Try
             Dim Key As String
-            Dim KeyConverted As New KeysConverter
+            Dim KeyConverter As New KeysConverter
             Dim v_Alt As String
             Dim v_Shift As String
             Dim v_Ctrl As String
             Key = ""
-            Dim Ky As String = ""
+            Dim KeyString As String = ""
 
             ' Bare Ctrl, Alt (Keys.Menu) or Shift presses are ignored, so an action only fires
             ' once the non-modifier key arrives.
@@ -817,7 +817,7 @@ Module TexterM
 
             ' The key name comes from KeysConverter, so keys.ini must use the same spelling it
             ' produces.
-            Key = KeyConverted.ConvertToString(KeyValue)
+            Key = KeyConverter.ConvertToString(KeyValue)
 
             If Ctrl Then
                 v_Ctrl = "Ctrl + "
@@ -840,9 +840,9 @@ Module TexterM
             ' Modifiers are always joined in the order Ctrl, Alt, Shift with " + ", e.g. Ctrl and
             ' Shift with S give "Ctrl + Shift + S". A keys.ini entry written in another order or
             ' spacing never matches.
-            Ky = v_Ctrl + v_Alt + v_Shift + Key
+            KeyString = v_Ctrl + v_Alt + v_Shift + Key
 
-            ConvertKeyStringToFunction(Ky)
+            ConvertKeyStringToFunction(KeyString)
 
         Catch ex As Exception
             MsgBox(ex.Message)

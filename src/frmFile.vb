@@ -8,7 +8,7 @@ Public Class frmFile
     ''' <summary>
     ''' Character index in main.VTxt.Box where the next printed page begins.
     ''' </summary>
-    Private checkPrint As Integer
+    Private NextPageStart As Integer
     ''' <summary>
     ''' The field order must stay left, right, top, bottom, because DwmExtendFrameIntoClientArea
     ''' reads this structure as its margins by position.
@@ -172,17 +172,17 @@ Public Class frmFile
     Private Sub PrintDocumentV_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocumentV.BeginPrint
         ' Printing, preview and PDF export all reuse PrintDocumentV. Without this reset, a second
         ' run would start at the end of the text and produce empty output.
-        checkPrint = 0
+        NextPageStart = 0
     End Sub
 
     Private Sub PrintDocumentV_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentV.PrintPage
-        ' Box.Print draws as much text as fits on this page, starting at checkPrint, and returns
+        ' Box.Print draws as much text as fits on this page, starting at NextPageStart, and returns
         ' the index of the first character not yet printed. That index carries over to the next
         ' page.
-        checkPrint = main.VTxt.Box.Print(checkPrint, main.VTxt.Box.TextLength, e)
+        NextPageStart = main.VTxt.Box.Print(NextPageStart, main.VTxt.Box.TextLength, e)
         ' More pages are requested only while unprinted characters remain. An empty text therefore
         ' gives one blank page.
-        If checkPrint < main.VTxt.Box.TextLength Then
+        If NextPageStart < main.VTxt.Box.TextLength Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

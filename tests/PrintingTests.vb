@@ -10,7 +10,7 @@ Public Class PrintingTests
         Dim Ends As New List(Of Integer)
         Dim Window As main = UI.Main()
         Dim Document As PrintDocument = Forms.frmFile.PrintDocumentV
-        Dim Handler As PrintPageEventHandler = Sub(sender, e) Ends.Add(GetType(frmFile).GetField("checkPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Forms.frmFile))
+        Dim Handler As PrintPageEventHandler = Sub(sender, e) Ends.Add(GetType(frmFile).GetField("NextPageStart", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Forms.frmFile))
 
         Window.VTxt.Box.Text = Text
         AddHandler Document.PrintPage, Handler

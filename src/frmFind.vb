@@ -3,7 +3,7 @@ Public Class frmFind
     ''' <summary>
     ''' Search start position, shared by Find Next and Replace Next.
     ''' </summary>
-    Private counter As Integer = 0
+    Private SearchStart As Integer = 0
 
     Private Sub frmFind_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         main.VTxt.Box.HideSelection = False
@@ -33,7 +33,7 @@ Public Class frmFind
     Public Sub FindText(ByVal text As String)
         With main.VTxt.Box
             ' This pre-check ignores case even when Case sensitive is ticked, so a case-only match
-            ' still reaches Find. If the text is absent entirely, nothing runs and counter is
+            ' still reaches Find. If the text is absent entirely, nothing runs and SearchStart is
             ' kept.
             If .Text.ToLower.Contains(text.ToLower) Then
 
@@ -42,27 +42,27 @@ Public Class frmFind
 
                 If chboxCase.Checked Then
 
-                    Found = .Find(text, counter, RichTextBoxFinds.MatchCase)
+                    Found = .Find(text, SearchStart, RichTextBoxFinds.MatchCase)
                     If Found <> -1 Then
                         ' Mono's Find does not select the match as Windows' does, so it is
                         ' selected here. The next search starts just past this match, e.g. a
                         ' match at 10 of length 3 gives 13.
                         .Select(Found, text.Length)
-                        counter = .SelectionStart + .SelectionLength
+                        SearchStart = .SelectionStart + .SelectionLength
                     Else
                         ' No further match, so the next click wraps to the start.
-                        counter = 0
+                        SearchStart = 0
                         .Select(0, 0)
                     End If
 
                 Else
 
-                    Found = .Find(text, counter, RichTextBoxFinds.None)
+                    Found = .Find(text, SearchStart, RichTextBoxFinds.None)
                     If Found <> -1 Then
                         .Select(Found, text.Length)
-                        counter = .SelectionStart + .SelectionLength
+                        SearchStart = .SelectionStart + .SelectionLength
                     Else
-                        counter = 0
+                        SearchStart = 0
                         .Select(0, 0)
                     End If
 
@@ -83,7 +83,7 @@ Public Class frmFind
         ' Case counts in this comparison only when Match case is ticked, as in the search.
         If String.Compare(main.VTxt.Box.SelectedText, txtFindReplace.Text, Not chboxCase.Checked) = 0 Then
             ' The next search goes on right after the text put in here.
-            counter = main.VTxt.Box.SelectionStart + txtReplace.Text.Length
+            SearchStart = main.VTxt.Box.SelectionStart + txtReplace.Text.Length
             main.VTxt.Box.SelectedText = txtReplace.Text
         End If
 

@@ -36,8 +36,7 @@ Public Class FileBrowser
 
     Private Sub ListMain_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListMain.MouseDoubleClick
         If ListMain.SelectedItems.Count > 0 Then
-            Dim fname As String = Path & "\" & ListMain.SelectedItems(0).Text
-            TexterM.OpenText(fname)
+            TexterM.OpenText(Path & "\" & ListMain.SelectedItems(0).Text)
         End If
     End Sub
 End Class

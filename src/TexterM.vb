@@ -690,8 +690,7 @@ Module TexterM
         On Error Resume Next
         If EnableFontChange Then
             If main.cmbFont.Text.Length > 0 Then
-                Dim FontV As System.Drawing.Font = New Font(main.cmbFont.Text, main.VTxt.Box.SelectionFont.Size)
-                main.VTxt.Box.SelectionFont = FontV
+                main.VTxt.Box.SelectionFont = New Font(main.cmbFont.Text, main.VTxt.Box.SelectionFont.Size)
             End If
         End If
     End Sub
@@ -702,8 +701,7 @@ Module TexterM
             If main.cmbFontSize.Text.Length > 0 Then
                 If IsNumeric(main.cmbFontSize.Text) = True Then
                     ' The family is kept and the style becomes Regular, as in SetFont.
-                    Dim FontV As System.Drawing.Font = New Font(main.VTxt.Box.SelectionFont.FontFamily.Name, Single.Parse(main.cmbFontSize.Text))
-                    main.VTxt.Box.SelectionFont = FontV
+                    main.VTxt.Box.SelectionFont = New Font(main.VTxt.Box.SelectionFont.FontFamily.Name, Single.Parse(main.cmbFontSize.Text))
                 End If
             End If
         End If

@@ -216,13 +216,13 @@ Public Class vText
     Private Sub btnTextInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextInfo.Click
         On Error Resume Next
 
-        Dim WC As Integer = 0
-        Dim SC As Integer = 0
-        Dim SWC As Integer = 0
-        Dim ALC As Integer = 0
-        Dim AC As Integer = 0
-        Dim LC As Integer = 0
-        Dim SL As Integer = 0
+        Dim WordCount As Integer = 0
+        Dim SelectedCharCount As Integer = 0
+        Dim SelectedWordCount As Integer = 0
+        Dim LineCount As Integer = 0
+        Dim CharCount As Integer = 0
+        Dim StartChar As Integer = 0
+        Dim SelectedLineCount As Integer = 0
 
         ' Adjusting text
         Dim Words As Array = Split(Box.Text.Replace(vbLf, " ").Replace(vbTab, " "))
@@ -230,35 +230,35 @@ Public Class vText
         ' Split with no delimiter splits on single spaces, so line breaks and tabs are made spaces
         ' first; runs of spaces give empty items, which are skipped.
         For Each Word In Words
-            If Word.Length > 0 Then WC += 1
+            If Word.Length > 0 Then WordCount += 1
         Next
 
         ' Adjusting selected text
         Dim SelectedWords As Array = Split(Box.SelectedText.Replace(vbLf, " ").Replace(vbTab, " "))
         Dim SelectedWord As String
         For Each SelectedWord In SelectedWords
-            If SelectedWord.Length > 0 Then SWC += 1
+            If SelectedWord.Length > 0 Then SelectedWordCount += 1
         Next
 
         ' Other
-        AC = Box.TextLength
-        SC = Box.SelectionLength
-        ALC = Box.Lines.Length
+        CharCount = Box.TextLength
+        SelectedCharCount = Box.SelectionLength
+        LineCount = Box.Lines.Length
         ' With no selection this is 1.
-        SL = Box.GetLineFromCharIndex(Box.SelectionStart + Box.SelectionLength) - Box.GetLineFromCharIndex(Box.SelectionStart) + 1
+        SelectedLineCount = Box.GetLineFromCharIndex(Box.SelectionStart + Box.SelectionLength) - Box.GetLineFromCharIndex(Box.SelectionStart) + 1
 
         ' Selection start
-        LC = Box.SelectionStart
+        StartChar = Box.SelectionStart
 
         ' Infolist
         Dim str As String = ""
-        str &= "Selection start: " & LC & vbNewLine
-        str &= "Selection lenght: " & SC & vbNewLine
-        str &= "Selected words: " & SWC & vbNewLine
-        str &= "Selected lines: " & SL & vbNewLine
-        str &= "Whole lenght: " & AC & vbNewLine
-        str &= "Whole words: " & WC & vbNewLine
-        str &= "Whole lines: " & ALC
+        str &= "Selection start: " & StartChar & vbNewLine
+        str &= "Selection lenght: " & SelectedCharCount & vbNewLine
+        str &= "Selected words: " & SelectedWordCount & vbNewLine
+        str &= "Selected lines: " & SelectedLineCount & vbNewLine
+        str &= "Whole lenght: " & CharCount & vbNewLine
+        str &= "Whole words: " & WordCount & vbNewLine
+        str &= "Whole lines: " & LineCount
 
         MsgBox(str, , "Text Information")
     End Sub

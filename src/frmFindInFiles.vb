@@ -15,21 +15,21 @@ Public Class frmFindInFiles
         If My.Computer.FileSystem.DirectoryExists(txtFolder.Text) = True Then
             Me.Text = "Find in Files - Searching"
             lstFiles.Items.Clear()
-            Dim sfl As String
-            Dim sfa As String
+            Dim FoundTextFile As String
+            Dim FoundFile As String
             ' These strings must match the designer items exactly. If neither matches, nothing is
             ' searched, yet the title still says finished.
             If dmnFileTypes.Text = "Text Files" Then
                 ' FindInFiles returns its results only after the whole tree has been searched, so
                 ' DoEvents keeps the form responsive while the list fills, not during the search.
                 ' The True argument makes the match ignore case.
-                For Each sfl In My.Computer.FileSystem.FindInFiles(txtFolder.Text, txtTexttoFind.Text, True, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.ini", "*.inf", "*.xml", "*.cfg")
-                    lstFiles.Items.Add(sfl)
+                For Each FoundTextFile In My.Computer.FileSystem.FindInFiles(txtFolder.Text, txtTexttoFind.Text, True, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.ini", "*.inf", "*.xml", "*.cfg")
+                    lstFiles.Items.Add(FoundTextFile)
                     My.Application.DoEvents()
                 Next
             ElseIf dmnFileTypes.Text = "All Files" Then
-                For Each sfa In My.Computer.FileSystem.FindInFiles(txtFolder.Text, txtTexttoFind.Text, True, FileIO.SearchOption.SearchAllSubDirectories)
-                    lstFiles.Items.Add(sfa)
+                For Each FoundFile In My.Computer.FileSystem.FindInFiles(txtFolder.Text, txtTexttoFind.Text, True, FileIO.SearchOption.SearchAllSubDirectories)
+                    lstFiles.Items.Add(FoundFile)
                     My.Application.DoEvents()
                 Next
             End If
@@ -98,9 +98,9 @@ Public Class frmFindInFiles
     Private Sub btnOpenAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenAll.Click
         On Error Resume Next
         ' Files missing since the search are skipped without a message.
-        For Each sfl As Object In lstFiles.Items
-            If My.Computer.FileSystem.FileExists(CStr(sfl)) Then
-                TexterM.Run(CStr(sfl))
+        For Each ListedFile As Object In lstFiles.Items
+            If My.Computer.FileSystem.FileExists(CStr(ListedFile)) Then
+                TexterM.Run(CStr(ListedFile))
             End If
         Next
     End Sub

@@ -27,13 +27,13 @@ Public Class clsMenuRenderer
         MyBase.OnRenderImageMargin(e)
 
         Dim _ImageMarginGradient As LinearGradientBrush = New LinearGradientBrush(e.AffectedBounds, clsColors.clrImageMarginWhite, clsColors.clrImageMarginBlue, LinearGradientMode.Horizontal)
-        Dim _imageMarginRevealedGradient As SolidBrush = New SolidBrush(clsColors.clrImageMarginLine)
-        Dim _imageMarginRevealedGradient1 As SolidBrush = New SolidBrush(Color.White)
+        Dim _dividerBrush As SolidBrush = New SolidBrush(clsColors.clrImageMarginLine)
+        Dim _dividerLightBrush As SolidBrush = New SolidBrush(Color.White)
 
         ' Two 1-pixel columns just right of the margin, a line colour then white, form an etched
         ' divider starting 2 pixels down.
-        Dim _imgMarginRevealRect As Rectangle = New Rectangle(e.AffectedBounds.Width, 2, 1, e.AffectedBounds.Height)
-        Dim _imgMarginRevealRect1 As Rectangle = New Rectangle(e.AffectedBounds.Width + 1, 2, 1, e.AffectedBounds.Height)
+        Dim _dividerRect As Rectangle = New Rectangle(e.AffectedBounds.Width, 2, 1, e.AffectedBounds.Height)
+        Dim _dividerLightRect As Rectangle = New Rectangle(e.AffectedBounds.Width + 1, 2, 1, e.AffectedBounds.Height)
 
         Dim _menuBG As SolidBrush = New SolidBrush(clsColors.clrSubmenuBG)
 
@@ -48,13 +48,13 @@ Public Class clsMenuRenderer
         ' divider, and the border last so nothing covers it.
         e.Graphics.FillRectangle(_menuBG, _menuItemBackRect)
         e.Graphics.FillRectangle(_ImageMarginGradient, e.AffectedBounds)
-        e.Graphics.FillRectangle(_imageMarginRevealedGradient, _imgMarginRevealRect)
-        e.Graphics.FillRectangle(_imageMarginRevealedGradient1, _imgMarginRevealRect1)
+        e.Graphics.FillRectangle(_dividerBrush, _dividerRect)
+        e.Graphics.FillRectangle(_dividerLightBrush, _dividerLightRect)
         e.Graphics.DrawRectangle(_normalBorderPen, _drawBorderRect)
         _menuBG.Dispose()
         _ImageMarginGradient.Dispose()
-        _imageMarginRevealedGradient.Dispose()
-        _imageMarginRevealedGradient1.Dispose()
+        _dividerBrush.Dispose()
+        _dividerLightBrush.Dispose()
         _normalBorderPen.Dispose()
 
     End Sub
@@ -92,16 +92,16 @@ Public Class clsMenuRenderer
     End Sub
     Protected Overrides Sub OnRenderSeparator(ByVal e As ToolStripSeparatorRenderEventArgs)
         MyBase.OnRenderSeparator(e)
-        Dim _drawGradient As SolidBrush = New SolidBrush(clsColors.clrImageMarginLine)
-        Dim _drawGradient1 As SolidBrush = New SolidBrush(Color.White)
+        Dim _darkLineBrush As SolidBrush = New SolidBrush(clsColors.clrImageMarginLine)
+        Dim _lightLineBrush As SolidBrush = New SolidBrush(Color.White)
 
         ' Starts at x = 32 to clear the image margin and runs to the item's right edge; rows 3 and
         ' 4 give a dark-over-white etched line.
-        Dim _drawRectangle As Rectangle = New Rectangle(32, 3, e.Item.Width - 32, 1)
-        Dim _drawRectangle1 As Rectangle = New Rectangle(32, 4, e.Item.Width - 32, 1)
+        Dim _darkLineRect As Rectangle = New Rectangle(32, 3, e.Item.Width - 32, 1)
+        Dim _lightLineRect As Rectangle = New Rectangle(32, 4, e.Item.Width - 32, 1)
 
-        e.Graphics.FillRectangle(_drawGradient, _drawRectangle)
-        e.Graphics.FillRectangle(_drawGradient1, _drawRectangle1)
+        e.Graphics.FillRectangle(_darkLineBrush, _darkLineRect)
+        e.Graphics.FillRectangle(_lightLineBrush, _lightLineRect)
     End Sub
     Protected Overrides Sub OnRenderArrow(ByVal e As ToolStripArrowRenderEventArgs)
         ' Set before the base call, which draws the arrow with this colour.
@@ -118,46 +118,40 @@ Public Class clsMenuRenderer
 
                 ' Inset 3 left, 2 top: a 40x22 item gives a fill at (3,2) of 34x18, outlined with
                 ' radius 4 one pixel up and left.
-                Dim _selectedGradientBg As Rectangle = New Rectangle(3, 2, e.Item.Width - 6, e.Item.Height - 4)
-                Dim _selectedGradientBgGradient As LinearGradientBrush = New LinearGradientBrush(_selectedGradientBg, clsColors.clrSelectedBG_White, clsColors.clrSelectedBG_Header_Blue, LinearGradientMode.Vertical)
-                Dim _selected As SolidBrush = New SolidBrush(clsColors.clrToolstripBtn_Border)
+                Dim _selectedRect As Rectangle = New Rectangle(3, 2, e.Item.Width - 6, e.Item.Height - 4)
+                Dim _selectedGradient As LinearGradientBrush = New LinearGradientBrush(_selectedRect, clsColors.clrSelectedBG_White, clsColors.clrSelectedBG_Header_Blue, LinearGradientMode.Vertical)
 
 
-                e.Graphics.FillRectangle(_selectedGradientBgGradient, _selectedGradientBg)
-                clsColors.DrawRoundedRectangle(e.Graphics, _selectedGradientBg.Left - 1, _selectedGradientBg.Top - 1, _selectedGradientBg.Width, _selectedGradientBg.Height + 1, 4, clsColors.clrToolstripBtn_Border)
+                e.Graphics.FillRectangle(_selectedGradient, _selectedRect)
+                clsColors.DrawRoundedRectangle(e.Graphics, _selectedRect.Left - 1, _selectedRect.Top - 1, _selectedRect.Width, _selectedRect.Height + 1, 4, clsColors.clrToolstripBtn_Border)
                 e.Item.ForeColor = Color.Black
-                _selectedGradientBgGradient.Dispose()
-                _selected.Dispose()
+                _selectedGradient.Dispose()
                 ' menu drop down
             ElseIf e.Item.IsOnDropDown AndAlso e.Item.Selected Then
 
                 'outer
-                Dim _selectedGradientBg As Rectangle = New Rectangle(4, 2, e.Item.Width - 6, e.Item.Height - 4)
+                Dim _selectedRect As Rectangle = New Rectangle(4, 2, e.Item.Width - 6, e.Item.Height - 4)
                 ' Drop-down items start at x = 4 and use radius 6 instead of 4.
-                Dim _selectedGradientBgGradient As LinearGradientBrush = New LinearGradientBrush(_selectedGradientBg, clsColors.clrSelectedBG_White, clsColors.clrSelectedBG_Blue, LinearGradientMode.Vertical)
-                Dim _selected As SolidBrush = New SolidBrush(clsColors.clrSelectedBG_Border)
+                Dim _selectedGradient As LinearGradientBrush = New LinearGradientBrush(_selectedRect, clsColors.clrSelectedBG_White, clsColors.clrSelectedBG_Blue, LinearGradientMode.Vertical)
 
-                e.Graphics.FillRectangle(_selectedGradientBgGradient, _selectedGradientBg)
-                clsColors.DrawRoundedRectangle(e.Graphics, _selectedGradientBg.Left - 1, _selectedGradientBg.Top - 1, _selectedGradientBg.Width, _selectedGradientBg.Height + 1, 6, clsColors.clrSelectedBG_Border)
+                e.Graphics.FillRectangle(_selectedGradient, _selectedRect)
+                clsColors.DrawRoundedRectangle(e.Graphics, _selectedRect.Left - 1, _selectedRect.Top - 1, _selectedRect.Width, _selectedRect.Height + 1, 6, clsColors.clrSelectedBG_Border)
                 e.Item.ForeColor = Color.Black
-                _selectedGradientBgGradient.Dispose()
-                _selected.Dispose()
+                _selectedGradient.Dispose()
             End If
             ' menu drop down selected
             If CType(e.Item, ToolStripMenuItem).DropDown.Visible AndAlso Not e.Item.IsOnDropDown Then
 
                 'outer
-                Dim _selectedGradientBg As Rectangle = New Rectangle(3, 2, e.Item.Width - 6, e.Item.Height - 4)
-                Dim _selectedGradientBgGradient As LinearGradientBrush = New LinearGradientBrush(_selectedGradientBg, Color.FromArgb(246, 187, 28), clsColors.clrSelectedBG_Drop_Blue, LinearGradientMode.Vertical)
-                Dim _selected As SolidBrush = New SolidBrush(clsColors.clrSelectedBG_Drop_Border)
+                Dim _selectedRect As Rectangle = New Rectangle(3, 2, e.Item.Width - 6, e.Item.Height - 4)
+                Dim _selectedGradient As LinearGradientBrush = New LinearGradientBrush(_selectedRect, Color.FromArgb(246, 187, 28), clsColors.clrSelectedBG_Drop_Blue, LinearGradientMode.Vertical)
 
-                e.Graphics.FillRectangle(_selectedGradientBgGradient, _selectedGradientBg)
-                clsColors.DrawRoundedRectangle(e.Graphics, _selectedGradientBg.Left - 1, _selectedGradientBg.Top - 1, _selectedGradientBg.Width, _selectedGradientBg.Height + 1, 4, clsColors.clrSelectedBG_Drop_Border)
+                e.Graphics.FillRectangle(_selectedGradient, _selectedRect)
+                clsColors.DrawRoundedRectangle(e.Graphics, _selectedRect.Left - 1, _selectedRect.Top - 1, _selectedRect.Width, _selectedRect.Height + 1, 4, clsColors.clrSelectedBG_Drop_Border)
                 'inner
-                clsColors.DrawRoundedRectangle(e.Graphics, _selectedGradientBg.Left - 2, _selectedGradientBg.Top - 2, _selectedGradientBg.Width + 2, _selectedGradientBg.Height + 3, 4, Color.White)
+                clsColors.DrawRoundedRectangle(e.Graphics, _selectedRect.Left - 2, _selectedRect.Top - 2, _selectedRect.Width + 2, _selectedRect.Height + 3, 4, Color.White)
                 e.Item.ForeColor = Color.Black
-                _selectedGradientBgGradient.Dispose()
-                _selected.Dispose()
+                _selectedGradient.Dispose()
             End If
         End If
     End Sub

@@ -28,13 +28,13 @@ Public Class clsToolstripRenderer
             Dim _outer As Rectangle = New Rectangle(0, 0, e.Item.Width - 1, e.Item.Height - 1)
             Dim _inner As Rectangle = New Rectangle(1, 1, e.Item.Width - 2, e.Item.Height - 2)
 
-            Dim _splitButtonInnerGradient As LinearGradientBrush = New LinearGradientBrush(_inner, clsColors.clrToolstripBtnGrad_White, clsColors.clrToolstripBtnGrad_Blue, LinearGradientMode.Vertical)
-            Dim _splitButtonOuterSquare As SolidBrush = New SolidBrush(clsColors.clrToolstripBtn_Border)
+            Dim _innerGradient As LinearGradientBrush = New LinearGradientBrush(_inner, clsColors.clrToolstripBtnGrad_White, clsColors.clrToolstripBtnGrad_Blue, LinearGradientMode.Vertical)
+            Dim _borderBrush As SolidBrush = New SolidBrush(clsColors.clrToolstripBtn_Border)
 
-            e.Graphics.FillRectangle(_splitButtonOuterSquare, _outer)
-            e.Graphics.FillRectangle(_splitButtonInnerGradient, _inner)
-            _splitButtonInnerGradient.Dispose()
-            _splitButtonOuterSquare.Dispose()
+            e.Graphics.FillRectangle(_borderBrush, _outer)
+            e.Graphics.FillRectangle(_innerGradient, _inner)
+            _innerGradient.Dispose()
+            _borderBrush.Dispose()
         End If
         ' Drawn after the hover look, so a pressed button, which is also selected, ends up with
         ' the pressed gradient.
@@ -43,13 +43,13 @@ Public Class clsToolstripRenderer
             Dim _outer As Rectangle = New Rectangle(0, 0, e.Item.Width - 1, e.Item.Height - 1)
             Dim _inner As Rectangle = New Rectangle(1, 1, e.Item.Width - 2, e.Item.Height - 2)
 
-            Dim _splitButtonInnerGradient As LinearGradientBrush = New LinearGradientBrush(_inner, clsColors.clrToolstripBtnGrad_White_Pressed, clsColors.clrToolstripBtnGrad_Blue_Pressed, LinearGradientMode.Vertical)
-            Dim _splitButtonOuterSquare As SolidBrush = New SolidBrush(clsColors.clrToolstripBtn_Border)
+            Dim _innerGradient As LinearGradientBrush = New LinearGradientBrush(_inner, clsColors.clrToolstripBtnGrad_White_Pressed, clsColors.clrToolstripBtnGrad_Blue_Pressed, LinearGradientMode.Vertical)
+            Dim _borderBrush As SolidBrush = New SolidBrush(clsColors.clrToolstripBtn_Border)
 
-            e.Graphics.FillRectangle(_splitButtonOuterSquare, _outer)
-            e.Graphics.FillRectangle(_splitButtonInnerGradient, _inner)
-            _splitButtonInnerGradient.Dispose()
-            _splitButtonOuterSquare.Dispose()
+            e.Graphics.FillRectangle(_borderBrush, _outer)
+            e.Graphics.FillRectangle(_innerGradient, _inner)
+            _innerGradient.Dispose()
+            _borderBrush.Dispose()
         End If
     End Sub
 End Class

@@ -79,13 +79,11 @@ Public Class vText
         ' Text
         Dim Str As String = Nothing
         Dim fnt As New Font("Segoe UI", 8)
-        ' Position Text
-        Dim PoText As Point
         ' Position Lines
         Dim PoBig, PoSmall As Point
 
         ' Draw Numbers
-        Dim x, y, z As Integer
+        Dim x, z As Integer
         ' Numbers start at the left panel's width, so 0 lines up with the text's left edge and
         ' each step is one label.
         For z = 0 + pnlLineLeft.Width To pnlRuler.Width + pnlLineLeft.Width Step SmInPixels
